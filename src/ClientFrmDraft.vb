@@ -155,7 +155,7 @@ Public Class ClientFrmDraft
                         ' A skater appears once if he qualifies at any checked position from 1 to
                         ' 4. Exit For stops a second Add when several positions match.
                         For i As Short = 1 To 4
-                            If udtPlayer(intTemp).Qualified(i) = True And chkPosition(i).CheckState = CheckState.Checked Then
+                            If udtPlayer(intTemp).booPos(i) = True And chkPosition(i).CheckState = CheckState.Checked Then
                                 Dim udtTemp As New ListBoxClass
                                 udtTemp.intNumber = intTemp
                                 udtTemp.strName = udtPlayer(intTemp).strName
@@ -190,10 +190,10 @@ Public Class ClientFrmDraft
                 For intTemp = 1 To 750
                     ' Only non-blank entry slots are listed. intNumber is the slot index, not a
                     ' player number.
-                    If FullTrim(udtLeague.udtEntryDraft.strEntyry(intTemp)) <> "" Then
+                    If FullTrim(udtLeague.udtEntryDraft.strName(intTemp)) <> "" Then
                         Dim udtTemp As New ListBoxClass
                         udtTemp.intNumber = intTemp
-                        udtTemp.strName = udtLeague.udtEntryDraft.strEntyry(intTemp)
+                        udtTemp.strName = udtLeague.udtEntryDraft.strName(intTemp)
                         lstPlayers.Items.Add(udtTemp)
                         udtTemp = Nothing
                     End If
@@ -247,7 +247,7 @@ Public Class ClientFrmDraft
                         Dim udtTemp As New ListBoxClass
                         udtTemp.intNumber = udtTeam(intTeamSelect).intDraftOrder(intTemp)
                         ' Entry-draft values are used as slot indexes without a range check.
-                        udtTemp.strName = udtLeague.udtEntryDraft.strEntyry(udtTeam(intTeamSelect).intDraftOrder(intTemp))
+                        udtTemp.strName = udtLeague.udtEntryDraft.strName(udtTeam(intTeamSelect).intDraftOrder(intTemp))
                         lstDraftList.Items.Add(udtTemp)
                         udtTemp = Nothing
                     End If

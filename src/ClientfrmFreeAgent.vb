@@ -196,7 +196,7 @@ SkipFreeAgentCheck:
                         ToAdd.intNumber = i
                         ToAdd.strName = .strName
                         For intInt = 1 To 4
-                            If .byteposition(intInt) = True Then
+                            If .booPos(intInt) = True Then
                                 ToAdd.strName = ToAdd.strName & "(" & strPosition(intInt) & ")"
                             End If
                         Next
@@ -342,7 +342,7 @@ NextGoaler:
     Private Sub txtOffer_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtOffer.Leave
         Try
             Dim strCheck As String = txtOffer.Text
-            Dim intType As Integer = InputType.Int
+            Dim intType As Integer = InputType.NumberOnly
             ' Invalid input returns focus to the box, and nothing is stored for this field.
             If CheckInput(strCheck, intType, False, False) = False Then
                 txtOffer.Focus()
@@ -378,7 +378,7 @@ NextGoaler:
     Private Sub txtBonus_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtBonus.Leave
         Try
             Dim strCheck As String = txtBonus.Text
-            Dim intType As Integer = InputType.Int
+            Dim intType As Integer = InputType.NumberOnly
 
             If CheckInput(strCheck, intType, False, False) = False Then
                 txtBonus.Focus()
@@ -392,7 +392,7 @@ NextGoaler:
     Private Sub txtDuration_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtDuration.Leave
         Try
             Dim strCheck As String = txtDuration.Text
-            Dim intType As Integer = InputType.Int
+            Dim intType As Integer = InputType.NumberOnly
             If CheckInput(strCheck, intType, False, False) = False Then
                 txtDuration.Focus()
                 Exit Sub
@@ -619,5 +619,7 @@ NextGoaler:
         intPlayerSelect = ToAdd.intNumber
         ToAdd = Nothing
         ResignPlayerAutomatic(intPlayerSelect, 0, True, False, False)
+    End Sub
+    Sub ShowStats()
     End Sub
 End Class

@@ -619,6 +619,12 @@ Module VariableSharedMainUtility
         End Try
     End Sub
 
+    Public Sub AddPlayerToRatingV1(ByVal strRatingFile As String)
+    End Sub
+    Public Sub AddPlayerToRatingV2(ByVal strRatingFile As String, Optional ByVal booVerbose As Boolean = True)
+    End Sub
+    Public Sub AddCoachToRating(ByVal strRatingFile As String, Optional ByVal booVerbose As Boolean = True)
+    End Sub
     Public Sub AddRefereeToRating(ByVal strRatingFile As String, Optional ByVal booVerbose As Boolean = True)
         Try
             Dim lngCount As Integer
@@ -657,7 +663,7 @@ Module VariableSharedMainUtility
                         Call Input(1, strValue(shtCount))
                         If strValue(shtCount) = "" Then strValue(shtCount) = CStr(0)
                     Next
-                    If CheckInput(strValue(1), InputType.Text, False, True) Then
+                    If CheckInput(strValue(1), InputType.LetterOnly, False, True) Then
                         If Len(strValue(2)) = 1 Then
                             If Len(strValue(3)) = 1 Then
                                 booInsert = True

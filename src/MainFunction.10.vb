@@ -14,9 +14,9 @@ Partial Module MainFunction
             If booPro Then
                 With udtTeam(intTeam).udtLine(intLineSelect)
                     For srt = 1 To 4
-                        If .intForward(srt, 1) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "C, "
-                        If .intForward(srt, 2) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "LW, "
-                        If .intForward(srt, 3) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "RW, "
+                        If .intNormalTrio(srt, 1) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "C, "
+                        If .intNormalTrio(srt, 2) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "LW, "
+                        If .intNormalTrio(srt, 3) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "RW, "
                         ' Both positions of a defence pair use the same "D" label. A player
                         ' entered twice in one pair is listed twice, and the two positions cannot
                         ' be told apart.
@@ -79,9 +79,9 @@ Partial Module MainFunction
                 ' the lines differs.
                 With udtTeam(intTeam).udtFarm.udtLine(intLineSelect)
                     For srt = 1 To 4
-                        If .intForward(srt, 1) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "C, "
-                        If .intForward(srt, 2) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "LW, "
-                        If .intForward(srt, 3) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "RW, "
+                        If .intNormalTrio(srt, 1) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "C, "
+                        If .intNormalTrio(srt, 2) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "LW, "
+                        If .intNormalTrio(srt, 3) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "RW, "
                         If .intNormalDuo(srt, 1) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "D, "
                         If .intNormalDuo(srt, 2) = intNumber Then PlayOnLineString = PlayOnLineString & "L-" & srt & "D, "
                     Next srt
@@ -152,9 +152,9 @@ Partial Module MainFunction
             If booPro Then
                 With udtTeam(intTeam).udtLine(intLineSelect)
                     For srt = 1 To 4
-                        If .intForward(srt, 1) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
-                        If .intForward(srt, 2) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
-                        If .intForward(srt, 3) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
+                        If .intNormalTrio(srt, 1) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
+                        If .intNormalTrio(srt, 2) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
+                        If .intNormalTrio(srt, 3) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
                         If .intNormalDuo(srt, 1) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
                         If .intNormalDuo(srt, 2) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
                     Next srt
@@ -214,9 +214,9 @@ Partial Module MainFunction
                 ' too.
                 With udtTeam(intTeam).udtFarm.udtLine(intLineSelect)
                     For srt = 1 To 4
-                        If .intForward(srt, 1) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
-                        If .intForward(srt, 2) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
-                        If .intForward(srt, 3) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
+                        If .intNormalTrio(srt, 1) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
+                        If .intNormalTrio(srt, 2) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
+                        If .intNormalTrio(srt, 3) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
                         If .intNormalDuo(srt, 1) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
                         If .intNormalDuo(srt, 2) = intNumber Then PlayOnLineInteger = PlayOnLineInteger + 1
                     Next srt

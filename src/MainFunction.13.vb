@@ -41,10 +41,10 @@ Partial Module MainFunction
                         ' example, a C who also plays RW is written as 6. Goalies are written as
                         ' 16, so they never clash with a skater mask.
                         intPosition = 0
-                        If .booLW = True Then intPosition += 1
-                        If .booRW = True Then intPosition += 2
-                        If .booC = True Then intPosition += 4
-                        If .booD = True Then intPosition += 8
+                        If .booPos(2) = True Then intPosition += 1
+                        If .booPos(3) = True Then intPosition += 2
+                        If .booPos(1) = True Then intPosition += 4
+                        If .booPos(4) = True Then intPosition += 8
 
                         tWriter.Write(.strName & "," & CStr(intPosition) & "," & .strCountry & ",")
                         If .booRookie = True Then
@@ -316,11 +316,11 @@ Partial Module MainFunction
             If intPlayer <= 10000 Then
                 ' Retired players and goalies always rate 0, whatever their stats.
                 If Variable.udtPlayer(intPlayer).booRetire = True Then Return 0
-                If Variable.udtPlayer(intPlayer).booLW = True Or Variable.udtPlayer(intPlayer).booRW = True Or Variable.udtPlayer(intPlayer).booC = True Then
+                If Variable.udtPlayer(intPlayer).booPos(2) = True Or Variable.udtPlayer(intPlayer).booPos(3) = True Or Variable.udtPlayer(intPlayer).booPos(1) = True Then
                     ' Forwards who can also play D use weight row 1 or row 2. Forwards without D
                     ' use row 3 or row 4. A skater with none of LW, RW or C skips every branch and
                     ' keeps 0.
-                    If Variable.udtPlayer(intPlayer).booD = True Then
+                    If Variable.udtPlayer(intPlayer).booPos(4) = True Then
                         ' The average of stats 10 and 11 is compared with stat 12 to choose row 1
                         ' over row 2. For example, with stats of 70 and 60 against 66, the average
                         ' is 65, which is below 66, so row 2 is used.

@@ -33,10 +33,10 @@ Partial Module MainFunction
                     If (udtPlayer(i).sngCondition + sngLowestRecoveryRate * (intDay - 1) >= 95) And (udtPlayer(i).intSuspension - intDay < 0) And (udtPlayer(i).intContract > 0) And (udtPlayer(i).lngSalary(1) >= udtLeague.lngMinimumSalary) And (udtPlayer(i).lngSalary(1) <= udtLeague.lngMaxSalary) Then
                         ' A skater listed at several positions counts toward each, so the position
                         ' totals can add up to more than intFarmPool.
-                        If (udtPlayer(i).booC = True) Then intPlayerNumberInPosition(1) = intPlayerNumberInPosition(1) + 1
-                        If (udtPlayer(i).booLW = True) Then intPlayerNumberInPosition(2) = intPlayerNumberInPosition(2) + 1
-                        If (udtPlayer(i).booRW = True) Then intPlayerNumberInPosition(3) = intPlayerNumberInPosition(3) + 1
-                        If (udtPlayer(i).booD = True) Then intPlayerNumberInPosition(4) = intPlayerNumberInPosition(4) + 1
+                        If (udtPlayer(i).booPos(1) = True) Then intPlayerNumberInPosition(1) = intPlayerNumberInPosition(1) + 1
+                        If (udtPlayer(i).booPos(2) = True) Then intPlayerNumberInPosition(2) = intPlayerNumberInPosition(2) + 1
+                        If (udtPlayer(i).booPos(3) = True) Then intPlayerNumberInPosition(3) = intPlayerNumberInPosition(3) + 1
+                        If (udtPlayer(i).booPos(4) = True) Then intPlayerNumberInPosition(4) = intPlayerNumberInPosition(4) + 1
                         intFarmPool = intFarmPool + 1
 
                         intPlaceNum(intFarmPool) = Overall(i)
@@ -93,11 +93,11 @@ Partial Module MainFunction
                     ' slots are taken up by minimums. An empty branch below means the player is
                     ' kept.
                     If (booDefenderBelowMin = True) Then
-                        If (udtPlayer(intPlace(i)).booC = True) And (intPlayerNumberInPosition(1) > 0) Then
-                        ElseIf (udtPlayer(intPlace(i)).booLW = True) And (intPlayerNumberInPosition(2) > 0) Then
-                        ElseIf (udtPlayer(intPlace(i)).booRW = True) And (intPlayerNumberInPosition(3) > 0) Then
-                        ElseIf (udtPlayer(intPlace(i)).booD = True) And (intPlayerNumberInPosition(4) > 0) Then
-                        ElseIf (udtPlayer(intPlace(i)).booC = True) Or (udtPlayer(intPlace(i)).booLW = True) Or (udtPlayer(intPlace(i)).booRW = True) Then
+                        If (udtPlayer(intPlace(i)).booPos(1) = True) And (intPlayerNumberInPosition(1) > 0) Then
+                        ElseIf (udtPlayer(intPlace(i)).booPos(2) = True) And (intPlayerNumberInPosition(2) > 0) Then
+                        ElseIf (udtPlayer(intPlace(i)).booPos(3) = True) And (intPlayerNumberInPosition(3) > 0) Then
+                        ElseIf (udtPlayer(intPlace(i)).booPos(4) = True) And (intPlayerNumberInPosition(4) > 0) Then
+                        ElseIf (udtPlayer(intPlace(i)).booPos(1) = True) Or (udtPlayer(intPlace(i)).booPos(2) = True) Or (udtPlayer(intPlace(i)).booPos(3) = True) Then
                             If (booNotEnoughForward = True) And (intPlayerNumberInPosition(5) > 0) Then
                             Else
                                 If (udtPlayer(intPlace(i)).intStatus(intDay) = 1) Then PlayerStatus(intPlace(i), 0, intDay)
@@ -113,11 +113,11 @@ Partial Module MainFunction
                     ' 1.
                     If (udtPlayer(intPlace(i)).intStatus(intDay) <> 1) Then PlayerStatus(intPlace(i), 1, intDay)
                     j = j + 1
-                    If (udtPlayer(intPlace(i)).booC = True) And (intPlayerNumberInPosition(1) > 0) Then intPlayerNumberInPosition(1) = intPlayerNumberInPosition(1) - 1
-                    If (udtPlayer(intPlace(i)).booLW = True) And (intPlayerNumberInPosition(2) > 0) Then intPlayerNumberInPosition(2) = intPlayerNumberInPosition(2) - 1
-                    If (udtPlayer(intPlace(i)).booRW = True) And (intPlayerNumberInPosition(3) > 0) Then intPlayerNumberInPosition(3) = intPlayerNumberInPosition(3) - 1
-                    If (udtPlayer(intPlace(i)).booD = True) And (intPlayerNumberInPosition(4) > 0) Then intPlayerNumberInPosition(4) = intPlayerNumberInPosition(4) - 1
-                    If (udtPlayer(intPlace(i)).booC = True) Or (udtPlayer(intPlace(i)).booLW = True) Or (udtPlayer(intPlace(i)).booRW = True) Then If (intPlayerNumberInPosition(5) > 0) Then intPlayerNumberInPosition(5) = intPlayerNumberInPosition(5) - 1
+                    If (udtPlayer(intPlace(i)).booPos(1) = True) And (intPlayerNumberInPosition(1) > 0) Then intPlayerNumberInPosition(1) = intPlayerNumberInPosition(1) - 1
+                    If (udtPlayer(intPlace(i)).booPos(2) = True) And (intPlayerNumberInPosition(2) > 0) Then intPlayerNumberInPosition(2) = intPlayerNumberInPosition(2) - 1
+                    If (udtPlayer(intPlace(i)).booPos(3) = True) And (intPlayerNumberInPosition(3) > 0) Then intPlayerNumberInPosition(3) = intPlayerNumberInPosition(3) - 1
+                    If (udtPlayer(intPlace(i)).booPos(4) = True) And (intPlayerNumberInPosition(4) > 0) Then intPlayerNumberInPosition(4) = intPlayerNumberInPosition(4) - 1
+                    If (udtPlayer(intPlace(i)).booPos(1) = True) Or (udtPlayer(intPlace(i)).booPos(2) = True) Or (udtPlayer(intPlace(i)).booPos(3) = True) Then If (intPlayerNumberInPosition(5) > 0) Then intPlayerNumberInPosition(5) = intPlayerNumberInPosition(5) - 1
                     ' Once the open minimums C+LW+RW+D reach the slots still open
                     ' (intFarmPlayerInGame - j), later passes take only skaters who fill one of
                     ' them. For example, with 20 in game, 15 picked and needs D=3, C=1, LW=1, 5 >=
@@ -217,6 +217,8 @@ Partial Module MainFunction
         End Try
     End Sub
 
+    Public Sub CalculatePlayerAverageSalary(intPlayer As Short)
+    End Sub
     Public Sub CalculateAllPlayersAverageSalary()
         Try
             ' Short is wide enough, since goalie ids reach 11000.

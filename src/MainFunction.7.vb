@@ -63,11 +63,11 @@ Partial Module MainFunction
                         End If
                         If udtPlayer(i).intStatus(intDay) = 3 Then
                             If udtPlayer(i).sngCondition + (sngLowestRecoveryRate * (intDay - 1)) >= 95 And (udtPlayer(i).intSuspension - intDay) < 0 And udtPlayer(i).intContract > 0 Then
-                                If udtPlayer(i).intPosition(1) Then intC += 1
-                                If udtPlayer(i).intPosition(2) Then intLW += 1
-                                If udtPlayer(i).intPosition(3) Then intRW += 1
-                                If udtPlayer(i).intPosition(1) Or udtPlayer(i).intPosition(2) Or udtPlayer(i).intPosition(3) Then intF += 1
-                                If udtPlayer(i).intPosition(4) = True Then intD += 1
+                                If udtPlayer(i).booPos(1) Then intC += 1
+                                If udtPlayer(i).booPos(2) Then intLW += 1
+                                If udtPlayer(i).booPos(3) Then intRW += 1
+                                If udtPlayer(i).booPos(1) Or udtPlayer(i).booPos(2) Or udtPlayer(i).booPos(3) Then intF += 1
+                                If udtPlayer(i).booPos(4) = True Then intD += 1
                                 intPlayer += 1
                             Else
                                 strError += udtPlayer(i).strName & " is injured or suspended or has no contract but he's on Pro Team!" & Environment.NewLine
@@ -206,11 +206,11 @@ Partial Module MainFunction
                         End If
                         If udtPlayer(i).intStatus(intDay) = 1 Then
                             If udtPlayer(i).sngCondition + (sngLowestRecoveryRate * (intDay - 1)) >= 95 And (udtPlayer(i).intSuspension - intDay) < 0 And udtPlayer(i).intContract > 0 Then
-                                If udtPlayer(i).intPosition(1) Then intC += 1
-                                If udtPlayer(i).intPosition(2) Then intLW += 1
-                                If udtPlayer(i).intPosition(3) Then intRW += 1
-                                If udtPlayer(i).intPosition(1) Or udtPlayer(i).intPosition(2) Or udtPlayer(i).intPosition(3) Then intF += 1
-                                If udtPlayer(i).intPosition(4) = True Then intD += 1
+                                If udtPlayer(i).booPos(1) Then intC += 1
+                                If udtPlayer(i).booPos(2) Then intLW += 1
+                                If udtPlayer(i).booPos(3) Then intRW += 1
+                                If udtPlayer(i).booPos(1) Or udtPlayer(i).booPos(2) Or udtPlayer(i).booPos(3) Then intF += 1
+                                If udtPlayer(i).booPos(4) = True Then intD += 1
                                 intPlayer += 1
                             Else
                                 strError += udtPlayer(i).strName & " is injured or suspended or has no contract but he's on farm Team!" & Environment.NewLine

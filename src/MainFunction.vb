@@ -127,10 +127,10 @@ Partial Module MainFunction
 
                         ' ErrorCHeck 1-4 count centres, left wings, right wings and defence. A
                         ' player able at several positions is counted in each.
-                        If udtPlayer(i).AbleToPlay(1) Then ErrorCHeck(1) += 1
-                        If udtPlayer(i).AbleToPlay(2) Then ErrorCHeck(2) += 1
-                        If udtPlayer(i).AbleToPlay(3) Then ErrorCHeck(3) += 1
-                        If udtPlayer(i).AbleToPlay(4) Then ErrorCHeck(4) += 1
+                        If udtPlayer(i).booPos(1) Then ErrorCHeck(1) += 1
+                        If udtPlayer(i).booPos(2) Then ErrorCHeck(2) += 1
+                        If udtPlayer(i).booPos(3) Then ErrorCHeck(3) += 1
+                        If udtPlayer(i).booPos(4) Then ErrorCHeck(4) += 1
                         intTransactionCnt = intTransactionCnt + 1
 
                         intPlaceNum(intTransactionCnt) = Overall(i)
@@ -201,11 +201,11 @@ Partial Module MainFunction
                 ' While tight, a player is taken only if he covers a still-open position minimum.
                 ' Anyone else is skipped, and his lineup status 3 drops to 2.
                 If booErrorForward = True Then
-                    If udtPlayer(intPlace(i)).AbleToPlay(1) And ErrorCHeck(1) > 0 Then GoTo PersonOk
-                    If udtPlayer(intPlace(i)).AbleToPlay(2) And ErrorCHeck(2) > 0 Then GoTo PersonOk
-                    If udtPlayer(intPlace(i)).AbleToPlay(3) And ErrorCHeck(3) > 0 Then GoTo PersonOk
-                    If udtPlayer(intPlace(i)).AbleToPlay(4) And ErrorCHeck(4) > 0 Then GoTo PersonOk
-                    If udtPlayer(intPlace(i)).AbleToPlay(1) Or udtPlayer(intPlace(i)).AbleToPlay(2) Or udtPlayer(intPlace(i)).AbleToPlay(3) Then
+                    If udtPlayer(intPlace(i)).booPos(1) And ErrorCHeck(1) > 0 Then GoTo PersonOk
+                    If udtPlayer(intPlace(i)).booPos(2) And ErrorCHeck(2) > 0 Then GoTo PersonOk
+                    If udtPlayer(intPlace(i)).booPos(3) And ErrorCHeck(3) > 0 Then GoTo PersonOk
+                    If udtPlayer(intPlace(i)).booPos(4) And ErrorCHeck(4) > 0 Then GoTo PersonOk
+                    If udtPlayer(intPlace(i)).booPos(1) Or udtPlayer(intPlace(i)).booPos(2) Or udtPlayer(intPlace(i)).booPos(3) Then
                         ' When only the defence-plus-forward total is tight, a forward qualifies
                         ' through the overall forward minimum alone.
                         If booErrorForwardD And ErrorCHeck(5) > 0 Then GoTo PersonOk
@@ -237,11 +237,11 @@ PersonOk:
                 If udtPlayer(intPlace(i)).intStatus(intDay) <> 3 Then PlayerStatus(intPlace(i), 3, intDay)
 
                 intCount = intCount + 1
-                If udtPlayer(intPlace(i)).AbleToPlay(1) And ErrorCHeck(1) > 0 Then ErrorCHeck(1) = ErrorCHeck(1) - 1
-                If udtPlayer(intPlace(i)).AbleToPlay(2) And ErrorCHeck(2) > 0 Then ErrorCHeck(2) = ErrorCHeck(2) - 1
-                If udtPlayer(intPlace(i)).AbleToPlay(3) And ErrorCHeck(3) > 0 Then ErrorCHeck(3) = ErrorCHeck(3) - 1
-                If udtPlayer(intPlace(i)).AbleToPlay(4) And ErrorCHeck(4) > 0 Then ErrorCHeck(4) = ErrorCHeck(4) - 1
-                If udtPlayer(intPlace(i)).AbleToPlay(1) Or udtPlayer(intPlace(i)).AbleToPlay(2) Or udtPlayer(intPlace(i)).AbleToPlay(3) Then
+                If udtPlayer(intPlace(i)).booPos(1) And ErrorCHeck(1) > 0 Then ErrorCHeck(1) = ErrorCHeck(1) - 1
+                If udtPlayer(intPlace(i)).booPos(2) And ErrorCHeck(2) > 0 Then ErrorCHeck(2) = ErrorCHeck(2) - 1
+                If udtPlayer(intPlace(i)).booPos(3) And ErrorCHeck(3) > 0 Then ErrorCHeck(3) = ErrorCHeck(3) - 1
+                If udtPlayer(intPlace(i)).booPos(4) And ErrorCHeck(4) > 0 Then ErrorCHeck(4) = ErrorCHeck(4) - 1
+                If udtPlayer(intPlace(i)).booPos(1) Or udtPlayer(intPlace(i)).booPos(2) Or udtPlayer(intPlace(i)).booPos(3) Then
                     If ErrorCHeck(5) > 0 Then ErrorCHeck(5) = ErrorCHeck(5) - 1
                 End If
 
@@ -327,11 +327,11 @@ SkipFarm:
                 If i = 0 Then Exit For
                 If udtPlayer(intPlace(i)).intStatus(intDay) <= 1 Then
                     If booErrorForward = True Then
-                        If udtPlayer(intPlace(i)).AbleToPlay(1) And ErrorCHeck(1) > 0 Then GoTo PersonOkFarm
-                        If udtPlayer(intPlace(i)).AbleToPlay(2) And ErrorCHeck(2) > 0 Then GoTo PersonOkFarm
-                        If udtPlayer(intPlace(i)).AbleToPlay(3) And ErrorCHeck(3) > 0 Then GoTo PersonOkFarm
-                        If udtPlayer(intPlace(i)).AbleToPlay(4) And ErrorCHeck(4) > 0 Then GoTo PersonOkFarm
-                        If udtPlayer(intPlace(i)).AbleToPlay(1) Or udtPlayer(intPlace(i)).AbleToPlay(2) Or udtPlayer(intPlace(i)).AbleToPlay(3) Then
+                        If udtPlayer(intPlace(i)).booPos(1) And ErrorCHeck(1) > 0 Then GoTo PersonOkFarm
+                        If udtPlayer(intPlace(i)).booPos(2) And ErrorCHeck(2) > 0 Then GoTo PersonOkFarm
+                        If udtPlayer(intPlace(i)).booPos(3) And ErrorCHeck(3) > 0 Then GoTo PersonOkFarm
+                        If udtPlayer(intPlace(i)).booPos(4) And ErrorCHeck(4) > 0 Then GoTo PersonOkFarm
+                        If udtPlayer(intPlace(i)).booPos(1) Or udtPlayer(intPlace(i)).booPos(2) Or udtPlayer(intPlace(i)).booPos(3) Then
                             If booErrorForwardD And ErrorCHeck(5) > 0 Then GoTo PersonOkFarm
                         End If
 
@@ -342,11 +342,11 @@ PersonOkFarm:
                     If udtPlayer(intPlace(i)).intStatus(intDay) <> 1 Then PlayerStatus(intPlace(i), 1, intDay)
 
                     intCount = intCount + 1
-                    If udtPlayer(intPlace(i)).AbleToPlay(1) And ErrorCHeck(1) > 0 Then ErrorCHeck(1) = ErrorCHeck(1) - 1
-                    If udtPlayer(intPlace(i)).AbleToPlay(2) And ErrorCHeck(2) > 0 Then ErrorCHeck(2) = ErrorCHeck(2) - 1
-                    If udtPlayer(intPlace(i)).AbleToPlay(3) And ErrorCHeck(3) > 0 Then ErrorCHeck(3) = ErrorCHeck(3) - 1
-                    If udtPlayer(intPlace(i)).AbleToPlay(4) And ErrorCHeck(4) > 0 Then ErrorCHeck(4) = ErrorCHeck(4) - 1
-                    If udtPlayer(intPlace(i)).AbleToPlay(1) Or udtPlayer(intPlace(i)).AbleToPlay(2) Or udtPlayer(intPlace(i)).AbleToPlay(3) Then
+                    If udtPlayer(intPlace(i)).booPos(1) And ErrorCHeck(1) > 0 Then ErrorCHeck(1) = ErrorCHeck(1) - 1
+                    If udtPlayer(intPlace(i)).booPos(2) And ErrorCHeck(2) > 0 Then ErrorCHeck(2) = ErrorCHeck(2) - 1
+                    If udtPlayer(intPlace(i)).booPos(3) And ErrorCHeck(3) > 0 Then ErrorCHeck(3) = ErrorCHeck(3) - 1
+                    If udtPlayer(intPlace(i)).booPos(4) And ErrorCHeck(4) > 0 Then ErrorCHeck(4) = ErrorCHeck(4) - 1
+                    If udtPlayer(intPlace(i)).booPos(1) Or udtPlayer(intPlace(i)).booPos(2) Or udtPlayer(intPlace(i)).booPos(3) Then
                         If ErrorCHeck(5) > 0 Then ErrorCHeck(5) = ErrorCHeck(5) - 1
                     End If
 

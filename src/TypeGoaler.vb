@@ -10,6 +10,7 @@
     Private Number As Short
     Private Name As String
     Private URLLink As String
+    Public strSkaterPosition As String
     Private Team As Short
     Private Country As String
     Private AgeDate As Date

@@ -10,6 +10,7 @@ Imports System.DateTime
 Public Class TypePlayer
 
     Private Use As Boolean
+    Public udtSimulationStats As New TypeSimulationStats
     Private Number As Short
     Private Name As String
     Private URLLink As String
@@ -1979,4 +1980,11 @@ Public Class TypePlayer
     End Property
 
 
+End Class
+
+<Serializable()> Public Class TypeSimulationStats
+    Public booNHL As Boolean
+    Public booAHL As Boolean
+    Public booECHL As Boolean
+    Public booFarm As Boolean
 End Class

@@ -70,6 +70,26 @@ Module Variable
     Public Const ConIntPlayerStar As Short = 3
     Public FullSTHS As Boolean
     Public booRegister As Boolean
+    Public Const NumberSkater As Short = 10000
+    Public Const NumberGoalie As Short = 1000
+    Public ErrorMessage As String
+    Public udtOption As New TypeOption With {.intPlayer = ConIntMaxPlayer, .intGoaler = ConIntMaxGoaler}
+    Public Structure TypeOption
+        Public intPlayer As Short
+        Public intGoaler As Short
+    End Structure
+    Public Class Status
+        Public Enum enuStatus As Short
+            Farm = 1
+        End Enum
+    End Class
+    Public Enum StatusOption As Short
+        Red = 0
+        Active = 2
+    End Enum
+    Public Enum StatusType As Short
+        Suspension = 100
+    End Enum
     Public intMsgBox As MsgBoxResult
     Public strLeagueOwner As String = "Demo Mode"
     Public strFormTitle As String = "VelleRio Hockey Simulator"

@@ -358,7 +358,7 @@ Partial Public Class frmCoach
             txtContract.Text = udtCoach(intCoachSelect).intContract
 
             For intStatsIndex = 1 To 7 'number of attributes
-                txtStats(intStatsIndex).Text = udtCoach(intCoachSelect).udtStats(intStatsIndex)
+                txtStats(intStatsIndex).Text = udtCoach(intCoachSelect).intStats(intStatsIndex)
             Next
 
             If intFormOpening = 0 Then
@@ -418,7 +418,7 @@ Partial Public Class frmCoach
             booUnExpected = False
 
             'only accept positive integer
-            enuValueType = InputType.Int
+            enuValueType = InputType.NumberOnly
             strInput = txtContract.Text
             ' On invalid input, focus returns to the box and nothing is stored.
             If Not CheckInput(strInput, enuValueType, booExpected, booUnExpected) Then
@@ -471,7 +471,7 @@ Partial Public Class frmCoach
             booUnExpected = False
 
             'string only
-            enuValueType = InputType.strName
+            enuValueType = InputType.LetterNumberOnly
             strInput = txtName.Text
             If Not CheckInput(strInput, enuValueType, booExpected, booUnExpected) Then
                 txtName.Focus()
@@ -520,7 +520,7 @@ Partial Public Class frmCoach
             booUnExpected = False
 
             'positive integer, 0 = integer
-            enuValueType = InputType.Int
+            enuValueType = InputType.NumberOnly
             strInput = txtAge.Text
             If Not CheckInput(strInput, enuValueType, booExpected, booUnExpected) Then
                 txtAge.Focus()
@@ -559,7 +559,7 @@ Partial Public Class frmCoach
             booUnExpected = False
 
             'string only
-            enuValueType = InputType.strCountry
+            enuValueType = InputType.LetterOnly
             strInput = txtCountry.Text
             If Not CheckInput(strInput, enuValueType, booExpected, booUnExpected) Then
                 txtCountry.Focus()
@@ -598,7 +598,7 @@ Partial Public Class frmCoach
             booUnExpected = False
 
             'only accept positive integer
-            enuValueType = InputType.Int
+            enuValueType = InputType.NumberOnly
             strInput = txtSalary.Text
             If Not CheckInput(strInput, enuValueType, booExpected, booUnExpected) Then
                 txtSalary.Focus()

@@ -150,7 +150,7 @@ Partial Public Class frmEditPlayers
 			CheckPosition = False
 			
 			For intTemp As Short = 1 To 4
-				If udtPlayer(intPlayerSelect).booPosition(intTemp) = True Then
+				If udtPlayer(intPlayerSelect).booPos(intTemp) = True Then
 					If intCurrentClick <> intTemp Then
 						CheckPosition = True
 					End If
@@ -307,7 +307,7 @@ Partial Public Class frmEditPlayers
 			End If
 			
 			' A rejected entry keeps the focus in the box and leaves the record unchanged.
-			If CheckInput(txtName.Text, InputType.Aanumeric, False, False) = False Then
+			If CheckInput(txtName.Text, InputType.LetterNumberOnly, False, False) = False Then
 				txtName.Focus()
 				Exit Sub
 			End If
@@ -346,7 +346,7 @@ Partial Public Class frmEditPlayers
 				Exit Sub
 			End If
 			
-			If CheckInput(txtCountry.Text, InputType.Letters, False, False) = False Then
+			If CheckInput(txtCountry.Text, InputType.LetterOnly, False, False) = False Then
 				txtCountry.Focus()
 				Exit Sub
 			End If
@@ -372,7 +372,7 @@ Partial Public Class frmEditPlayers
 				Exit Sub
 			End If
 			
-			If CheckInput(txtWeight.Text, InputType.Numeric, False, False) = False Then
+			If CheckInput(txtWeight.Text, InputType.NumberOnly, False, False) = False Then
 				txtWeight.Focus()
 				Exit Sub
 			End If
@@ -399,7 +399,7 @@ Partial Public Class frmEditPlayers
 				Exit Sub
 			End If
 			
-			If CheckInput(txtHeight.Text, InputType.Numeric, False, False) = False Then
+			If CheckInput(txtHeight.Text, InputType.NumberOnly, False, False) = False Then
 				txtHeight.Focus()
 				Exit Sub
 			End If
@@ -428,7 +428,7 @@ Partial Public Class frmEditPlayers
 				Exit Sub
 			End If
 			
-			If CheckInput(txtInjury.Text, InputType.Aanumeric, False, False) = False Then
+			If CheckInput(txtInjury.Text, InputType.LetterNumberOnly, False, False) = False Then
 				txtInjury.Focus()
 				Exit Sub
 			End If
@@ -457,7 +457,7 @@ Partial Public Class frmEditPlayers
 				Exit Sub
 			End If
 			
-			If CheckInput(txtCondition.Text, InputType.Decimal, False, False) = False Then
+			If CheckInput(txtCondition.Text, InputType.SingleNumber, False, False) = False Then
 				txtCondition.Focus()
 				Exit Sub
 			End If

@@ -19,7 +19,7 @@ Partial Public Class frmEditPlayers
                 ShowPlayer()
                 Exit Sub
             End If
-            If Not CheckInput(txtSuspension.Text) Then
+            If Not CheckInput(txtSuspension.Text, InputType.NumberOnly) Then
                 txtSuspension.Focus()
                 Exit Sub
             End If
@@ -199,7 +199,7 @@ Partial Public Class frmEditPlayers
                 UpdateStat = CShort(strValue)
                 Exit Function
             End If
-            If Not CheckInput(strValue) Then
+            If Not CheckInput(strValue, InputType.NumberOnly) Then
                 UpdateStat = 0
                 Exit Function
             End If
@@ -445,7 +445,7 @@ Partial Public Class frmEditPlayers
         Try
             If booNewPlayer Or booNewGoaler Then Exit Sub
             ' Rejected input keeps focus in the box and saves nothing.
-            If Not CheckInput(txtDraftYear.Text) Then
+            If Not CheckInput(txtDraftYear.Text, InputType.NumberOnly) Then
                 booLoad = True
                 txtDraftYear.Focus()
                 booLoad = False
@@ -469,7 +469,7 @@ Partial Public Class frmEditPlayers
         Try
             If booNewPlayer Or booNewGoaler Then Exit Sub
             ' Rejected input keeps focus in the box and saves nothing.
-            If Not CheckInput(txtDraftOverallPick.Text) Then
+            If Not CheckInput(txtDraftOverallPick.Text, InputType.NumberOnly) Then
                 booLoad = True
                 txtDraftOverallPick.Focus()
                 booLoad = False

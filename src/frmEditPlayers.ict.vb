@@ -13,7 +13,7 @@ Partial Public Class frmEditPlayers
             End If
 
             ' On invalid input, focus goes back to the box and nothing is stored.
-            If Not CheckInput(txtStarPower.Text, InputType.Integers, False, False) Then
+            If Not CheckInput(txtStarPower.Text, InputType.NumberOnly, False, False) Then
                 txtStarPower.Focus()
             Else
                 ' Star power is clamped to the 0 to 2 range in the text itself before storing, so
@@ -174,5 +174,16 @@ Partial Public Class frmEditPlayers
         Catch ex As Exception
             CatchError(ex)
         End Try
+    End Sub
+    Sub ShowPlayer()
+    End Sub
+    Public Sub NewPlayer()
+    End Sub
+    Public Sub NewGoaler()
+    End Sub
+    Function UpdateSalary(intYear As Short, strValue As String) As Integer
+        UpdateSalary = -1
+    End Function
+    Sub PlayerPositionVerification(intPlayer As Short)
     End Sub
 End Class

@@ -82,7 +82,7 @@ Partial Public Class frmLines
             If intPlayerSelect >= 0 And intPlayerSelect < 10000 Then
                 ' A skater can take an extra-forward slot only if at least one of booForward(1) to
                 ' booForward(3) is set. Otherwise the click is ignored without any message.
-                If udtPlayer(intPlayerSelect).booForward(1) Or udtPlayer(intPlayerSelect).booForward(2) Or udtPlayer(intPlayerSelect).booForward(3) Then
+                If udtPlayer(intPlayerSelect).booPos(1) Or udtPlayer(intPlayerSelect).booPos(2) Or udtPlayer(intPlayerSelect).booPos(3) Then
                     ' The control array is fetched before anything is stored. If the lookup
                     ' throws, the line data stays unchanged.
                     Dim labelArray As Label() = getControlArrayTab(Me.TabPage6, "lblExtraForward", "")
@@ -446,4 +446,8 @@ Partial Public Class frmLines
 
 #End Region
 
+    Sub lblForward(intLine As Short, intPosition As Short)
+    End Sub
+    Sub LoadUnknowPlayers()
+    End Sub
 End Class

@@ -161,10 +161,10 @@ Partial Public Class frmLines
 						If .intStatus(intDay) = intTypeImport Then
 							CanAdd = False
 							' A player is listed once if any of his positions is checked.
-							If .booPosition(1) And chkPosition1.Checked = True Then CanAdd = True
-							If .booPosition(2) And chkPosition2.Checked = True Then CanAdd = True
-							If .booPosition(3) And chkPosition3.Checked = True Then CanAdd = True
-							If .booPosition(4) And chkPosition4.Checked = True Then CanAdd = True
+							If .booPos(1) And chkPosition1.Checked = True Then CanAdd = True
+							If .booPos(2) And chkPosition2.Checked = True Then CanAdd = True
+							If .booPos(3) And chkPosition3.Checked = True Then CanAdd = True
+							If .booPos(4) And chkPosition4.Checked = True Then CanAdd = True
 							If CanAdd = True Then
 								Dim ListBoxClass As New ListBoxClass
 								With ListBoxClass
@@ -174,7 +174,7 @@ Partial Public Class frmLines
 								For i = 1 To 4
 									' Every flagged position is appended in parentheses after the
 									' name.
-									If .booPosition(i) = True Then ListBoxClass.strName = ListBoxClass.strName & "(" & strPosition(i) & ")"
+									If .booPos(i) = True Then ListBoxClass.strName = ListBoxClass.strName & "(" & strPosition(i) & ")"
 								Next i
 								lstPlayer.Items.Add(ListBoxClass)
 								ListBoxClass = Nothing

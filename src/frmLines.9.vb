@@ -13,7 +13,7 @@ Partial Public Class frmLines
   If booLoad Then Exit Sub
   ' booLoad is raised around Focus() so that Leave handlers fired by the focus change exit on
   ' their first line. The rejected value is not stored.
-  If CheckInput(txtCoachGoal0.Text, InputType.Number, False, False) = False Then booLoad = True : txtCoachGoal0.Focus() : booLoad = False : Exit Sub
+  If CheckInput(txtCoachGoal0.Text, InputType.NumberOnly, False, False) = False Then booLoad = True : txtCoachGoal0.Focus() : booLoad = False : Exit Sub
   ' The cap compares the Double from Val before any CShort, so an oversized entry becomes 10
   ' before the CShort on the next line can overflow Short. This handler has no Try.
   If Val(txtCoachGoal0.Text) > 10 Then txtCoachGoal0.Text = 10
@@ -34,7 +34,7 @@ Partial Public Class frmLines
  ''' </summary>
  Private Sub txtCoachGoal1_Leave(sender As Object, e As EventArgs) Handles txtCoachGoal1.Leave
   If booLoad Then Exit Sub
-  If CheckInput(txtCoachGoal1.Text, InputType.Number, False, False) = False Then booLoad = True : txtCoachGoal1.Focus() : booLoad = False : Exit Sub
+  If CheckInput(txtCoachGoal1.Text, InputType.NumberOnly, False, False) = False Then booLoad = True : txtCoachGoal1.Focus() : booLoad = False : Exit Sub
   If Val(txtCoachGoal1.Text) > 9 Then txtCoachGoal1.Text = 9
   If CShort(Val(txtCoachGoal1.Text)) < 1 Then txtCoachGoal1.Text = 1
   ' This pulls goal 1 to one below goal 0. With goal 0 at 5 and 8 typed here, the box becomes 4.
@@ -53,7 +53,7 @@ Partial Public Class frmLines
  ''' </summary>
  Private Sub txtCoachGoal3_Leave(sender As Object, e As EventArgs) Handles txtCoachGoal3.Leave
   If booLoad Then Exit Sub
-  If CheckInput(txtCoachGoal3.Text, InputType.Number, False, False) = False Then booLoad = True : txtCoachGoal3.Focus() : booLoad = False : Exit Sub
+  If CheckInput(txtCoachGoal3.Text, InputType.NumberOnly, False, False) = False Then booLoad = True : txtCoachGoal3.Focus() : booLoad = False : Exit Sub
   If Val(txtCoachGoal3.Text) > 9 Then txtCoachGoal3.Text = 9
   If CShort(Val(txtCoachGoal3.Text)) < 1 Then txtCoachGoal3.Text = 1
   If CShort(Val(txtCoachGoal3.Text)) > CShort(Val(txtCoachGoal4.Text)) Then txtCoachGoal3.Text = CShort(Val(txtCoachGoal4.Text) - 1)
@@ -70,7 +70,7 @@ Partial Public Class frmLines
  ''' </summary>
  Private Sub txtCoachGoal4_Leave(sender As Object, e As EventArgs) Handles txtCoachGoal4.Leave
   If booLoad Then Exit Sub
-  If CheckInput(txtCoachGoal4.Text, InputType.Number, False, False) = False Then booLoad = True : txtCoachGoal4.Focus() : booLoad = False : Exit Sub
+  If CheckInput(txtCoachGoal4.Text, InputType.NumberOnly, False, False) = False Then booLoad = True : txtCoachGoal4.Focus() : booLoad = False : Exit Sub
   If Val(txtCoachGoal4.Text) > 10 Then txtCoachGoal4.Text = 10
   If CShort(Val(txtCoachGoal4.Text)) < 2 Then txtCoachGoal4.Text = 2
   If CShort(Val(txtCoachGoal4.Text)) < CShort(Val(txtCoachGoal3.Text)) Then txtCoachGoal4.Text = CShort(Val(txtCoachGoal3.Text) + 1)
@@ -87,7 +87,7 @@ Partial Public Class frmLines
         ' An empty box falls back to the league default, which is then stored for this day like a
         ' typed entry.
         txtPullGoalerMinGoal.Text = udtLeague.intPullGoalerMinGoal
-      ElseIf CheckInput(txtPullGoalerMinGoal.Text, InputType.Number, False, False) = 0 Then
+      ElseIf CheckInput(txtPullGoalerMinGoal.Text, InputType.NumberOnly, False, False) = 0 Then
         ' Invalid input refocuses the box and returns without storing or calling Check(). Unlike
         ' the coach-goal boxes, booLoad is not raised around this Focus().
         txtPullGoalerMinGoal.Focus() : Exit Sub
@@ -106,7 +106,7 @@ Partial Public Class frmLines
     Try
       If Len(txtPullGoalerMinPct.Text) = 0 Then
         txtPullGoalerMinPct.Text = udtLeague.intPullGoalerMinPct
-      ElseIf CheckInput(txtPullGoalerMinPct.Text, InputType.Number, False, False) = 0 Then
+      ElseIf CheckInput(txtPullGoalerMinPct.Text, InputType.NumberOnly, False, False) = 0 Then
         txtPullGoalerMinPct.Focus() : Exit Sub
       End If
       If booPro = True Then udtTeam(intTeamSelect).udtLine(intDay).intPullGoalerMinPct = txtPullGoalerMinPct.Text Else udtTeam(intTeamSelect).udtFarm.udtLine(intDay).intPullGoalerMinPct = txtPullGoalerMinPct.Text
@@ -120,7 +120,7 @@ Partial Public Class frmLines
     Try
       If Len(txtRemoveGoaliesSecond.Text) = 0 Then
         txtRemoveGoaliesSecond.Text = udtLeague.intRemoveGoaliesSecond
-      ElseIf CheckInput(txtRemoveGoaliesSecond.Text, InputType.Number, False, False) = 0 Then
+      ElseIf CheckInput(txtRemoveGoaliesSecond.Text, InputType.NumberOnly, False, False) = 0 Then
         txtRemoveGoaliesSecond.Focus() : Exit Sub
       End If
       ' This caps the seconds at the league maximum. With a maximum of 60, typing 90 stores 60. An

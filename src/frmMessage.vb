@@ -275,7 +275,7 @@ Public Class frmMessage
 		Dim strInput As String = txtMessage.Text
 		Dim barResult As Boolean
 		' Focus stays in the box until CheckInput accepts the text.
-		If CheckInput(strInput, InputType.TwentyThousand, False, barResult) = False Then txtMessage.Focus()
+		If CheckInput(strInput, InputType.VeryLoost, False, barResult) = False Then txtMessage.Focus()
 	End Sub
 	Private Sub txtTitle_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTitle.LostFocus
 		Try
@@ -284,7 +284,7 @@ Public Class frmMessage
 			End If
 			Dim strInput As String = txtTitle.Text
 			Dim barResult As Boolean
-			If CheckInput(strInput, InputType.TwentyThousand, False, barResult) = False Then txtTitle.Focus()
+			If CheckInput(strInput, InputType.VeryLoost, False, barResult) = False Then txtTitle.Focus()
 		Catch ex As Exception
 			CatchError(ex)
 		End Try

@@ -87,7 +87,7 @@ Partial Public Class frmPlayersCompareSearch
             ' An empty box is allowed and is not checked.
             If Len(txtCondition1.Text) = 0 Then Exit Sub
             Dim numValue As Integer
-            If Not CheckInput(txtCondition1.Text, InputType.intType, False, False) Then
+            If Not CheckInput(txtCondition1.Text, InputType.LetterNumberOnly, False, False) Then
                 booLoad = True
                 txtCondition1.Focus()
                 booLoad = False
@@ -111,7 +111,7 @@ Partial Public Class frmPlayersCompareSearch
             If booLoad Then Exit Sub
             If Len(txtCondition2.Text) = 0 Then Exit Sub
             Dim numValue As Integer
-            If Not CheckInput(txtCondition2.Text, InputType.intType, False, False) Then
+            If Not CheckInput(txtCondition2.Text, InputType.LetterNumberOnly, False, False) Then
                 booLoad = True
                 txtCondition2.Focus()
                 booLoad = False

@@ -227,19 +227,19 @@ Partial Public Class frmPlayersCompareSearch
 
                                     'Position
                                 ElseIf strCondition(intCondition).SelectedItem = "Play Center" Then
-                                    If .C = False Then
+                                    If .booPos(1) = False Then
                                         booResult = False
                                     End If
                                 ElseIf strCondition(intCondition).SelectedItem = "Play Left Wing" Then
-                                    If .LW = False Then
+                                    If .booPos(2) = False Then
                                         booResult = False
                                     End If
                                 ElseIf strCondition(intCondition).SelectedItem = "Play Right Wing" Then
-                                    If .RW = False Then
+                                    If .booPos(3) = False Then
                                         booResult = False
                                     End If
                                 ElseIf strCondition(intCondition).SelectedItem = "Play Defense" Then
-                                    If .D = False Then
+                                    If .booPos(4) = False Then
                                         booResult = False
                                     End If
                                 ElseIf strCondition(intCondition).SelectedItem = "Play Pro Team" Then
@@ -413,15 +413,15 @@ Partial Public Class frmPlayersCompareSearch
 
                                     'Salary
                                 ElseIf strCondition(intCondition).SelectedItem = "Salary Equal" Then
-                                    If .Salary(1) <> Val(txtCondition(intCondition).Text) Then
+                                    If .lngSalary(1) <> Val(txtCondition(intCondition).Text) Then
                                         booResult = False
                                     End If
                                 ElseIf strCondition(intCondition).SelectedItem = "Salary Over" Then
-                                    If .Salary(1) <= Val(txtCondition(intCondition).Text) Then
+                                    If .lngSalary(1) <= Val(txtCondition(intCondition).Text) Then
                                         booResult = False
                                     End If
                                 ElseIf strCondition(intCondition).SelectedItem = "Salary Under" Then
-                                    If .Salary(1) >= Val(txtCondition(intCondition).Text) Then
+                                    If .lngSalary(1) >= Val(txtCondition(intCondition).Text) Then
                                         booResult = False
                                     End If
 

@@ -192,4 +192,10 @@ Partial Public Class frmPlayersCompareSearch
 
     End Sub
 
+    Sub ShowResultPlayer2()
+    End Sub
+    Sub ShowResultPlayer3()
+    End Sub
+    Sub ShowResultPlayer4()
+    End Sub
 End Class

@@ -227,7 +227,7 @@ Partial Public Class frmProspect
 
                 intProspect = 0
 
-                If CheckInput(strNewProspectName, InputType.TypeLetterNumberSpace, False, False) = True Then
+                If CheckInput(strNewProspectName, InputType.LetterNumberOnly, False, False) = True Then
 
                     ' A return of 0 means the prospect was not added; nothing is logged or listed
                     ' then.
@@ -659,7 +659,7 @@ Partial Public Class frmProspect
     Private Sub txtName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.Leave
         Try
             ' An invalid name keeps the focus in the field and leaves the record unchanged.
-            If CheckInput(txtName.Text, InputType.TypeLetterNumberSpace, False, False) = False Then
+            If CheckInput(txtName.Text, InputType.LetterNumberOnly, False, False) = False Then
 
                 txtName.Focus()
 
@@ -695,7 +695,7 @@ Partial Public Class frmProspect
 
     Private Sub txtDraftYear_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDraftYear.Leave
         Try
-            If CheckInput(txtDraftYear.Text, InputType.TypeNumber, True, False) = False Then
+            If CheckInput(txtDraftYear.Text, InputType.NumberOnly, True, False) = False Then
 
                 txtDraftYear.Focus()
 
@@ -720,7 +720,7 @@ Partial Public Class frmProspect
 
     Private Sub txtOverallPick_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOverallPick.Leave
         Try
-            If CheckInput(txtOverallPick.Text, InputType.TypeNumber, True, False) = False Then
+            If CheckInput(txtOverallPick.Text, InputType.NumberOnly, True, False) = False Then
 
                 txtOverallPick.Focus()
 

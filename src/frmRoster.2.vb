@@ -105,7 +105,7 @@ Partial Public Class frmRoster
 
             ' When FullOBLARA is False, the release, no-rerate and no-trade controls are hidden.
             ' The auto-roster buttons are also disabled if the league blocks them for a GM.
-            If FullOBLARA = False Then
+            If FullSTHS = False Then
                 'bug 1948
                 cmdRelease.Visible = False
                 chkNoApplyRerate.Visible = False
@@ -206,22 +206,22 @@ Partial Public Class frmRoster
 
                             ' A player is listed when any one of his positions has its filter box
                             ' checked. With every box unchecked the lists stay empty.
-                            If .booPosition(1) = True Then
+                            If .booPos(1) = True Then
                                 If chkPosition1.Checked Then
                                     booPositionMatch = True
                                 End If
                             End If
-                            If .booPosition(2) = True Then
+                            If .booPos(2) = True Then
                                 If chkPosition2.Checked Then
                                     booPositionMatch = True
                                 End If
                             End If
-                            If .booPosition(3) = True Then
+                            If .booPos(3) = True Then
                                 If chkPosition3.Checked Then
                                     booPositionMatch = True
                                 End If
                             End If
-                            If .booPosition(4) = True Then
+                            If .booPos(4) = True Then
                                 If chkPosition4.Checked Then
                                     booPositionMatch = True
                                 End If

@@ -126,7 +126,7 @@ Partial Public Class frmRoster
         Try
             ' Nothing is stored on bad input, and focus is sent back to the box. A number outside
             ' the Short range makes CShort throw, which goes to CatchError without storing.
-            If CheckInput(txtJersey.Text, InputType.Numeric, False, False) = False Then 'call sub procedure to check input - Personal code which helps with input.
+            If CheckInput(txtJersey.Text, InputType.NumberOnly, False, False) = False Then 'call sub procedure to check input - Personal code which helps with input.
                 txtJersey.Focus()
                 Return
             End If
@@ -160,4 +160,6 @@ Partial Public Class frmRoster
         End Try
     End Sub
 
+    Sub ShowStats()
+    End Sub
 End Class

@@ -216,7 +216,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtArena.Text, InputType.NameInput, True, False) = False Then
+            If CheckInput(txtArena.Text, InputType.LetterNumberOnly, True, False) = False Then
                 txtArena.Focus()
                 Exit Sub
             End If
@@ -232,7 +232,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtTeamName.Text, InputType.NameInput, True, False) = False Then
+            If CheckInput(txtTeamName.Text, InputType.LetterNumberOnly, True, False) = False Then
                 txtTeamName.Focus()
                 Exit Sub
             End If
@@ -263,7 +263,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtGm.Text, InputType.NameInput, True, False) = False Then
+            If CheckInput(txtGm.Text, InputType.LetterNumberOnly, True, False) = False Then
                 txtGm.Focus()
                 Exit Sub
             End If
@@ -310,7 +310,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtProMorale.Text, InputType.NumberInput, False, False) = False Then
+            If CheckInput(txtProMorale.Text, InputType.NumberOnly, False, False) = False Then
                 txtProMorale.Focus()
                 Exit Sub
             End If
@@ -330,7 +330,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtAbbre.Text, InputType.NameInput, False, False) = False Then
+            If CheckInput(txtAbbre.Text, InputType.LetterNumberOnly, False, False) = False Then
                 txtAbbre.Focus()
                 Exit Sub
             End If
@@ -355,7 +355,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtProCity.Text, InputType.NameInput, True, False) = False Then
+            If CheckInput(txtProCity.Text, InputType.LetterNumberOnly, True, False) = False Then
                 txtProCity.Focus()
                 Exit Sub
             End If
@@ -381,7 +381,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtFarmAbbre.Text, InputType.NameInput, False, False) = False Then
+            If CheckInput(txtFarmAbbre.Text, InputType.LetterNumberOnly, False, False) = False Then
                 txtFarmAbbre.Focus()
                 Exit Sub
             End If
@@ -404,7 +404,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtFarmMorale.Text, InputType.NumberInput, False, False) = False Then
+            If CheckInput(txtFarmMorale.Text, InputType.NumberOnly, False, False) = False Then
                 txtFarmMorale.Focus()
                 Exit Sub
             End If
@@ -424,7 +424,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtFarmCity.Text, InputType.NameInput, True, False) = False Then
+            If CheckInput(txtFarmCity.Text, InputType.LetterNumberOnly, True, False) = False Then
                 txtFarmCity.Focus()
                 Exit Sub
             End If
@@ -440,7 +440,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtFarmTeamName.Text, InputType.NameInput, False, False) = False Then
+            If CheckInput(txtFarmTeamName.Text, InputType.LetterNumberOnly, False, False) = False Then
                 txtFarmTeamName.Focus()
                 Exit Sub
             End If
@@ -465,7 +465,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtProTeamThemeID.Text, InputType.NumberInput, False, False) = False Then
+            If CheckInput(txtProTeamThemeID.Text, InputType.NumberOnly, False, False) = False Then
                 txtProTeamThemeID.Focus()
                 Exit Sub
             End If
@@ -485,7 +485,7 @@ Partial Public Class frmTeam
 
         Try
 
-            If CheckInput(txtFarmTeamThemeID.Text, InputType.NumberInput, False, False) = False Then
+            If CheckInput(txtFarmTeamThemeID.Text, InputType.NumberOnly, False, False) = False Then
                 txtFarmTeamThemeID.Focus()
                 Exit Sub
             End If

@@ -16,8 +16,8 @@ Partial Public Class frmTeamFinance
             ' calculation.
             Dim udtFinance As TypeFinanceData = ReturnFinanceInformation(intTeamSelect)
 
-            lblProPlayerSalaries.Text = PayrollPro(intTeamSelect, 1).ToString("C", LocalFormat)
-            lblFarmPlayerSalaries.Text = PayrollFarm(intTeamSelect, 1).ToString("C", LocalFormat)
+            lblProPlayerSalaries.Text = PayrollPro(intTeamSelect, 1, False).ToString("C", LocalFormat)
+            lblFarmPlayerSalaries.Text = PayrollFarm(intTeamSelect, 1, False).ToString("C", LocalFormat)
             lblCoachSalaries.Text = PayrollCoach(intTeamSelect).ToString("C", LocalFormat)
 
             ' Days left are counted inclusive of the next day. For example, a total of 82 with
@@ -217,7 +217,7 @@ Partial Public Class frmTeamFinance
 
         Try
             If Len(strValue) = 0 Then Return 0
-            If CheckInput(strValue) = False Then Return 0
+            If CheckInput(strValue, InputType.NumberOnly) = False Then Return 0
 
             If Val(strValue) < 0 Then strValue = CStr(0)
             ' Clamping to 0..32000 keeps the return value inside Short range, so the CShort in
@@ -329,7 +329,7 @@ Partial Public Class frmTeamFinance
         Try
 
             If Len(strValue) = 0 Then Return 0
-            If CheckInput(strValue) = False Then Return 0
+            If CheckInput(strValue, InputType.NumberOnly) = False Then Return 0
 
             If CShort(Val(strValue)) < 0 Then strValue = CStr(0)
             If CShort(Val(strValue)) > 32000 Then strValue = CStr(3200) 'Max value for a short
@@ -411,7 +411,7 @@ Partial Public Class frmTeamFinance
 
         Try
 
-            If CheckInput(txtProSeasonTicket.Text, InputType.DecimalNumber, False, False) = False Then
+            If CheckInput(txtProSeasonTicket.Text, InputType.SingleNumber, False, False) = False Then
                 txtProSeasonTicket.Focus()
                 Exit Sub
             End If
@@ -435,7 +435,7 @@ Partial Public Class frmTeamFinance
 
         Try
 
-            If CheckInput(txtFarmSeasonTicket.Text, InputType.DecimalNumber, False, False) = False Then
+            If CheckInput(txtFarmSeasonTicket.Text, InputType.SingleNumber, False, False) = False Then
                 txtFarmSeasonTicket.Focus()
                 Exit Sub
             End If
@@ -468,7 +468,7 @@ Partial Public Class frmTeamFinance
             ' A leading "-" (code 45) lets a negative amount subtract from the balance. The
             ' messages still say "added" in that case.
             If Asc(Strings.Left(strValue, 1)) = 45 Then 'Negative value 45=-
-                If CheckInput(Strings.Right(strValue, Len(strValue) - 1), InputType.Number, False, False) = True Then
+                If CheckInput(Strings.Right(strValue, Len(strValue) - 1), InputType.NumberOnly, False, False) = True Then
                     udtTeam(intTeamSelect).lngFinance = udtTeam(intTeamSelect).lngFinance + CInt(strValue)
                     ' The transaction is logged before the labels are refreshed and before the
                     ' user sees the confirmation.
@@ -477,7 +477,7 @@ Partial Public Class frmTeamFinance
                     MsgI(CInt(strValue).ToString("C", LocalFormat) & " was added to " & udtTeam(intTeamSelect).strName & " bank account.", MessageBoxIcon.Information)
                 End If
             Else
-                If CheckInput(strValue, InputType.Number, False, False) = True Then
+                If CheckInput(strValue, InputType.NumberOnly, False, False) = True Then
                     udtTeam(intTeamSelect).lngFinance = udtTeam(intTeamSelect).lngFinance + CInt(strValue)
                     Transaction(CInt(strValue).ToString("C", LocalFormat) & " was added to " & udtTeam(intTeamSelect).strName & " bank account.", TransactionType.Team)
                     UpdateFinance()
@@ -508,9 +508,9 @@ Partial Public Class frmTeamFinance
             ' Character code 45 is "-". Only the digits after it are validated, and CInt then
             ' parses the full text, sign included.
             If Asc(Strings.Left(strValue, 1)) = 45 Then 'Negative value 45=-
-                If CheckInput(Strings.Right(strValue, Len(strValue) - 1)) = False Then Return 999999999
+                If CheckInput(Strings.Right(strValue, Len(strValue) - 1), InputType.NumberOnly) = False Then Return 999999999
             Else
-                If CheckInput(strValue) = False Then Return 999999999
+                If CheckInput(strValue, InputType.NumberOnly) = False Then Return 999999999
             End If
 
             udtTeam(intTeamSelect).lngSpecialSalaryCap(intYear) = CInt(strValue)

@@ -22,7 +22,7 @@ Partial Public Class frmTeamFinance
                 Exit Function
             End If
 
-            If CheckInput(strValue, InputType.NumbersOnly) = False Then
+            If CheckInput(strValue, InputType.NumberOnly) = False Then
                 UpdateFarmCapacity = 0
                 Exit Function
             End If
@@ -87,7 +87,7 @@ Partial Public Class frmTeamFinance
                 Exit Function
             End If
 
-            If CheckInput(strValue, InputType.NumbersOnly) = False Then
+            If CheckInput(strValue, InputType.NumberOnly) = False Then
                 UpdateFarmTicket = 0
                 Exit Function
             End If
@@ -152,7 +152,7 @@ Partial Public Class frmTeamFinance
 
         Try
 
-            If CheckInput(txtProTeamPopularity.Text, InputType.Any, False, False) = False Then
+            If CheckInput(txtProTeamPopularity.Text, InputType.SingleNumber, False, False) = False Then
                 txtProTeamPopularity.Focus()
                 Exit Sub
             End If
@@ -179,7 +179,7 @@ Partial Public Class frmTeamFinance
 
         Try
 
-            If CheckInput(txtFarmTeamPopularity.Text, InputType.Any, False, False) = False Then
+            If CheckInput(txtFarmTeamPopularity.Text, InputType.SingleNumber, False, False) = False Then
                 txtFarmTeamPopularity.Focus()
                 Exit Sub
             End If

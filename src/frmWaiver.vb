@@ -1,0 +1,3 @@
+Public Class frmWaiver
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,43 @@
+Imports System.Reflection
+
+''' <summary>
+''' Helpers shared by the tests. The program's modules hold global state, so the tests run one
+''' at a time (DisableTestParallelization below).
+''' </summary>
+Module TestSupport
+    ''' <summary>
+    ''' Runs the action while a timer answers every message box that it shows (recording the
+    ''' message) with the given button, and fills and accepts every input box with the given text.
+    ''' Returns the messages in the order they were shown.
+    ''' </summary>
+    Function Answering(action As Action, Optional answer As DialogResult = DialogResult.Yes, Optional input As String = "") As List(Of String)
+        Dim messages As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim forms As New List(Of Form)
+                For Each f As Form In Application.OpenForms
+                    If f.Modal Then forms.Add(f)
+                Next
+                For Each f In forms
+                    If f.GetType().Name = "MessageBoxForm" Then
+                        messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                        f.DialogResult = answer
+                    ElseIf f.GetType().Assembly Is GetType(Microsoft.VisualBasic.Interaction).Assembly Then
+                        For Each c As Control In f.Controls
+                            If TypeOf c Is TextBox Then c.Text = input
+                        Next
+                        f.DialogResult = DialogResult.OK
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return messages
+    End Function
+End Module
