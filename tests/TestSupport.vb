@@ -5,6 +5,13 @@ Imports System.Reflection
 ''' at a time (DisableTestParallelization below).
 ''' </summary>
 Module TestSupport
+    ''' <summary>The program's default form instances (its My.Forms), as the program itself opens them.</summary>
+    ReadOnly Property Forms As LorneDor.My.MyProject.MyForms
+        Get
+            Return LorneDor.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>
     ''' Runs the action while a timer answers every message box that it shows (recording the
     ''' message) with the given button, and fills and accepts every input box with the given text.
@@ -40,4 +47,32 @@ Module TestSupport
         End Try
         Return messages
     End Function
+
+    Private strSampleFile As String
+
+    ''' <summary>
+    ''' The sample league file, written once a run by the stand-in writer (stubs/LeagueWriter)
+    ''' from stubs/sample-league.txt.
+    ''' </summary>
+    ReadOnly Property SampleFile As String
+        Get
+            If strSampleFile Is Nothing Then
+                Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "lornedor-sample-" & Process.GetCurrentProcess().Id & ".stc")
+                Dim strDescription As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "sample-league.txt")
+                Assert.Equal(0, LeagueWriter.Program.Main({strDescription, strFile}))
+                strSampleFile = strFile
+            End If
+            Return strSampleFile
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Opens the sample league afresh, as the program does at its start, with no warning boxes.
+    ''' </summary>
+    Sub LoadSample()
+        booWarnMessage = False
+        FullSTHS = False
+        StartVarClient()
+        Assert.True(OpenClientFile(SampleFile, False))
+    End Sub
 End Module
