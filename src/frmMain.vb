@@ -45,11 +45,9 @@ Public Class frmMain
             ' If the path is missing or empty, the form stays in its small state with no league
             ' loaded.
             If System.IO.File.Exists(strFile) Then
-                ' The window stays hidden while the file loads, then is shown and raised to the
-                ' front.
-                Hide()
+                ' The window stays shown while the file loads (showing it again from its own
+                ' Shown handler raises Shown again under Mono), then is raised to the front.
                 If OpenClientFile(strFile, True) Then Call OpenClientMenu()
-                Show()
                 BringToFront()
             End If
         Catch ex As exception
