@@ -8,6 +8,19 @@ Public Class LeagueFileTests
     End Sub
 
     <Fact>
+    Public Sub FileThatIsNotALeagueFileIsRefusedWithAMessage()
+        Dim strFile As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(strFile, "This is not a league file.")
+        Dim opened As Boolean = True
+        booWarnMessage = True
+        Dim messages = Answering(Sub() opened = OpenClientFile(strFile, True))
+        booWarnMessage = False
+        IO.File.Delete(strFile)
+        Assert.False(opened)
+        Assert.StartsWith("This file is corrupted.", messages(0))
+    End Sub
+
+    <Fact>
     Public Sub SampleLeagueListsEveryTeamInItsDivision()
         LoadSample()
         Dim lblDivision() As Label = CType(ControlArrayUtils.getControlArray(Forms.frmMain, "lblDivision", ""), Label())
