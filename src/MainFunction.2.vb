@@ -217,7 +217,35 @@ Partial Module MainFunction
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sets lngSalary(0) to the average of the salaries of contract years 1 to intContract. IDs up to
+    ''' 10000 are skaters; 10001 to 11000 are goalies. Without a contract year, nothing changes.
+    ''' </summary>
     Public Sub CalculatePlayerAverageSalary(intPlayer As Short)
+        Try
+            Dim lngTotal As Long
+            Dim intYear As Short
+
+            If intPlayer > 0 And intPlayer <= 10000 Then
+                With udtPlayer(intPlayer)
+                    For intYear = 1 To .intContract
+                        lngTotal = lngTotal + .lngSalary(intYear)
+                    Next intYear
+                    If .intContract > 0 Then .lngSalary(0) = lngTotal \ .intContract
+                End With
+            ElseIf intPlayer > 10000 And intPlayer <= 11000 Then
+                With udtGoaler(intPlayer - 10000)
+                    For intYear = 1 To .intContract
+                        lngTotal = lngTotal + .lngSalary(intYear)
+                    Next intYear
+                    If .intContract > 0 Then .lngSalary(0) = lngTotal \ .intContract
+                End With
+            Else
+                GeneralError()
+            End If
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
     End Sub
     Public Sub CalculateAllPlayersAverageSalary()
         Try

@@ -46,7 +46,7 @@ Partial Public Class frmEditPlayers
 #End Region
 
 #Region "Form - Load, Unload, Activate, Reset"
-	Private Sub frmEditPlayers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub frmEditPlayers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Try
 			'Set the location of the form.
 			Me.Left = (SystemInformation.PrimaryMonitorSize.Width - Me.Width) / 2
@@ -193,7 +193,7 @@ NextGoaler:
 		Me.Close()
 	End Sub
 
-	Private Sub frmEditPlayer_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs)
+	Private Sub frmEditPlayer_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Try
 			' Each opening mode returns to the screen that opened this form. Mode 2 has no caller
 			' and is treated as an error.
