@@ -29,10 +29,8 @@ Public Class PlayersTests
     ''' <summary>Disposes the forms left open, without the Close chain back to frmTeam and frmMain.</summary>
     Private Shared Sub CloseAll()
         For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            Console.WriteLine("open: " & frm.Name & " " & frm.Visible)
             frm.Dispose()
         Next
-        Console.WriteLine("after: " & Application.OpenForms.Count)
     End Sub
 
     <Fact>
