@@ -16,7 +16,7 @@ Public Class PlayersTests
         Raise(lst, "DoubleClick")
     End Sub
 
-    ''' <summary>Opens the editor on one player as frmRoster does, in full mode with editing on.</summary>
+    ''' <summary>Opens the editor on one player as frmRoster does and switches editing on (the test sets full mode).</summary>
     Private Shared Function OpenFull(intPlayer As Short) As frmEditPlayers
         intTeamSelect = 1
         intPlayerSelect = intPlayer
