@@ -620,10 +620,293 @@ Module VariableSharedMainUtility
     End Sub
 
     Public Sub AddPlayerToRatingV1(ByVal strRatingFile As String)
+        ' The V1 layout is the V2 layout without its UrlLink column.
+        AddPlayerToRating(strRatingFile, True, False)
     End Sub
     Public Sub AddPlayerToRatingV2(ByVal strRatingFile As String, Optional ByVal booVerbose As Boolean = True)
+        AddPlayerToRating(strRatingFile, booVerbose, True)
+    End Sub
+    Private Sub AddPlayerToRating(ByVal strRatingFile As String, ByVal booVerbose As Boolean, ByVal booURLLink As Boolean)
+        Try
+            Dim lngCount As Integer
+            Dim shtArrayNumber As Short
+            Dim shtCount As Short
+            Dim strValue(ConImportPlayerStats + 12) As String
+            Dim strError As String
+            Dim booInsert As Boolean
+            Dim udtImport As TypePlayerImport = Nothing
+
+
+            If File.Exists(strRatingFile) = False Then
+                Msg("Cannot find " & strRatingFile & "!", MessageBoxIcon.Hand)
+                Exit Sub
+            End If
+
+            Call Wait(100)
+
+            If booVerbose = True Then
+                Call FileOpen(2, My.Application.Info.DirectoryPath & "\CsvInput.log", OpenMode.Append)
+
+                Call PrintLine(2, "Players Import Done at " & Now)
+            End If
+
+            FileOpen(1, strRatingFile, OpenMode.Input)
+            lngCount = 0
+            strError = ""
+            For shtArrayNumber = 1 To ConImportMaxPlayer
+                Try
+                    booInsert = False
+                    If EOF(1) Then
+                        Exit For
+                    End If
+                    Array.Clear(strValue, 0, strValue.Length)
+                    strError = "Unknown"
+                    ' Name, Position, Country, Rookie, Year, Month, Day, Weight, Height, Contract, Salary, UrlLink, Stats 1 to 16
+                    For shtCount = 1 To ConImportPlayerStats + 12
+                        If shtCount <> 12 Or booURLLink Then Call Input(1, strValue(shtCount))
+                    Next
+                    If Len(strValue(1)) = 0 Or Not CheckInput(strValue(1), InputType.LetterOnly, False, True) Then
+                        strError = "Name"
+                    ElseIf Not CheckInput(strValue(2), InputType.NumberOnly, False, True) OrElse Val(strValue(2)) < 1 OrElse Val(strValue(2)) > 16 Then
+                        strError = "Position"
+                    ElseIf Not CheckInput(strValue(3), InputType.LetterOnly, True, True) Then
+                        strError = "Country"
+                    ElseIf Len(strValue(4)) <> 1 Then
+                        strError = "Rookie"
+                    ElseIf Not IsDate(strValue(5) & "-" & strValue(6) & "-" & strValue(7)) Then
+                        strError = "Birth Date"
+                    ElseIf Not (CheckInput(strValue(8), InputType.NumberOnly, False, True) And CheckInput(strValue(9), InputType.NumberOnly, False, True)) Then
+                        strError = "Weight or Height"
+                    ElseIf Not CheckInput(strValue(10), InputType.NumberOnly, False, True) Then
+                        strError = "Contract"
+                    ElseIf Val(strValue(2)) <> 16 And Not CheckInput(strValue(11), InputType.NumberOnly, False, True) Then
+                        ' A goalie row (16) holds the skater position in the Salary column.
+                        strError = "Salary"
+                    Else
+                        strError = "Stats"
+                        booInsert = True
+                        For shtCount = 13 To ConImportPlayerStats + 12
+                            If Not CheckInput(strValue(shtCount), InputType.SingleNumber, False, True) Then booInsert = False
+                        Next
+                        If booInsert Then
+                            strError = "Unknown"
+                            udtImport = New TypePlayerImport
+                            With udtImport
+                                .booUse = True
+                                .strName = strValue(1)
+                                .intPos = CShort(Val(strValue(2)))
+                                .strCountry = strValue(3)
+                                .booRookie = (Asc(strValue(4)) = Asc("Y") Or Asc(strValue(4)) = Asc("y"))
+                                .intAgeDate = New Date(CInt(Val(strValue(5))), CInt(Val(strValue(6))), CInt(Val(strValue(7))))
+                                .intWeight = CShort(Val(strValue(8)))
+                                .intHeight = CShort(Val(strValue(9)))
+                                .intContract = CShort(Val(strValue(10)))
+                                If .intPos <> 16 Then .lngSalary = CUInt(Val(strValue(11)))
+                                If booURLLink Then .strURLLink = strValue(12)
+                                For shtCount = 1 To ConImportPlayerStats
+                                    .intStats(shtCount) = CSng(Val(strValue(shtCount + 12)))
+                                Next
+                            End With
+                        End If
+                    End If
+                Catch
+                    Err.Clear()
+                    booInsert = False
+                End Try
+                If booInsert Then
+                    ' verify if already one Player with the same name
+                    Dim booDupPlayer As Boolean = False
+
+                    For shtCount = 1 To ConImportMaxPlayer
+                        If udtPlayerImport(shtCount).booUse Then
+                            If StrComp(UCase(udtPlayerImport(shtCount).strName), UCase(strValue(1)), CompareMethod.Text) = 0 Then
+                                booDupPlayer = True
+                                Exit For
+                            End If
+                        End If
+                    Next
+
+                    If Not booDupPlayer Then
+                        For shtCount = 1 To ConImportMaxPlayer
+                            If Not udtPlayerImport(shtCount).booUse Then
+                                udtPlayerImport(shtCount) = udtImport
+                                Exit For
+                            End If
+                        Next
+                    Else
+                        lngCount += 1
+                        If booVerbose Then
+                            Call PrintLine(2, "You have 2 Players with the name " & strValue(1))
+                        End If
+                    End If
+                Else
+                    If shtArrayNumber > 1 Then
+                        lngCount += 1
+                        If booVerbose Then
+                            Call PrintLine(2, "Line # " & CStr(shtArrayNumber) & " of Players CSV file was not imported. " & strError & " field didn't pass the validation test.")
+                        End If
+                    End If
+                End If
+            Next
+            frmWait.Close()
+            If lngCount > 0 Then
+
+                If booVerbose Then
+                    Call PrintLine(2, CStr(lngCount) & " Player(s) on " & CStr(shtArrayNumber - 2) & " were not imported correctly!")
+                End If
+                FileClose()
+                If booVerbose Then
+                    MsgE(CStr(lngCount) & " Player(s) on " & CStr(shtArrayNumber - 2) & " were not imported correctly!" & Environment.NewLine & "Please review the log at" & Environment.NewLine & My.Application.Info.DirectoryPath & "\CsvInput.log", MessageBoxIcon.Exclamation)
+                End If
+            Else
+
+                If booVerbose = True Then
+                    Call PrintLine(2, "All Player(s) were imported correctly!")
+                End If
+                FileClose()
+                If booVerbose Then
+                    MsgI("All Player(s) were imported correctly!", MessageBoxIcon.Information)
+                End If
+            End If
+        Catch ex As Exception
+            FileClose()
+            CatchError(ex)
+        End Try
     End Sub
     Public Sub AddCoachToRating(ByVal strRatingFile As String, Optional ByVal booVerbose As Boolean = True)
+        Try
+            Dim lngCount As Integer
+            Dim shtArrayNumber As Short
+            Dim shtCount As Short
+            Dim strValue(ConImportCoachStat + 5) As String
+            Dim strError As String
+            Dim booInsert As Boolean
+            Dim udtImport As TypeCoachImport = Nothing
+
+
+            If File.Exists(strRatingFile) = False Then
+                Msg("Cannot find " & strRatingFile & "!", MessageBoxIcon.Hand)
+                Exit Sub
+            End If
+
+            Call Wait(100)
+
+            If booVerbose = True Then
+                Call FileOpen(2, My.Application.Info.DirectoryPath & "\CsvInput.log", OpenMode.Append)
+
+                Call PrintLine(2, "Coaches Import Done at " & Now)
+            End If
+
+            FileOpen(1, strRatingFile, OpenMode.Input)
+            lngCount = 0
+            strError = ""
+            For shtArrayNumber = 1 To ConImportMaxCoach
+                Try
+                    booInsert = False
+                    If EOF(1) Then
+                        Exit For
+                    End If
+                    Array.Clear(strValue, 0, strValue.Length)
+                    strError = "Unknown"
+                    ' Name, Country, Age, Contract, Salary, Stats 1 to 7
+                    For shtCount = 1 To ConImportCoachStat + 5
+                        Call Input(1, strValue(shtCount))
+                    Next
+                    If Len(strValue(1)) = 0 Or Not CheckInput(strValue(1), InputType.LetterOnly, False, True) Then
+                        strError = "Name"
+                    ElseIf Not CheckInput(strValue(2), InputType.LetterOnly, True, True) Then
+                        strError = "Country"
+                    ElseIf Not CheckInput(strValue(3), InputType.NumberOnly, False, True) Then
+                        strError = "Age"
+                    ElseIf Not CheckInput(strValue(4), InputType.NumberOnly, False, True) Then
+                        strError = "Contract"
+                    ElseIf Not CheckInput(strValue(5), InputType.NumberOnly, False, True) Then
+                        strError = "Salary"
+                    Else
+                        strError = "Stats"
+                        booInsert = True
+                        For shtCount = 6 To ConImportCoachStat + 5
+                            If Not CheckInput(strValue(shtCount), InputType.NumberOnly, False, True) Then booInsert = False
+                        Next
+                        If booInsert Then
+                            strError = "Unknown"
+                            udtImport = New TypeCoachImport
+                            With udtImport
+                                .booUse = True
+                                .strName = strValue(1)
+                                .strCountry = strValue(2)
+                                .intAge = CShort(Val(strValue(3)))
+                                .intContract = CShort(Val(strValue(4)))
+                                .lngSalary = CUInt(Val(strValue(5)))
+                                For shtCount = 1 To ConImportCoachStat
+                                    .intStats(shtCount) = CShort(Val(strValue(shtCount + 5)))
+                                Next
+                            End With
+                        End If
+                    End If
+                Catch
+                    Err.Clear()
+                    booInsert = False
+                End Try
+                If booInsert Then
+                    ' verify if already one Coach with the same name
+                    Dim booDupCoach As Boolean = False
+
+                    For shtCount = 1 To ConImportMaxCoach
+                        If udtCoachImport(shtCount).booUse Then
+                            If StrComp(UCase(udtCoachImport(shtCount).strName), UCase(strValue(1)), CompareMethod.Text) = 0 Then
+                                booDupCoach = True
+                                Exit For
+                            End If
+                        End If
+                    Next
+
+                    If Not booDupCoach Then
+                        For shtCount = 1 To ConImportMaxCoach
+                            If Not udtCoachImport(shtCount).booUse Then
+                                udtCoachImport(shtCount) = udtImport
+                                Exit For
+                            End If
+                        Next
+                    Else
+                        lngCount += 1
+                        If booVerbose Then
+                            Call PrintLine(2, "You have 2 Coaches with the name " & strValue(1))
+                        End If
+                    End If
+                Else
+                    If shtArrayNumber > 1 Then
+                        lngCount += 1
+                        If booVerbose Then
+                            Call PrintLine(2, "Line # " & CStr(shtArrayNumber) & " of Coaches CSV file was not imported. " & strError & " field didn't pass the validation test.")
+                        End If
+                    End If
+                End If
+            Next
+            frmWait.Close()
+            If lngCount > 0 Then
+
+                If booVerbose Then
+                    Call PrintLine(2, CStr(lngCount) & " Coach(es) on " & CStr(shtArrayNumber - 2) & " were not imported correctly!")
+                End If
+                FileClose()
+                If booVerbose Then
+                    MsgE(CStr(lngCount) & " Coach(es) on " & CStr(shtArrayNumber - 2) & " were not imported correctly!" & Environment.NewLine & "Please review the log at" & Environment.NewLine & My.Application.Info.DirectoryPath & "\CsvInput.log", MessageBoxIcon.Exclamation)
+                End If
+            Else
+
+                If booVerbose = True Then
+                    Call PrintLine(2, "All Coach(es) were imported correctly!")
+                End If
+                FileClose()
+                If booVerbose Then
+                    MsgI("All Coach(es) were imported correctly!", MessageBoxIcon.Information)
+                End If
+            End If
+        Catch ex As Exception
+            FileClose()
+            CatchError(ex)
+        End Try
     End Sub
     Public Sub AddRefereeToRating(ByVal strRatingFile As String, Optional ByVal booVerbose As Boolean = True)
         Try
