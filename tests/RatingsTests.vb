@@ -62,7 +62,6 @@ Public Class RatingsTests
     <Fact>
     Public Sub OutputRatingsCsvWritesPlayersAndCoachesInTheApplicationFolder()
         LoadSample()
-        Forms.frmMain.OpenClientMenu()
         Dim messages = Answering(Sub() CallHandler(Forms.frmMain, "mnuOutputRatingsCSV_Click"))
         Assert.Equal({"Are you sure you want to output a Rating CSV file of your league?"}, messages)
 
