@@ -33,7 +33,7 @@ Partial Public Class frmPlayersCompareSearch
 	''' <summary>
 	''' Shows the main form again and brings it to the front when this screen closes.
 	''' </summary>
-	Private Sub frmPlayersCompare_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+	Private Sub frmPlayersCompare_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		
 		Try
 			
@@ -48,7 +48,7 @@ Partial Public Class frmPlayersCompareSearch
 		
 	End Sub
 
-    Private Sub frmLines_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmLines_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 
