@@ -30,7 +30,7 @@ Module TestSupport
                     If f.GetType().Name = "MessageBoxForm" Then
                         messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                         f.DialogResult = answer
-                    ElseIf f.GetType().Assembly Is GetType(Microsoft.VisualBasic.Interaction).Assembly Then
+                    ElseIf f.GetType() Is GetType(Form) Then
                         For Each c As Control In f.Controls
                             If TypeOf c Is TextBox Then c.Text = input
                         Next
