@@ -316,10 +316,9 @@ Partial Module MainFunction
             If intPlayer <= 10000 Then
                 ' Retired players and goalies always rate 0, whatever their stats.
                 If Variable.udtPlayer(intPlayer).booRetire = True Then Return 0
-                If Variable.udtPlayer(intPlayer).booPos(2) = True Or Variable.udtPlayer(intPlayer).booPos(3) = True Or Variable.udtPlayer(intPlayer).booPos(1) = True Then
-                    ' Forwards who can also play D use weight row 1 or row 2. Forwards without D
-                    ' use row 3 or row 4. A skater with none of LW, RW or C skips every branch and
-                    ' keeps 0.
+                If Variable.udtPlayer(intPlayer).booPos(2) = True Or Variable.udtPlayer(intPlayer).booPos(3) = True Or Variable.udtPlayer(intPlayer).booPos(1) = True Or Variable.udtPlayer(intPlayer).booPos(4) = True Then
+                    ' Skaters who can play D use weight row 1 or row 2. Forwards without D use
+                    ' row 3 or row 4. A skater with no position skips every branch and keeps 0.
                     If Variable.udtPlayer(intPlayer).booPos(4) = True Then
                         ' The average of stats 10 and 11 is compared with stat 12 to choose row 1
                         ' over row 2. For example, with stats of 70 and 60 against 66, the average

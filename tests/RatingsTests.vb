@@ -344,4 +344,13 @@ Public Class RatingsTests
             WriteRegistryClient("LastLoadLeague", strLastLoad)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DefenseOnlySkaterIsRatedWithTheDefenseWeights()
+        LoadSample()
+        Dim intPlayer As Short = Enumerable.Range(1, 10000).First(Function(p) udtPlayer(p).booUse AndAlso udtPlayer(p).booPos(4) AndAlso Not (udtPlayer(p).booPos(1) Or udtPlayer(p).booPos(2) Or udtPlayer(p).booPos(3)))
+        Dim intRow As Short = If((udtPlayer(intPlayer).intStats(11) + udtPlayer(intPlayer).intStats(10)) / 2 >= udtPlayer(intPlayer).intStats(12), 1, 2)
+        Assert.NotEqual(0, udtLeague.intOverall(intRow, 12))
+        Assert.True(Overall(intPlayer) > 0)
+    End Sub
 End Class
