@@ -357,11 +357,11 @@ Partial Module MainFunction
                         If udtTeam(.intTeam).udtFarm.intCaptain = intPlayer Then
                             udtTeam(.intTeam).udtFarm.intCaptain = 0
                         End If
-                        If udtTeam(.intTeam).udtFarm.intAssist(1) = intPlayer Then
-                            udtTeam(.intTeam).udtFarm.intAssist(1) = 0
+                        If udtTeam(.intTeam).udtFarm.intAssistant(1) = intPlayer Then
+                            udtTeam(.intTeam).udtFarm.intAssistant(1) = 0
                         End If
-                        If udtTeam(.intTeam).udtFarm.intAssist(2) = intPlayer Then
-                            udtTeam(.intTeam).udtFarm.intAssist(2) = 0
+                        If udtTeam(.intTeam).udtFarm.intAssistant(2) = intPlayer Then
+                            udtTeam(.intTeam).udtFarm.intAssistant(2) = 0
                         End If
 
                         ' A promotion raises morale by 3 and a demotion lowers it by 3.
@@ -372,11 +372,11 @@ Partial Module MainFunction
                         If udtTeam(.intTeam).intCaptain = intPlayer Then
                             udtTeam(.intTeam).intCaptain = 0
                         End If
-                        If udtTeam(.intTeam).intAssist(1) = intPlayer Then
-                            udtTeam(.intTeam).intAssist(1) = 0
+                        If udtTeam(.intTeam).intAssistant(1) = intPlayer Then
+                            udtTeam(.intTeam).intAssistant(1) = 0
                         End If
-                        If udtTeam(.intTeam).intAssist(2) = intPlayer Then
-                            udtTeam(.intTeam).intAssist(2) = 0
+                        If udtTeam(.intTeam).intAssistant(2) = intPlayer Then
+                            udtTeam(.intTeam).intAssistant(2) = 0
                         End If
 
                         MoralePlayer(intPlayer, (-3))

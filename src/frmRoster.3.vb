@@ -480,6 +480,71 @@ Partial Public Class frmRoster
     End Sub
 
     ''' <summary>
+    ''' Names the selected skater captain of the side he dresses for: pro when the selection is in
+    ''' list 2 or 3, farm when it is in list 0 or 1. He leaves that side's assistant slots. Goalies
+    ''' are never named.
+    ''' </summary>
+    Private Sub cmdCaptain_Click(sender As Object, e As EventArgs) Handles cmdCaptain.Click
+        Try
+            If intPlayerSelect < 1 Or intPlayerSelect > 10000 Then Exit Sub
+            If intCurrentSelection >= 2 Then
+                udtTeam(intTeamSelect).intCaptain = intPlayerSelect
+                If udtTeam(intTeamSelect)(1) = intPlayerSelect Then udtTeam(intTeamSelect)(1) = 0
+                If udtTeam(intTeamSelect)(2) = intPlayerSelect Then udtTeam(intTeamSelect)(2) = 0
+            Else
+                udtTeam(intTeamSelect).udtFarm.intCaptain = intPlayerSelect
+                If udtTeam(intTeamSelect).udtFarm(1) = intPlayerSelect Then udtTeam(intTeamSelect).udtFarm(1) = 0
+                If udtTeam(intTeamSelect).udtFarm(2) = intPlayerSelect Then udtTeam(intTeamSelect).udtFarm(2) = 0
+            End If
+            ShowPlayer(False)
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Names the selected skater to a free assistant slot (1, else 2) of the side he dresses for,
+    ''' and he leaves that side's captaincy. A skater already in a slot keeps it.
+    ''' </summary>
+    Private Sub cmdAssistant_Click(sender As Object, e As EventArgs) Handles cmdAssistant.Click
+        Try
+            If intPlayerSelect < 1 Or intPlayerSelect > 10000 Then Exit Sub
+            If intCurrentSelection >= 2 Then
+                With udtTeam(intTeamSelect)
+                    If .intAssistant(1) <> intPlayerSelect And .intAssistant(2) <> intPlayerSelect Then
+                        If .intAssistant(1) = 0 Then
+                            .intAssistant(1) = intPlayerSelect
+                        ElseIf .intAssistant(2) = 0 Then
+                            .intAssistant(2) = intPlayerSelect
+                        Else
+                            MsgE(.strName & " already has two assistants.", MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                    End If
+                    If .intCaptain = intPlayerSelect Then .intCaptain = 0
+                End With
+            Else
+                With udtTeam(intTeamSelect).udtFarm
+                    If .intAssistant(1) <> intPlayerSelect And .intAssistant(2) <> intPlayerSelect Then
+                        If .intAssistant(1) = 0 Then
+                            .intAssistant(1) = intPlayerSelect
+                        ElseIf .intAssistant(2) = 0 Then
+                            .intAssistant(2) = intPlayerSelect
+                        Else
+                            MsgE(.strName & " already has two assistants.", MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                    End If
+                    If .intCaptain = intPlayerSelect Then .intCaptain = 0
+                End With
+            End If
+            ShowPlayer(False)
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A negative intCurrentSelection means no source list has been chosen, so no move is made.
     ''' Destination codes are 3 for pro, 2 for pro scratches, 1 for farm and 0 for farm scratches.
     ''' </summary>
@@ -522,10 +587,11 @@ Partial Public Class frmRoster
         Try
             Dim lstPlayers As ListBox() = getControlArray(Me, "lstPlayer", "")
 
-            ' A Do loop rather than a For loop, because RemoveAt shifts the next item into slot I.
-            ' The index advances only when nothing was removed; a fixed upper bound would skip
-            ' items and run past the end.
-            Do While I < lstPlayers(intFrom).Items.Count
+            ' The list is walked from its last item back, because RemoveAt shifts every later item
+            ' into the slot before it while Mono's list box leaves their selection marks on the old
+            ' slots, so a walk forward would move players who were never selected.
+            I = lstPlayers(intFrom).Items.Count - 1
+            Do While I >= 0
                 If lstPlayers(intFrom).GetSelected(I) = True Then
                     Dim objBox As New ListBoxClass
                     If lstPlayers(intFrom).SelectedItem Is Nothing Then
@@ -563,9 +629,8 @@ Partial Public Class frmRoster
                             End If
                             lstPlayers(intFrom).Items.RemoveAt(I)
                             lstPlayers(intTo).Items.Add(objBox)
-                        Else
-                            I += 1
                         End If
+                        I -= 1
 
                     Else
                         GeneralError()
@@ -573,7 +638,7 @@ Partial Public Class frmRoster
 
                     objBox = Nothing
                 Else
-                    I += 1
+                    I -= 1
                 End If
             Loop
             ' Runs once, after the whole batch of moves.

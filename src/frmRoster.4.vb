@@ -160,6 +160,99 @@ Partial Public Class frmRoster
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Shows the selected player's ratings, condition, jersey, positions and salary cap hit, sets
+    ''' the flag boxes from him and enables the player buttons. Clean is its reverse.
+    ''' </summary>
     Sub ShowStats()
+        Try
+            Dim shtLoop As Short
+            Dim shtStatCount As Short
+            Dim lblStat() As Label
+            Dim lblStatLabel() As Label
+            lblStat = getControlArray((Me), "lblStat", "")
+            lblStatLabel = getControlArray((Me), "lblStatLabel", "")
+
+            If intPlayerSelect > 0 And intPlayerSelect <= 10000 Then
+                With udtPlayer(intPlayerSelect)
+                    ' Skaters have 17 ratings, and box 18 shows the overall.
+                    shtStatCount = 18
+                    For shtLoop = 1 To 17
+                        lblStat(shtLoop).Text = CStr(.intStats(shtLoop))
+                    Next shtLoop
+                    lblPosition.Text = ""
+                    For shtLoop = 1 To 4
+                        If .booPos(shtLoop) = True Then
+                            If lblPosition.Text <> "" Then lblPosition.Text = lblPosition.Text & "/"
+                            lblPosition.Text = lblPosition.Text & strPosition(shtLoop)
+                        End If
+                    Next shtLoop
+                    lblCondition.Text = Format(.sngCondition, "0.00")
+                    txtJersey.Text = CStr(.intJersey)
+                    chkProtected.Checked = .booProtected
+                    chkNoApplyRerate.Checked = .booNoApplyRerate
+                    chkNoTrade.Checked = .booNoTrade
+                    chkAvailableforTrade.Checked = .booAvailableforTrade
+                    chkAutoRosterCanPlayPro.Checked = .booAutoRosterCanPlayPro
+                    chkAutoRosterCanPlayFarm.Checked = .booAutoRosterCanPlayFarm
+                End With
+            ElseIf intPlayerSelect > 10000 And intPlayerSelect <= 11000 Then
+                With udtGoaler(intPlayerSelect - 10000)
+                    ' Goalies have 15 ratings of their own, and box 16 shows the overall.
+                    shtStatCount = 16
+                    For shtLoop = 1 To 15
+                        lblStat(shtLoop).Text = CStr(.intStats(shtLoop))
+                    Next shtLoop
+                    lblPosition.Text = strPosition(5)
+                    lblCondition.Text = Format(.sngCondition, "0.00")
+                    txtJersey.Text = CStr(.intJersey)
+                    chkProtected.Checked = .booProtected
+                    chkNoApplyRerate.Checked = .booNoApplyRerate
+                    chkNoTrade.Checked = .booNoTrade
+                    chkAvailableforTrade.Checked = .booAvailableforTrade
+                    chkAutoRosterCanPlayPro.Checked = .booAutoRosterCanPlayPro
+                    chkAutoRosterCanPlayFarm.Checked = .booAutoRosterCanPlayFarm
+                End With
+            Else
+                GeneralError()
+                Exit Sub
+            End If
+
+            lblStat(shtStatCount).Text = CStr(Overall(intPlayerSelect))
+            For shtLoop = 1 To 18
+                If shtStatCount = 16 And shtLoop <= 16 Then lblStatLabel(shtLoop).Text = strGoalerStat(0, shtLoop) Else lblStatLabel(shtLoop).Text = strPlayerStat(0, shtLoop)
+                ' A goalie leaves boxes 17 and 18 hidden. The league options hide every rating, or
+                ' only the overall.
+                lblStat(shtLoop).Visible = shtLoop <= shtStatCount And udtLeague.booNoRating = False And (shtLoop < shtStatCount Or udtLeague.booShowOverall)
+                lblStatLabel(shtLoop).Visible = lblStat(shtLoop).Visible
+            Next shtLoop
+            lblPlayerSalaryHit.Text = PlayerSalaryCap(intPlayerSelect).ToString("C", LocalFormat)
+
+            lblConditionLabel.Visible = True
+            lblCondition.Visible = True
+            txtJersey.Visible = True
+            lblJersey.Visible = True
+            lblLabelPosition.Visible = True
+            lblPosition.Visible = True
+            lblPlayerSalaryHitLabel.Visible = True
+            lblPlayerSalaryHit.Visible = True
+
+            ' Goalies are never captain or assistant. The release stays off once the playoffs have
+            ' started, available-for-trade stays locked under no-trade, and the auto-roster boxes
+            ' stay off when the league forbids auto moves, as frmRoster_Load and chkNoTrade_Click set.
+            cmdCaptain.Enabled = intPlayerSelect <= 10000
+            cmdAssistant.Enabled = intPlayerSelect <= 10000
+            cmdRelease.Enabled = Not udtLeague.booPlayOffStarted
+            cmdSendToWaiver.Enabled = True
+            chkProtected.Enabled = True
+            chkNoApplyRerate.Enabled = True
+            chkNoTrade.Enabled = True
+            chkAvailableforTrade.Enabled = Not chkNoTrade.Checked
+            chkAutoRosterCanPlayFarm.Enabled = udtLeague.booFeaturesAutoFunctionCanMovePlayer
+            chkAutoRosterCanPlayPro.Enabled = udtLeague.booFeaturesAutoFunctionCanMovePlayer
+
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
     End Sub
 End Class
