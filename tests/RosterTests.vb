@@ -46,8 +46,9 @@ Public Class RosterTests
         End Try
     End Sub
 
-    ''' <summary>Selects the one row of the list holding the given player number.</summary>
+    ''' <summary>Selects only the row of the list holding the given player number, as a plain click does.</summary>
     Private Sub Pick(lstList As ListBox, intNumber As Integer)
+        lstList.ClearSelected()
         lstList.SelectedIndex = Enumerable.Range(0, lstList.Items.Count).First(Function(i) CType(lstList.Items(i), ListBoxClass).intNumber = intNumber)
     End Sub
 
