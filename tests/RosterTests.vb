@@ -22,30 +22,6 @@ Public Class RosterTests
         ctlControl.GetType().GetMethod("On" & strEvent, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(ctlControl, {If(objArgs, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>
-    ''' Runs the action while a timer fills and accepts every input box with the text. Mono's
-    ''' InputBox is a plain Form, which Answering does not take for one.
-    ''' </summary>
-    Private Sub Typing(actAction As Action, strInput As String)
-        Dim tmrTimer As New Timer With {.Interval = 50}
-        AddHandler tmrTimer.Tick,
-            Sub()
-                For Each frmOpen As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If frmOpen.Modal AndAlso frmOpen.GetType() Is GetType(Form) Then
-                        frmOpen.Controls.OfType(Of TextBox)().First().Text = strInput
-                        frmOpen.DialogResult = DialogResult.OK
-                    End If
-                Next
-            End Sub
-        tmrTimer.Start()
-        Try
-            actAction()
-        Finally
-            tmrTimer.Stop()
-            tmrTimer.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>Selects only the row of the list holding the given player number, as a plain click does.</summary>
     Private Sub Pick(lstList As ListBox, intNumber As Integer)
         lstList.ClearSelected()
@@ -227,7 +203,7 @@ Public Class RosterTests
             Pick(f.lstPlayer3, intPlayer)
             f.cmdToProScratch.PerformClick()
 
-            Dim lstMessages = Answering(Sub() Typing(Sub() f.cmdCopy.PerformClick(), "3"))
+            Dim lstMessages = Answering(Sub() f.cmdCopy.PerformClick(), input:="3")
             Assert.Equal(1, lstMessages.Count)
             Assert.Equal({2S, 3S, 2S}, {udtPlayer(intPlayer).intStatus(1), udtPlayer(intPlayer).intStatus(2), udtPlayer(intPlayer).intStatus(3)})
 
