@@ -127,6 +127,97 @@ Partial Public Class frmCoach
     End Sub
 
     '---------------------------------------------------------------------------------------
+    ' Procedure : cmdNew_Click
+    ' Purpose   : Called when cmdNew is clicked.
+    '             First click clears the boxes for a new coach, second click saves him
+    '---------------------------------------------------------------------------------------
+    Private Sub cmdNew_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+        Handles cmdNew.Click
+
+        Try
+            Dim txtStats() As TextBox = ControlArrayUtils.getControlArray(Me, "txtStats", "")
+            Dim intStatsIndex As Short
+            Dim lngSalary As UInteger
+            Dim intContract As Short
+
+            If Not booNewCoach Then
+                'the new coach takes the first free slot
+                For intNewCoachNumber = 1 To 500
+                    If Not udtCoach(intNewCoachNumber).booUse Then Exit For
+                Next
+                If intNewCoachNumber > 500 Then
+                    Call MsgE("The maximum of 500 coaches is reached.", MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
+
+                ' Clearing the selection runs ShowCoach first, so the state set below stays.
+                lstCoach.SelectedIndex = -1
+                booNewCoach = True
+                cmdNew.Text = "Save Coach"
+                cmdErase.Enabled = False
+                cmdHireCoach.Enabled = False
+
+                txtName.Text = ""
+                txtCountry.Text = ""
+                txtAge.Text = ""
+                txtSalary.Text = ""
+                txtContract.Text = ""
+                txtName.Enabled = True
+                txtCountry.Enabled = True
+                txtAge.Enabled = True
+                txtSalary.Enabled = True
+                txtContract.Enabled = True
+                For intStatsIndex = 1 To 7 '7 = number of attributes
+                    txtStats(intStatsIndex).Text = ""
+                    txtStats(intStatsIndex).Enabled = True
+                Next
+                txtName.Focus()
+            Else
+                If Len(Trim(txtName.Text)) = 0 Then
+                    Call MsgE("Coach Name must be at least one character!", MessageBoxIcon.Exclamation)
+                    txtName.Focus()
+                    Exit Sub
+                End If
+
+                ' Salary and contract are capped as txtSalary_Leave and txtContract_Leave cap them.
+                lngSalary = Val(txtSalary.Text)
+                If lngSalary > udtLeague.lngMaxSalary Then
+                    lngSalary = udtLeague.lngMaxSalary
+                End If
+                intContract = Val(txtContract.Text)
+                If intContract > udtLeague.intMaxContractDuration Then
+                    intContract = udtLeague.intMaxContractDuration
+                End If
+
+                With udtCoach(intNewCoachNumber)
+                    .booUse = True
+                    .intNumber = intNewCoachNumber
+                    .strName = txtName.Text
+                    .strCountry = txtCountry.Text
+                    .intAge = Val(txtAge.Text)
+                    .lngSalary = lngSalary
+                    .intContract = intContract
+                    For intStatsIndex = 1 To 7 '7 = number of attributes
+                        .intStats(intStatsIndex) = Val(txtStats(intStatsIndex).Text)
+                    Next
+                End With
+
+                Dim clsList As New ListBoxClass
+                clsList.intNumber = intNewCoachNumber
+                clsList.strName = udtCoach(intNewCoachNumber).strName & "-Available"
+                lstCoach.Items.Add(clsList)
+                ' Selecting him runs ShowCoach, which ends the new coach entry.
+                lstCoach.SelectedIndex = lstCoach.Items.IndexOf(clsList)
+                clsList = Nothing
+            End If
+
+        Catch ex As Exception
+            Call CatchError(ex)
+        End Try
+
+    End Sub
+
+    '---------------------------------------------------------------------------------------
     ' Procedure : frmCoach_Load
     ' Created   : 8/7/2013
     ' Purpose   : Coach form load
@@ -621,6 +712,36 @@ Partial Public Class frmCoach
             End If
             txtSalary.Text = lngSalary
             udtCoach(intCoachSelect).lngSalary = lngSalary
+
+        Catch ex As Exception
+            Call CatchError(ex)
+        End Try
+    End Sub
+
+    '---------------------------------------------------------------------------------------
+    ' Procedure : txtStats_Leave
+    ' Purpose   : check the txtStats1 to txtStats7 input is valid
+    '---------------------------------------------------------------------------------------
+    Private Sub txtStats_Leave(ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+                Handles txtStats1.Leave, txtStats2.Leave, txtStats3.Leave, txtStats4.Leave, _
+                        txtStats5.Leave, txtStats6.Leave, txtStats7.Leave
+
+        Try
+            Dim txtStats() As TextBox = ControlArrayUtils.getControlArray(Me, "txtStats", "")
+            Dim intStatsIndex As Short = Array.IndexOf(txtStats, eventSender)
+
+            If Len(txtStats(intStatsIndex).Text) = 0 Then Exit Sub
+
+            'positive integer
+            If Not CheckInput(txtStats(intStatsIndex).Text, InputType.NumberOnly, False, False) Then
+                txtStats(intStatsIndex).Focus()
+                Exit Sub
+            End If
+
+            If booNewCoach Then Exit Sub
+
+            ' MaxLength 2 keeps the stat between 0 and 99; intStats stores at least 1.
+            udtCoach(intCoachSelect).intStats(intStatsIndex) = CShort(txtStats(intStatsIndex).Text)
 
         Catch ex As Exception
             Call CatchError(ex)

@@ -332,7 +332,7 @@ Partial Public Class frmTeamFinance
             If CheckInput(strValue, InputType.NumberOnly) = False Then Return 0
 
             If CShort(Val(strValue)) < 0 Then strValue = CStr(0)
-            If CShort(Val(strValue)) > 32000 Then strValue = CStr(3200) 'Max value for a short
+            If CShort(Val(strValue)) > 32000 Then strValue = CStr(32000) 'Max value for a short
 
             If intLevel = 1 Then
                 'Level 1 should always be more expensive than 2

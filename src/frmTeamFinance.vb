@@ -52,14 +52,14 @@ Partial Class frmTeamFinance
     ''' <summary>
     ''' Closing hides this form and returns to the team screen.
     ''' </summary>
-    Private Sub frmTeamFinance_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmTeamFinance_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Hide()
         frmTeam.Show()
         frmTeam.BringToFront()
     End Sub
 
 
-    Private Sub frmTeamFinance_Load(sender As Object, e As EventArgs)
+    Private Sub frmTeamFinance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Centres on the primary monitor; a form larger than the screen gets a negative
             ' position.
