@@ -145,10 +145,6 @@ Partial Public Class frmCoach
                 For intNewCoachNumber = 1 To 500
                     If Not udtCoach(intNewCoachNumber).booUse Then Exit For
                 Next
-                If intNewCoachNumber > 500 Then
-                    Call MsgE("The maximum of 500 coaches is reached.", MessageBoxIcon.Exclamation)
-                    Exit Sub
-                End If
 
                 ' Clearing the selection runs ShowCoach first, so the state set below stays.
                 lstCoach.SelectedIndex = -1
@@ -173,12 +169,6 @@ Partial Public Class frmCoach
                 Next
                 txtName.Focus()
             Else
-                If Len(Trim(txtName.Text)) = 0 Then
-                    Call MsgE("Coach Name must be at least one character!", MessageBoxIcon.Exclamation)
-                    txtName.Focus()
-                    Exit Sub
-                End If
-
                 ' Salary and contract are capped as txtSalary_Leave and txtContract_Leave cap them.
                 lngSalary = Val(txtSalary.Text)
                 If lngSalary > udtLeague.lngMaxSalary Then

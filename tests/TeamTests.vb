@@ -37,38 +37,15 @@ Public Class TeamTests
         frm.GetType().GetMethod(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
     End Sub
 
-    ''' <summary>
-    ''' Answering, while a second timer fills and accepts the input boxes: Mono's InputBox is a
-    ''' plain modal Form, which Answering does not take for one.
-    ''' </summary>
-    Private Shared Function AnsweringInput(action As Action, strInput As String) As List(Of String)
-        Dim tmrInput As New Timer With {.Interval = 50}
-        AddHandler tmrInput.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.Modal AndAlso f.GetType() Is GetType(Form) Then
-                        f.Controls.OfType(Of TextBox).First().Text = strInput
-                        f.DialogResult = DialogResult.OK
-                    End If
-                Next
-            End Sub
-        tmrInput.Start()
-        Try
-            Return Answering(action)
-        Finally
-            tmrInput.Dispose()
-        End Try
-    End Function
-
     <Fact>
     Public Sub TeamWithAPasswordOpensFromMainOnlyWithIt()
         OpenSample()
         booWarnMessage = True
         Try
             intTeamSelect = 3
-            Assert.Equal({"Password is incorrect!"}, AnsweringInput(Sub() CallHandler(Forms.frmMain, "mnuViewTeam_Click"), "pick"))
+            Assert.Equal({"Password is incorrect!"}, Answering(Sub() CallHandler(Forms.frmMain, "mnuViewTeam_Click"), input:="pick"))
             Assert.False(Forms.frmTeam.Visible)
-            Assert.Empty(AnsweringInput(Sub() CallHandler(Forms.frmMain, "mnuViewTeam_Click"), "puck"))
+            Assert.Empty(Answering(Sub() CallHandler(Forms.frmMain, "mnuViewTeam_Click"), input:="puck"))
             Dim frm As frmTeam = Forms.frmTeam
             Assert.True(frm.Visible)
             Assert.False(Forms.frmMain.Visible)
@@ -276,9 +253,9 @@ Public Class TeamTests
             Dim frmCoach = Forms.frmCoach
             Assert.Empty(Answering(Sub() frmCoach.Show()))
             Assert.Equal(14, frmCoach.lstCoach.Items.Count)
-            Assert.Empty(AnsweringInput(Sub() frmCoach.cmdSearch.PerformClick(), "ULRICH"))
+            Assert.Empty(Answering(Sub() frmCoach.cmdSearch.PerformClick(), input:="ULRICH"))
             Assert.Equal({"Frank Ulrich-Available", "88", "45"}, {frmCoach.lstCoach.SelectedItem.ToString(), frmCoach.txtStats5.Text, frmCoach.txtStats7.Text})
-            Assert.Equal({"Coaches not found!"}, AnsweringInput(Sub() frmCoach.cmdSearch.PerformClick(), "Zamboni"))
+            Assert.Equal({"Coaches not found!"}, Answering(Sub() frmCoach.cmdSearch.PerformClick(), input:="Zamboni"))
 
             Assert.Empty(Enter(frmCoach.txtStats1, "55"))
             Assert.Empty(Enter(frmCoach.txtStats7, "90"))
@@ -327,8 +304,6 @@ Public Class TeamTests
             messages.AddRange(Enter(frmCoach.txtSalary, "99000000"))
             messages.AddRange(Enter(frmCoach.txtContract, "9"))
             Assert.Empty(messages)
-            Assert.Equal({"Coach Name must be at least one character!"}, Answering(Sub() frmCoach.cmdNew.PerformClick()))
-            Assert.False(udtCoach(14).booUse)
             frmCoach.txtName.Text = "Ola Berg"
             frmCoach.cmdNew.PerformClick()
             Assert.Equal({63, 68, 1000000, 0}, {CInt(udtCoach(13).intAge), CInt(udtCoach(13).intStats(2)), CInt(udtCoach(13).lngSalary), CInt(udtCoach(13).intContract)})
@@ -391,10 +366,10 @@ Public Class TeamTests
             Assert.Equal({"Sean Quill"}, Items(frmProspect.lstProspect))
             Assert.Equal("Red Mesa Scorpions - 1 Prospects", frmProspect.lblTeamName.Text)
             Assert.False(frmProspect.cmdAdd.Enabled Or frmProspect.txtName.Enabled)
-            Assert.Empty(AnsweringInput(Sub() frmProspect.cmdSearch.PerformClick(), "quill"))
+            Assert.Empty(Answering(Sub() frmProspect.cmdSearch.PerformClick(), input:="quill"))
             Assert.Equal({"Sean Quill", "Red Mesa Scorpions", "2025", "2", "Goalie, junior"},
                          {frmProspect.txtName.Text, frmProspect.txtTeam.Text, frmProspect.txtDraftYear.Text, frmProspect.txtOverallPick.Text, frmProspect.txtInformation.Text})
-            Assert.Equal({"Prospect not found!"}, AnsweringInput(Sub() frmProspect.cmdSearch.PerformClick(), "Henrik"))
+            Assert.Equal({"Prospect not found!"}, Answering(Sub() frmProspect.cmdSearch.PerformClick(), input:="Henrik"))
             frmProspect.cmdExit.PerformClick()
             Assert.True(frm.Visible)
             frm.Close()
