@@ -621,5 +621,107 @@ NextGoaler:
         ResignPlayerAutomatic(intPlayerSelect, 0, True, False, False)
     End Sub
     Sub ShowStats()
+        Try
+            ' Shows the picked player's ratings, age and status, then points intNumber at his
+            ' offer: the slot LoadOffer brought in for him, or the next one opened for this team.
+            Dim lblStat() As Label = getControlArray(Me, "lblStat", "")
+            Dim lblStatLabel() As Label = getControlArray(Me, "lblStatLabel", "")
+            Dim intStat As Short
+            Dim intLast As Short
+            Dim intRow As Short = 1
+            Dim intAge As Short
+            Dim intTeam As Short
+            If udtLeague.booFullRating = True Then intRow = 0
+
+            For intStat = 1 To 18
+                lblStat(intStat).Visible = False
+                lblStatLabel(intStat).Visible = False
+            Next
+            If intPlayerSelect > 0 And intPlayerSelect <= 10000 Then
+                intLast = ConIntPlayerStat
+                For intStat = 1 To intLast
+                    lblStatLabel(intStat).Text = strPlayerStat(intRow, intStat)
+                    lblStat(intStat).Text = CInt(udtPlayer(intPlayerSelect).intStats(intStat))
+                Next
+                lblStatLabel(intLast + 1).Text = strPlayerStat(intRow, intLast + 1)
+                intAge = AgeFromDate(udtPlayer(intPlayerSelect).intAgeDate)
+                intTeam = udtPlayer(intPlayerSelect).intTeam
+            ElseIf intPlayerSelect > 10000 And intPlayerSelect <= 11000 Then
+                intLast = ConIntGoalerStat
+                For intStat = 1 To intLast
+                    lblStatLabel(intStat).Text = strGoalerStat(intRow, intStat)
+                    lblStat(intStat).Text = CInt(udtGoaler(intPlayerSelect - 10000).intStats(intStat))
+                Next
+                lblStatLabel(intLast + 1).Text = strGoalerStat(intRow, intLast + 1)
+                intAge = AgeFromDate(udtGoaler(intPlayerSelect - 10000).intAgeDate)
+                intTeam = udtGoaler(intPlayerSelect - 10000).intTeam
+            Else
+                GeneralError()
+                Exit Sub
+            End If
+            ' The last label after the ratings is the overall, shown only when the league allows it.
+            lblStat(intLast + 1).Text = Overall(intPlayerSelect)
+            If udtLeague.booShowOverall = True Then intLast = intLast + 1
+            For intStat = 1 To intLast
+                lblStat(intStat).Visible = True
+                lblStatLabel(intStat).Visible = True
+            Next
+
+            lblAge.Text = "Age : " & intAge
+            ' The same ELC, RFA and UFA rule as the player list: a player without a team is UFA.
+            If intTeam <> 0 And intAge < udtLeague.intRFAAge Then
+                lblStatus.Text = "Status : ELC"
+            ElseIf intTeam <> 0 And intAge < udtLeague.intUFAAge Then
+                lblStatus.Text = "Status : RFA"
+            Else
+                lblStatus.Text = "Status : UFA"
+            End If
+
+            intNumber = 0
+            For intStat = 1 To intCount
+                If udtFreeAgents(intStat).booUse = True And udtFreeAgents(intStat).intPlayerNumber = intPlayerSelect Then
+                    intNumber = intStat
+                    Exit For
+                End If
+            Next
+            If intNumber = 0 Then
+                ' A new offer starts from the player's current settings.
+                intCount += 1
+                intNumber = intCount
+                udtFreeAgents(intNumber).booUse = True
+                udtFreeAgents(intNumber).intPlayerNumber = intPlayerSelect
+                udtFreeAgents(intNumber).intTeam = intTeamSelect
+                If intPlayerSelect <= 10000 Then
+                    udtFreeAgents(intNumber).booCanPlayPro = udtPlayer(intPlayerSelect).booCanPlayPro
+                    udtFreeAgents(intNumber).booCanPlayFarm = udtPlayer(intPlayerSelect).booCanPlayFarm
+                    udtFreeAgents(intNumber).booNoTrade = udtPlayer(intPlayerSelect).booNoTrade
+                    udtFreeAgents(intNumber).booProSalaryinFarm = udtPlayer(intPlayerSelect).booProSalaryinFarm
+                Else
+                    udtFreeAgents(intNumber).booCanPlayPro = udtGoaler(intPlayerSelect - 10000).booCanPlayPro
+                    udtFreeAgents(intNumber).booCanPlayFarm = udtGoaler(intPlayerSelect - 10000).booCanPlayFarm
+                    udtFreeAgents(intNumber).booNoTrade = udtGoaler(intPlayerSelect - 10000).booNoTrade
+                    udtFreeAgents(intNumber).booProSalaryinFarm = udtGoaler(intPlayerSelect - 10000).booProSalaryinFarm
+                End If
+            End If
+
+            txtOffer.Text = udtFreeAgents(intNumber).lngOffer
+            txtDuration.Text = udtFreeAgents(intNumber).intDuration
+            txtBonus.Text = udtFreeAgents(intNumber).lngBonus
+            txtComment.Text = udtFreeAgents(intNumber).strComment
+            chkCanPlayPro.Checked = udtFreeAgents(intNumber).booCanPlayPro
+            chkCanPlayFarm.Checked = udtFreeAgents(intNumber).booCanPlayFarm
+            chkNoTrade.Checked = udtFreeAgents(intNumber).booNoTrade
+            chkProSalaryInFarm.Checked = udtFreeAgents(intNumber).booProSalaryinFarm
+            txtOffer.Enabled = True
+            txtDuration.Enabled = True
+            txtBonus.Enabled = True
+            txtComment.Enabled = True
+            chkCanPlayPro.Enabled = True
+            chkCanPlayFarm.Enabled = True
+            chkNoTrade.Enabled = True
+            chkProSalaryInFarm.Enabled = True
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
     End Sub
 End Class
