@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Free agents (ClientfrmFreeAgent) and draft list (ClientFrmDraft) of team 1 on the sample
 ''' league, driven through the forms' own controls and handlers.
@@ -26,7 +24,7 @@ Public Class FreeAgentDraftTests
 
     ''' <summary>Runs a private handler of the form, as its control's event does.</summary>
     Private Shared Sub Raise(frm As Form, strHandler As String)
-        frm.GetType().GetMethod(strHandler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
+        frm.GetType().GetMethod(strHandler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
     End Sub
 
     ''' <summary>Types into a box and leaves it.</summary>
@@ -37,11 +35,11 @@ Public Class FreeAgentDraftTests
 
     ''' <summary>A user's click: a check box flips, then its Click event runs.</summary>
     Private Shared Sub Click(ctl As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
     End Sub
 
     Private Shared Sub DoubleClick(ctl As Control)
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
     End Sub
 
     Private Shared Function OpenFreeAgents() As ClientfrmFreeAgent
