@@ -446,8 +446,17 @@ Partial Public Class frmLines
 
 #End Region
 
-    Sub lblForward(intLine As Short, intPosition As Short)
-    End Sub
+    ''' <summary>
+    ''' Load blanked the names of udtPlayer(0) and udtGoaler(0), the records that stand for no
+    ''' player, for the Remove entries and the empty slots of this form; the other forms get their
+    ''' name back.
+    ''' </summary>
     Sub LoadUnknowPlayers()
+        Try
+            udtPlayer(0).strName = "Unknown"
+            udtGoaler(0).strName = "Unknown"
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
     End Sub
 End Class

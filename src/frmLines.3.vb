@@ -8,7 +8,7 @@ Partial Public Class frmLines
 	Private Sub cmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
 		Me.Close()
 	End Sub
-	Private Sub frmLines_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+	Private Sub frmLines_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Try
 			' Only pro lines for day 1 are checked on close.
 			If intDay = 1 And intFormOpening = 0 Then
@@ -22,7 +22,7 @@ Partial Public Class frmLines
 			CatchError(ex)
 		End Try
 	End Sub
-	Private Sub frmLines_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmLines_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Dim intMax As Integer
 		Try
 			' Centres the form on the primary monitor; a 1920 wide screen and an 800 wide form
@@ -75,6 +75,7 @@ Partial Public Class frmLines
 			End If
 			intDay = 1
 			vscDay.Value = 1
+			booTemp = False
 			intMax = HowManyGameLeft(intTeamSelect, booPro)
 			' Copying lines to other days is not possible when days in a row are disabled or no
 			' game is left.
@@ -248,6 +249,58 @@ Partial Public Class frmLines
 	End Sub
 	Private Sub chkPosition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPosition4.Click, chkPosition3.Click, chkPosition2.Click, chkPosition1.Click, chkPosition5.Click
 		ShowPlayer()
+	End Sub
+	''' <summary>
+	''' The picked entry becomes intPlayerSelect, which a slot label then takes. A skater or goalie
+	''' shows his ratings (the league's full or reduced set), then his Overall where the league shows
+	''' it, his condition and the slots he already plays this day; the Remove entries (0 and 10000)
+	''' show none of these.
+	''' </summary>
+	Private Sub lstPlayer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstPlayer.SelectedIndexChanged
+		Dim lblStat() As Label
+		Dim lblStatLabel() As Label
+		Dim i As Short
+		Dim intLast As Short
+		Dim intRow As Short
+		Try
+			If lstPlayer.SelectedItem Is Nothing Then Exit Sub
+			intPlayerSelect = CType(lstPlayer.SelectedItem, ListBoxClass).intNumber
+			lblStat = ControlArrayUtils.getControlArray(Me, "lblStat", "")
+			lblStatLabel = ControlArrayUtils.getControlArray(Me, "lblStatLabel", "")
+			If udtLeague.booFullRating Then intRow = 0 Else intRow = 1
+			' intLast is the last rating shown; the Overall takes the next label.
+			If intPlayerSelect > 0 And intPlayerSelect < 10000 Then
+				intLast = ConIntPlayerStat
+			ElseIf intPlayerSelect > 10000 Then
+				intLast = ConIntGoalerStat
+			Else
+				intLast = -1
+			End If
+			For i = 1 To 18
+				lblStat(i).Visible = i <= intLast Or (i = intLast + 1 And udtLeague.booShowOverall)
+				lblStatLabel(i).Visible = lblStat(i).Visible
+				If lblStat(i).Visible = False Then Continue For
+				If intPlayerSelect < 10000 Then lblStatLabel(i).Text = strPlayerStat(intRow, i) Else lblStatLabel(i).Text = strGoalerStat(intRow, i)
+				If i > intLast Then
+					lblStat(i).Text = Overall(intPlayerSelect)
+				ElseIf intPlayerSelect < 10000 Then
+					lblStat(i).Text = CShort(udtPlayer(intPlayerSelect).intStats(i))
+				Else
+					lblStat(i).Text = CShort(udtGoaler(intPlayerSelect - 10000).intStats(i))
+				End If
+			Next i
+			lblConditionLabel.Visible = intLast > 0
+			lblCondition.Visible = intLast > 0
+			lblPlaying.Text = ""
+			If intPlayerSelect > 10000 Then
+				lblCondition.Text = CShort(udtGoaler(intPlayerSelect - 10000).sngCondition)
+			ElseIf intPlayerSelect > 0 Then
+				lblCondition.Text = CShort(udtPlayer(intPlayerSelect).sngCondition)
+				lblPlaying.Text = PlayOnLineString(intTeamSelect, intPlayerSelect, intDay, booPro)
+			End If
+		Catch ex As Exception
+			CatchError(ex)
+		End Try
 	End Sub
 	Private Sub vscDay_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles vscDay.ValueChanged
 		Try

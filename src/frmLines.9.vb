@@ -187,6 +187,25 @@ Partial Public Class frmLines
   End Sub
 
   ''' <summary>
+  ''' Puts the selected player into intNormalTrio at line intLine, position intPosition (1 C, 2 LW,
+  ''' 3 RW), shows the name, and then runs Check(), as lblDefense does for the pairs.
+  ''' </summary>
+  Sub lblForward(intLine As Short, intPosition As Short)
+    Try
+      If intPlayerSelect >= 0 And intPlayerSelect < 10000 Then
+        Dim lblForwardC As Label() = ControlArrayUtils.getControlArrayTab(TabPage0, "lblForwardC", "")
+        Dim lblForwardLW As Label() = ControlArrayUtils.getControlArrayTab(TabPage0, "lblForwardLW", "")
+        Dim lblForwardRW As Label() = ControlArrayUtils.getControlArrayTab(TabPage0, "lblForwardRW", "")
+        If booPro = True Then udtTeam(intTeamSelect).udtLine(intDay).intNormalTrio(intLine, intPosition) = intPlayerSelect Else udtTeam(intTeamSelect).udtFarm.udtLine(intDay).intNormalTrio(intLine, intPosition) = intPlayerSelect
+        If intPosition = 1 Then lblForwardC(intLine).Text = udtPlayer(intPlayerSelect).strName : Else If intPosition = 2 Then lblForwardLW(intLine).Text = udtPlayer(intPlayerSelect).strName : Else If intPosition = 3 Then lblForwardRW(intLine).Text = udtPlayer(intPlayerSelect).strName : Else GeneralError()
+        Check()
+      End If
+    Catch ex As Exception
+      CatchError(ex)
+    End Try
+  End Sub
+
+  ''' <summary>
   ''' Puts the selected player into intNormalDuo at pair Number, position Position (1 or 2), shows
   ''' the name, and then runs Check().
   ''' </summary>

@@ -25,9 +25,11 @@ Partial Public Class frmLines
     ''' </summary>
     Dim intDay As Short
     ''' <summary>
-    ''' Both flags are Private to this class, shared by all its partial parts, and start as
-    ''' False until some code sets them.
+    ''' Both flags are Private to this class and shared by all its partial parts. booPro starts as
+    ''' False until Load sets it; booTemp starts as True, so that the day bar does nothing while the
+    ''' form is built and loaded (Mono raises its ValueChanged when the designer sets Minimum), and
+    ''' Load clears it once the day is set.
     ''' </summary>
     Dim booPro As Boolean
-    Dim booTemp As Boolean
+    Dim booTemp As Boolean = True
 End Class
