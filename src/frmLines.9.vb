@@ -190,7 +190,7 @@ Partial Public Class frmLines
   ''' Puts the selected player into intNormalTrio at line intLine, position intPosition (1 C, 2 LW,
   ''' 3 RW), shows the name, and then runs Check(), as lblDefense does for the pairs.
   ''' </summary>
-  Sub lblForward(intLine As Short, intPosition As Short)
+  Private Sub lblForward(intLine As Short, intPosition As Short)
     Try
       If intPlayerSelect >= 0 And intPlayerSelect < 10000 Then
         Dim lblForwardC As Label() = ControlArrayUtils.getControlArrayTab(TabPage0, "lblForwardC", "")

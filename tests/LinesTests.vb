@@ -58,7 +58,10 @@ Public Class LinesTests
         objForm.lstPlayer.SelectedItem = objForm.lstPlayer.Items.Cast(Of ListBoxClass).Single(Function(l) l.intNumber = intNumber)
     End Sub
 
-    ''' <summary>Team 1's players of that status on day 1 (and position), best Overall first; goalies as 10000 + index.</summary>
+    ''' <summary>
+    ''' Team 1's players of that status on day 1, best Overall first: intPosition 1 to 4 the skaters
+    ''' of that position, 5 the goalies (as 10000 + index), 0 all of them.
+    ''' </summary>
     Private Function Dressed(intStatus As Short, intPosition As Short) As List(Of Short)
         Dim lstNumber As New List(Of Short)
         For i As Short = 1 To 10000
@@ -230,6 +233,8 @@ Public Class LinesTests
             Assert.Equal({"Are you sure you want to copy the lines from day 1 to day 3?"}, messages)
             Assert.Equal(Values(udtTeam(1).udtLine(1)), Values(udtTeam(1).udtLine(3)))
             Assert.NotEqual(Values(udtTeam(1).udtLine(1)), Values(udtTeam(1).udtLine(2)))
+            udtTeam(1).udtLine(1).intNormalTrio(1, 1) = 0
+            Assert.NotEqual(0, udtTeam(1).udtLine(3).intNormalTrio(1, 1))
             Answering(Sub() objForm.cmdCopyAll.PerformClick(), DialogResult.Yes)
             For intDay As Short = 2 To 10
                 Assert.Equal(Values(udtTeam(1).udtLine(1)), Values(udtTeam(1).udtLine(intDay)))
@@ -301,6 +306,13 @@ Public Class LinesTests
             Assert.Equal(Dressed(3, 1)(0), .intNormalTrio(1, 1))
             Assert.Equal(5, .intPPTrioPlan(1, 1) + .intPPTrioPlan(1, 2) + .intPPTrioPlan(1, 3))
         End With
+        ' With one fit goalie the backup slot stays empty, and the GM is told.
+        udtGoaler(Dressed(3, 5)(0) - 10000).sngCondition = 50
+        booWarnMessage = True
+        Dim messages = Answering(Sub() AutoLines(1, True, 1), DialogResult.OK)
+        booWarnMessage = False
+        Assert.Equal({"There are not enough players who can play on day 1 to fill every slot of the lines."}, messages)
+        Assert.Equal(0, udtTeam(1).udtLine(1).intBackUpGoaler)
     End Sub
 
     <Fact>
@@ -318,6 +330,14 @@ Public Class LinesTests
             Assert.DoesNotContain(intDefense, {.intPPTrio(2, 1), .intPPTrio(2, 2), .intPPTrio(2, 3), .intPPDuo(2, 1)})
         End With
         Assert.True(CheckLines(1, False, 1))
+        udtLeague.booFullFarm = True
+        Dim intFarmCenter As Short = Dressed(1, 1)(0)
+        WipeLines(1, 1, False, True, False)
+        udtTeam(1).udtFarm.udtLine(1).intNormalTrio(4, 1) = intFarmCenter
+        AutoLinesFarmFullLinesPartial(1, False, 1)
+        Assert.Equal(intFarmCenter, udtTeam(1).udtFarm.udtLine(1).intNormalTrio(4, 1))
+        Assert.NotEqual(intFarmCenter, udtTeam(1).udtFarm.udtLine(1).intNormalTrio(1, 1))
+        Assert.True(CheckLinesFarm(1, False, 1))
     End Sub
 
     <Fact>
