@@ -31,29 +31,6 @@ Public Class LinesTests
         GetType(Control).GetMethod("OnLeave", Flags).Invoke(objControl, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>
-    ''' Runs the action while a timer types strInput into the InputBox it shows and accepts it (this
-    ''' Visual Basic runtime builds its InputBox as a plain modal Form).
-    ''' </summary>
-    Private Sub Typing(action As Action, strInput As String)
-        Dim tmrInput As New Timer With {.Interval = 50}
-        AddHandler tmrInput.Tick,
-            Sub()
-                For Each objForm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.GetType() Is GetType(Form)).ToList()
-                    For Each objText In objForm.Controls.OfType(Of TextBox)
-                        objText.Text = strInput
-                    Next
-                    objForm.DialogResult = DialogResult.OK
-                Next
-            End Sub
-        tmrInput.Start()
-        Try
-            action()
-        Finally
-            tmrInput.Dispose()
-        End Try
-    End Sub
-
     Private Sub Pick(objForm As frmLines, intNumber As Short)
         objForm.lstPlayer.SelectedItem = objForm.lstPlayer.Items.Cast(Of ListBoxClass).Single(Function(l) l.intNumber = intNumber)
     End Sub
@@ -229,7 +206,7 @@ Public Class LinesTests
         Try
             Dim objForm = OpenLines(True)
             objForm.cmdAutoLines.PerformClick()
-            Dim messages = Answering(Sub() Typing(Sub() objForm.cmdCopy.PerformClick(), "3"), DialogResult.Yes)
+            Dim messages = Answering(Sub() objForm.cmdCopy.PerformClick(), DialogResult.Yes, "3")
             Assert.Equal({"Are you sure you want to copy the lines from day 1 to day 3?"}, messages)
             Assert.Equal(Values(udtTeam(1).udtLine(1)), Values(udtTeam(1).udtLine(3)))
             Assert.NotEqual(Values(udtTeam(1).udtLine(1)), Values(udtTeam(1).udtLine(2)))
