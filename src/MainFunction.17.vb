@@ -3,34 +3,21 @@ Partial Module MainFunction
         Try
             Dim i As Short
             Dim x As Short
+            Dim objPlayer As Object
             ' Skaters keep their number in udtPlayerStatus; goalies come after them, goalie 1 at ConIntMaxPlayer + 1.
-            For i = 1 To ConIntMaxPlayer
+            For i = 1 To ConIntMaxPlayer + ConIntMaxGoaler
+                If i <= ConIntMaxPlayer Then objPlayer = udtPlayer(i) Else objPlayer = udtGoaler(i - ConIntMaxPlayer)
                 With udtPlayerStatus(i)
-                    .booUse = udtPlayer(i).booUse And udtPlayer(i).intTeam = intTeam
+                    .booUse = objPlayer.booUse And objPlayer.intTeam = intTeam
                     If .booUse Then
                         For x = 0 To 10
-                            .intStatus(x) = udtPlayer(i).intStatus(x)
+                            .intStatus(x) = objPlayer.intStatus(x)
                         Next x
-                        .intJersey = udtPlayer(i).intJersey
-                        .booProtected = udtPlayer(i).booProtected
-                        .booAvailableforTrade = udtPlayer(i).booAvailableforTrade
-                        .booAutoRosterCanPlayPro = udtPlayer(i).booAutoRosterCanPlayPro
-                        .booAutoRosterCanPlayFarm = udtPlayer(i).booAutoRosterCanPlayFarm
-                    End If
-                End With
-            Next i
-            For i = 1 To ConIntMaxGoaler
-                With udtPlayerStatus(i + ConIntMaxPlayer)
-                    .booUse = udtGoaler(i).booUse And udtGoaler(i).intTeam = intTeam
-                    If .booUse Then
-                        For x = 0 To 10
-                            .intStatus(x) = udtGoaler(i).intStatus(x)
-                        Next x
-                        .intJersey = udtGoaler(i).intJersey
-                        .booProtected = udtGoaler(i).booProtected
-                        .booAvailableforTrade = udtGoaler(i).booAvailableforTrade
-                        .booAutoRosterCanPlayPro = udtGoaler(i).booAutoRosterCanPlayPro
-                        .booAutoRosterCanPlayFarm = udtGoaler(i).booAutoRosterCanPlayFarm
+                        .intJersey = objPlayer.intJersey
+                        .booProtected = objPlayer.booProtected
+                        .booAvailableforTrade = objPlayer.booAvailableforTrade
+                        .booAutoRosterCanPlayPro = objPlayer.booAutoRosterCanPlayPro
+                        .booAutoRosterCanPlayFarm = objPlayer.booAutoRosterCanPlayFarm
                     End If
                 End With
             Next i
@@ -96,32 +83,18 @@ Partial Module MainFunction
             udtTeam(intTeam) = udtFileTeam
             Dim i As Short
             Dim x As Short
-            For i = 1 To ConIntMaxPlayer
-                If udtFilePlayerStatus(i).booUse And udtPlayer(i).booUse And udtPlayer(i).intTeam = intTeam Then
-                    With udtPlayer(i)
-                        For x = 0 To 10
-                            .intStatus(x) = udtFilePlayerStatus(i)(x)
-                        Next x
-                        .intJersey = udtFilePlayerStatus(i).intJersey
-                        .booProtected = udtFilePlayerStatus(i).booProtected
-                        .booAvailableforTrade = udtFilePlayerStatus(i).booAvailableforTrade
-                        .booAutoRosterCanPlayPro = udtFilePlayerStatus(i).booAutoRosterCanPlayPro
-                        .booAutoRosterCanPlayFarm = udtFilePlayerStatus(i).booAutoRosterCanPlayFarm
-                    End With
-                End If
-            Next i
-            For i = 1 To ConIntMaxGoaler
-                If udtFilePlayerStatus(i + ConIntMaxPlayer).booUse And udtGoaler(i).booUse And udtGoaler(i).intTeam = intTeam Then
-                    With udtGoaler(i)
-                        For x = 0 To 10
-                            .intStatus(x) = udtFilePlayerStatus(i + ConIntMaxPlayer)(x)
-                        Next x
-                        .intJersey = udtFilePlayerStatus(i + ConIntMaxPlayer).intJersey
-                        .booProtected = udtFilePlayerStatus(i + ConIntMaxPlayer).booProtected
-                        .booAvailableforTrade = udtFilePlayerStatus(i + ConIntMaxPlayer).booAvailableforTrade
-                        .booAutoRosterCanPlayPro = udtFilePlayerStatus(i + ConIntMaxPlayer).booAutoRosterCanPlayPro
-                        .booAutoRosterCanPlayFarm = udtFilePlayerStatus(i + ConIntMaxPlayer).booAutoRosterCanPlayFarm
-                    End With
+            Dim objPlayer As Object
+            For i = 1 To ConIntMaxPlayer + ConIntMaxGoaler
+                If i <= ConIntMaxPlayer Then objPlayer = udtPlayer(i) Else objPlayer = udtGoaler(i - ConIntMaxPlayer)
+                If udtFilePlayerStatus(i).booUse And objPlayer.booUse And objPlayer.intTeam = intTeam Then
+                    For x = 0 To 10
+                        objPlayer.intStatus(x) = udtFilePlayerStatus(i)(x)
+                    Next x
+                    objPlayer.intJersey = udtFilePlayerStatus(i).intJersey
+                    objPlayer.booProtected = udtFilePlayerStatus(i).booProtected
+                    objPlayer.booAvailableforTrade = udtFilePlayerStatus(i).booAvailableforTrade
+                    objPlayer.booAutoRosterCanPlayPro = udtFilePlayerStatus(i).booAutoRosterCanPlayPro
+                    objPlayer.booAutoRosterCanPlayFarm = udtFilePlayerStatus(i).booAutoRosterCanPlayFarm
                 End If
             Next i
 
