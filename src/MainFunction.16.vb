@@ -235,7 +235,7 @@ Partial Module MainFunction
     ''' <summary>
     ''' Fills every empty slot of the day's pro (booPro) or farm line of intTeam with the players
     ''' dressed that day (status 3 pro, 1 farm) who are fit enough and not suspended for it, best
-    ''' Overall first and a player of the slot's position before another (see AutoLinesPick). A
+    ''' Overall first and a player of the slot's position before another (see AutoLinesSlot). A
     ''' player goes only once in a unit, and in the lines 1 to 3 (or 1 and 2) and special-team units
     ''' 1 and 2 that the league keeps apart; the overtime forwards go as far as the league's minimum.
     ''' booVerbose tells when some slot was left empty for want of players.
@@ -244,95 +244,94 @@ Partial Module MainFunction
         Try
             Dim udtLine As TypeLine
             Dim intStatus As Short
-            Dim lstSkater As New List(Of Short)
-            Dim lstGoaler As New List(Of Short)
-            ' The players already placed, by group (all the units of one kind) and by unit.
-            Dim dicList As New Dictionary(Of String, List(Of Short))
+            ' From index 1: the fit players, best Overall first (the lower number between equals),
+            ' their count at 0; the players placed, as "group:player" and "unit:player".
+            Dim intSkater(10000) As Short, intSkaterKey(10000) As Integer
+            Dim intGoaler(1000) As Short, intGoalerKey(1000) As Integer
+            Dim strPlaced(0) As String
             Dim intStep As Short, i As Short, j As Short
             Dim strUnit As String
-            Dim intBlock As Short = If(udtLeague.booBlockPlayerFromPlayingLines123, 3, If(udtLeague.booBlockPlayerFromPlayingLines12, 2, 1))
             If booPro Then udtLine = udtTeam(intTeam).udtLine(intDay) : intStatus = 3 Else udtLine = udtTeam(intTeam).udtFarm.udtLine(intDay) : intStatus = 1
             For i = 1 To 10000
                 With udtPlayer(i)
-                    If .booUse And .intTeam = intTeam And .intStatus(intDay) = intStatus And .sngCondition + sngLowestRecoveryRate * (intDay - 1) >= 95 And .intSuspension < intDay Then lstSkater.Add(i)
+                    If .booUse And .intTeam = intTeam And .intStatus(intDay) = intStatus And .sngCondition + sngLowestRecoveryRate * (intDay - 1) >= 95 And .intSuspension < intDay Then intSkater(0) += 1 : intSkater(intSkater(0)) = i : intSkaterKey(intSkater(0)) = i - Overall(i) * 20000
                 End With
                 If i > 1000 Then Continue For
                 With udtGoaler(i)
-                    If .booUse And .intTeam = intTeam And .intStatus(intDay) = intStatus And .sngCondition + sngLowestRecoveryRate * (intDay - 1) >= 95 And .intSuspension < intDay Then lstGoaler.Add(i)
+                    If .booUse And .intTeam = intTeam And .intStatus(intDay) = intStatus And .sngCondition + sngLowestRecoveryRate * (intDay - 1) >= 95 And .intSuspension < intDay Then intGoaler(0) += 1 : intGoaler(intGoaler(0)) = i : intGoalerKey(intGoaler(0)) = i - Overall(CShort(i + 10000)) * 20000
                 End With
             Next i
-            lstSkater = lstSkater.OrderByDescending(Function(intPlayer) Overall(intPlayer)).ToList()
-            lstGoaler = lstGoaler.OrderByDescending(Function(intGoaler) Overall(CShort(intGoaler + 10000))).ToList()
+            Array.Sort(intSkaterKey, intSkater, 1, intSkater(0))
+            Array.Sort(intGoalerKey, intGoaler, 1, intGoaler(0))
             ' Step 1 notes the players the lines already hold, so that step 2, which fills the
             ' empty slots, does not put them twice.
             For intStep = 1 To 2
                 With udtLine
                     For i = 1 To 4
-                        strUnit = "Line" & If(i <= intBlock, 1, i)
+                        If (i <= 2 And udtLeague.booBlockPlayerFromPlayingLines12) Or (i <= 3 And udtLeague.booBlockPlayerFromPlayingLines123) Then strUnit = "Line1" Else strUnit = "Line" & i
                         For j = 1 To 3
-                            AutoLinesSlot(intStep, .intNormalTrio(i, j), lstSkater, j, dicList, "Line", strUnit)
+                            AutoLinesSlot(intStep, .intNormalTrio(i, j), intSkater, j, strPlaced, "Line", strUnit)
                         Next j
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .intNormalDuo(i, j), lstSkater, 4, dicList, "Line", strUnit)
+                            AutoLinesSlot(intStep, .intNormalDuo(i, j), intSkater, 4, strPlaced, "Line", strUnit)
                         Next j
                     Next i
                     For i = 1 To 2
-                        strUnit = CStr(If(udtLeague.booBlockPlayerFromPlayingLines1inPPPK, 1, i))
+                        If udtLeague.booBlockPlayerFromPlayingLines1inPPPK Then strUnit = "1" Else strUnit = CStr(i)
                         For j = 1 To 3
-                            AutoLinesSlot(intStep, .intPPTrio(i, j), lstSkater, j, dicList, "PP", "PP" & strUnit)
+                            AutoLinesSlot(intStep, .intPPTrio(i, j), intSkater, j, strPlaced, "PP", "PP" & strUnit)
                         Next j
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .intPPDuo(i, j), lstSkater, 4, dicList, "PP", "PP" & strUnit)
+                            AutoLinesSlot(intStep, .intPPDuo(i, j), intSkater, 4, strPlaced, "PP", "PP" & strUnit)
                         Next j
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .intPKTrio(i, j), lstSkater, 5, dicList, "PK", "PK" & strUnit)
+                            AutoLinesSlot(intStep, .intPKTrio(i, j), intSkater, 5, strPlaced, "PK", "PK" & strUnit)
                         Next j
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .intPKDuo(i, j), lstSkater, 4, dicList, "PK", "PK" & strUnit)
+                            AutoLinesSlot(intStep, .intPKDuo(i, j), intSkater, 4, strPlaced, "PK", "PK" & strUnit)
                         Next j
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .int44Trio(i, j), lstSkater, 5, dicList, "44", "44" & strUnit)
+                            AutoLinesSlot(intStep, .int44Trio(i, j), intSkater, 5, strPlaced, "44", "44" & strUnit)
                         Next j
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .int44Duo(i, j), lstSkater, 4, dicList, "44", "44" & strUnit)
+                            AutoLinesSlot(intStep, .int44Duo(i, j), intSkater, 4, strPlaced, "44", "44" & strUnit)
                         Next j
-                        AutoLinesSlot(intStep, .intPK3Trio(i, 1), lstSkater, 5, dicList, "PK3", "PK3" & strUnit)
+                        AutoLinesSlot(intStep, .intPK3Trio(i, 1), intSkater, 5, strPlaced, "PK3", "PK3" & strUnit)
                         For j = 1 To 2
-                            AutoLinesSlot(intStep, .intPK3Duo(i, j), lstSkater, 4, dicList, "PK3", "PK3" & strUnit)
+                            AutoLinesSlot(intStep, .intPK3Duo(i, j), intSkater, 4, strPlaced, "PK3", "PK3" & strUnit)
                         Next j
                     Next i
                     For j = 1 To 3
-                        AutoLinesSlot(intStep, .intLastMinOffTrio(j), lstSkater, j, dicList, "LastMinOff", "LastMinOff")
+                        AutoLinesSlot(intStep, .intLastMinOffTrio(j), intSkater, j, strPlaced, "LastMinOff", "LastMinOff")
                     Next j
                     For j = 1 To 2
-                        AutoLinesSlot(intStep, .intLastMinOffDuo(j), lstSkater, 4, dicList, "LastMinOff", "LastMinOff")
+                        AutoLinesSlot(intStep, .intLastMinOffDuo(j), intSkater, 4, strPlaced, "LastMinOff", "LastMinOff")
                     Next j
                     For j = 1 To 3
-                        AutoLinesSlot(intStep, .intLastMinDefTrio(j), lstSkater, j, dicList, "LastMinDef", "LastMinDef")
+                        AutoLinesSlot(intStep, .intLastMinDefTrio(j), intSkater, j, strPlaced, "LastMinDef", "LastMinDef")
                     Next j
                     For j = 1 To 2
-                        AutoLinesSlot(intStep, .intLastMinDefDuo(j), lstSkater, 4, dicList, "LastMinDef", "LastMinDef")
+                        AutoLinesSlot(intStep, .intLastMinDefDuo(j), intSkater, 4, strPlaced, "LastMinDef", "LastMinDef")
                     Next j
-                    ' The checks keep apart extra forwards 1 to 3 and 4 to 5, extra defense 1 to 3
+                    ' The units keep apart extra forwards 1 to 3 and 4 to 5, extra defense 1 to 3
                     ' and 0 with 5, and the five penalty shooters.
                     For i = 0 To 5
-                        AutoLinesSlot(intStep, .intExtraForward(i), lstSkater, 5, dicList, "ExtraForward", "ExtraForward" & If(i = 0, 0, If(i <= 3, 1, 4)))
-                        AutoLinesSlot(intStep, .intExtraDefense(i), lstSkater, 4, dicList, "ExtraDefense", "ExtraDefense" & If(i = 0 Or i = 5, 0, If(i <= 3, 1, 4)))
-                        If i > 0 Then AutoLinesSlot(intStep, .intPenaltyShot(i), lstSkater, 0, dicList, "PenaltyShot", "PenaltyShot")
+                        AutoLinesSlot(intStep, .intExtraForward(i), intSkater, 5, strPlaced, "ExtraForward", "ExtraForward" & Mid("011144", i + 1, 1))
+                        AutoLinesSlot(intStep, .intExtraDefense(i), intSkater, 4, strPlaced, "ExtraDefense", "ExtraDefense" & Mid("011140", i + 1, 1))
+                        If i > 0 Then AutoLinesSlot(intStep, .intPenaltyShot(i), intSkater, 0, strPlaced, "PenaltyShot", "PenaltyShot")
                     Next i
                     If (booPro And udtLeague.booProCustomOTLines) Or (Not booPro And udtLeague.booFarmCustomOTLines) Then
                         For i = 1 To 10
-                            If intStep = 1 Or i <= If(booPro, udtLeague.intProMinForward, udtLeague.intFarmMinForward) Then AutoLinesSlot(intStep, .intOTForward(i), lstSkater, 5, dicList, "OTForward", "OTForward")
-                            If i <= 5 Then AutoLinesSlot(intStep, .intOTDefense(i), lstSkater, 4, dicList, "OTDefense", "OTDefense")
+                            If intStep = 1 Or (booPro And i <= udtLeague.intProMinForward) Or (Not booPro And i <= udtLeague.intFarmMinForward) Then AutoLinesSlot(intStep, .intOTForward(i), intSkater, 5, strPlaced, "OTForward", "OTForward")
+                            If i <= 5 Then AutoLinesSlot(intStep, .intOTDefense(i), intSkater, 4, strPlaced, "OTDefense", "OTDefense")
                         Next i
                     End If
-                    AutoLinesSlot(intStep, .intStartGoaler, lstGoaler, 0, dicList, "Goaler", "Goaler")
-                    AutoLinesSlot(intStep, .intBackUpGoaler, lstGoaler, 0, dicList, "Goaler", "Goaler")
-                    If If(booPro, udtLeague.intProGoalerInGame, udtLeague.intFarmGoalerInGame) <> 2 Then AutoLinesSlot(intStep, .intThirdGoaler, lstGoaler, 0, dicList, "Goaler", "Goaler")
+                    AutoLinesSlot(intStep, .intStartGoaler, intGoaler, 0, strPlaced, "Goaler", "Goaler")
+                    AutoLinesSlot(intStep, .intBackUpGoaler, intGoaler, 0, strPlaced, "Goaler", "Goaler")
+                    If (booPro And udtLeague.intProGoalerInGame <> 2) Or (Not booPro And udtLeague.intFarmGoalerInGame <> 2) Then AutoLinesSlot(intStep, .intThirdGoaler, intGoaler, 0, strPlaced, "Goaler", "Goaler")
                 End With
             Next intStep
-            ' A slot left empty in step 2 is noted as 0.
-            If booVerbose And dicList.Values.Any(Function(lstPlaced) lstPlaced.Contains(0)) Then
+            If booVerbose And strPlaced(0) <> "" Then
                 MsgE("There are not enough players who can play on day " & intDay & " to fill every slot of the lines.", MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
@@ -341,48 +340,40 @@ Partial Module MainFunction
     End Sub
 
     ''' <summary>
-    ''' One slot of AutoLinesFill. Step 1 notes the player the slot holds in the lists of its group
-    ''' and of its unit; step 2 fills an empty slot through AutoLinesPick and notes the pick (0 when
-    ''' no one was left).
+    ''' One slot of AutoLinesFill. Step 1 notes the player the slot holds in strPlaced, for its group
+    ''' and its unit; step 2 fills an empty slot and notes the pick, or sets index 0 when no one is
+    ''' left. The pick is the first player of intCandidate (best first, from index 1) not placed in
+    ''' strUnit, for a slot of intPosition: 1 C, 2 LW, 3 RW, 4 D, 5 any forward, 0 anyone (goalies
+    ''' too). It looks in turn for one of the slot's position, then of its kind (forward or defense),
+    ''' not yet placed in strGroup; then for the same in strGroup; then for anyone.
     ''' </summary>
-    Private Sub AutoLinesSlot(intStep As Short, ByRef intSlot As Short, lstCandidate As List(Of Short), intPosition As Short, dicList As Dictionary(Of String, List(Of Short)), strGroup As String, strUnit As String)
-        If Not dicList.ContainsKey(strGroup) Then dicList.Add(strGroup, New List(Of Short))
-        If Not dicList.ContainsKey(strUnit) Then dicList.Add(strUnit, New List(Of Short))
-        If intStep = 1 And intSlot = 0 Then Exit Sub
-        If intStep = 2 Then
-            If intSlot <> 0 Then Exit Sub
-            intSlot = AutoLinesPick(lstCandidate, intPosition, dicList(strGroup), dicList(strUnit))
-        End If
-        dicList(strGroup).Add(intSlot)
-        dicList(strUnit).Add(intSlot)
-    End Sub
-
-    ''' <summary>
-    ''' The first player of lstCandidate (best first) who is not in lstUnit, for a slot of
-    ''' intPosition: 1 C, 2 LW, 3 RW, 4 D, 5 any forward, 0 anyone (goalies too). It looks in turn
-    ''' for one of the slot's position, then of its kind (forward or defense), not yet in lstGroup;
-    ''' then for the same in lstGroup; then for anyone. 0 when no one is left.
-    ''' </summary>
-    Private Function AutoLinesPick(lstCandidate As List(Of Short), intPosition As Short, lstGroup As List(Of Short), lstUnit As List(Of Short)) As Short
-        Dim intPass As Short
+    Private Sub AutoLinesSlot(intStep As Short, ByRef intSlot As Short, intCandidate() As Short, intPosition As Short, ByRef strPlaced() As String, strGroup As String, strUnit As String)
+        Dim intPass As Short, i As Short
         Dim booForward As Boolean, booFit As Boolean
+        If intStep = 1 And intSlot = 0 Then Exit Sub
+        If intStep = 2 And intSlot <> 0 Then Exit Sub
         For intPass = 1 To 6
-            For Each intPlayer As Short In lstCandidate
-                If lstUnit.Contains(intPlayer) Or ((intPass <= 2 Or intPass = 5) And lstGroup.Contains(intPlayer)) Then Continue For
+            If intSlot <> 0 Then Exit For
+            For i = 1 To intCandidate(0)
+                If Array.IndexOf(strPlaced, strUnit & ":" & intCandidate(i)) > 0 Then Continue For
+                If (intPass <= 2 Or intPass = 5) And Array.IndexOf(strPlaced, strGroup & ":" & intCandidate(i)) > 0 Then Continue For
                 booFit = intPass >= 5 Or intPosition = 0
                 If Not booFit Then
-                    With udtPlayer(intPlayer)
+                    With udtPlayer(intCandidate(i))
                         booForward = .booPos(1) Or .booPos(2) Or .booPos(3)
                         If intPass = 1 Or intPass = 3 Then
-                            booFit = If(intPosition = 5, booForward, .booPos(intPosition))
+                            If intPosition = 5 Then booFit = booForward Else booFit = .booPos(intPosition)
                         Else
-                            booFit = If(intPosition = 4, .booPos(4), booForward)
+                            If intPosition = 4 Then booFit = .booPos(4) Else booFit = booForward
                         End If
                     End With
                 End If
-                If booFit Then Return intPlayer
-            Next
+                If booFit Then intSlot = intCandidate(i) : Exit For
+            Next i
         Next intPass
-        Return 0
-    End Function
+        If intSlot = 0 Then strPlaced(0) = "Empty" : Exit Sub
+        ReDim Preserve strPlaced(UBound(strPlaced) + 2)
+        strPlaced(UBound(strPlaced) - 1) = strGroup & ":" & intSlot
+        strPlaced(UBound(strPlaced)) = strUnit & ":" & intSlot
+    End Sub
 End Module

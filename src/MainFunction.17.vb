@@ -45,8 +45,8 @@ Partial Module MainFunction
     End Sub
 
     Public Function OpenGMFile(strFile As String, intTeam As Short, booVerbose As Boolean, booOption As Boolean) As Boolean
+        OpenGMFile = False
         Try
-            OpenGMFile = False
             If IO.File.Exists(strFile) = False Then
                 If booVerbose Then Msg(strFile & " does not exist", MessageBoxIcon.Error)
                 Exit Function

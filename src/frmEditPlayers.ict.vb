@@ -300,13 +300,13 @@ Partial Public Class frmEditPlayers
     Private Function ShowStatBoxes(ByVal booGoaler As Boolean) As Short
         Dim A As Short
         Dim intRow As Short
+        If booGoaler Then ShowStatBoxes = ConIntGoalerStat Else ShowStatBoxes = ConIntPlayerStat
         Try
             Dim txtStatTemp() As TextBox = ControlArrayUtils.getControlArray(Me, "txtStats", "")
             Dim lblStatLabelTemp() As Label = ControlArrayUtils.getControlArray(Me, "lblStatLabel", "")
 
             ' Row 0 of strPlayerStat and strGoalerStat names the full ratings, row 1 the reduced ones.
             If udtLeague.booFullRating = False Then intRow = 1
-            If booGoaler Then ShowStatBoxes = ConIntGoalerStat Else ShowStatBoxes = ConIntPlayerStat
             For A = 1 To ShowStatBoxes + 1
                 If booGoaler Then lblStatLabelTemp(A).Text = strGoalerStat(intRow, A) Else lblStatLabelTemp(A).Text = strPlayerStat(intRow, A)
                 txtStatTemp(A).Visible = A <= ShowStatBoxes Or udtLeague.booShowOverall
