@@ -98,9 +98,11 @@ Partial Module MainFunction
                 End If
             Next i
 
-            ' A player sent to waivers carries the suspension marker until the league processes the send.
+            ' A player sent to waivers carries the suspension marker until the league processes the send,
+            ' and a claimed entry names the team, as WaiverShowInterest records it.
             Dim intPlayer As Short
             For x = 1 To 10
+                If udtTeam(intTeam).intWaiverPick(x) > 0 Then udtLeague.udtWaiver(udtTeam(intTeam).intWaiverPick(x)).intToTeam = intTeam
                 intPlayer = udtTeam(intTeam).intWaiverSend(x)
                 If intPlayer > 0 And intPlayer <= ConIntMaxPlayer Then
                     If udtPlayer(intPlayer).intTeam = intTeam Then udtPlayer(intPlayer).intSuspension = 99

@@ -226,7 +226,7 @@ Public Class frmMessage
 					lstCurrentMessage.Items.Add(NewItem)
 					' Selecting the new entry sets intMessageSelect to its slot through
 					' SelectedIndexChanged.
-					Z = lstCurrentMessage.FindString(NewItem.strName)
+					Z = lstCurrentMessage.FindStringExact(NewItem.strName)
 					lstCurrentMessage.SelectedIndex = Z
 					NewItem = Nothing
 					MsgI(udtLeague.udtMessage(X).strTitle & " message saved.", MessageBoxIcon.Information)
@@ -255,7 +255,7 @@ Public Class frmMessage
 					NewItem.intNumber = X
 					NewItem.strName = FormatDateTime(udtTeam(intTeamSelect).udtMessage(X).dbTime.ToLocalTime(), DateFormat.LongDate) & " at " & FormatDateTime(udtTeam(intTeamSelect).udtMessage(X).dbTime.ToLocalTime(), DateFormat.ShortTime) & " - " & udtTeam(intTeamSelect).udtMessage(X).strTitle
 					lstCurrentMessage.Items.Add(NewItem)
-					Z = lstCurrentMessage.FindString(NewItem.strName)
+					Z = lstCurrentMessage.FindStringExact(NewItem.strName)
 					lstCurrentMessage.SelectedIndex = Z
 					NewItem = Nothing
 					MsgI(udtTeam(intTeamSelect).udtMessage(X).strTitle & " message saved.", MessageBoxIcon.Information)

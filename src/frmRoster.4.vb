@@ -168,6 +168,7 @@ Partial Public Class frmRoster
         Try
             Dim shtLoop As Short
             Dim shtStatCount As Short
+            Dim shtRow As Short
             Dim lblStat() As Label
             Dim lblStatLabel() As Label
             lblStat = getControlArray((Me), "lblStat", "")
@@ -175,9 +176,9 @@ Partial Public Class frmRoster
 
             If intPlayerSelect > 0 And intPlayerSelect <= 10000 Then
                 With udtPlayer(intPlayerSelect)
-                    ' Skaters have 17 ratings, and box 18 shows the overall.
-                    shtStatCount = 18
-                    For shtLoop = 1 To 17
+                    ' Skaters have the league's ConIntPlayerStat ratings, and the next box shows the overall.
+                    shtStatCount = ConIntPlayerStat + 1
+                    For shtLoop = 1 To ConIntPlayerStat
                         lblStat(shtLoop).Text = CStr(.intStats(shtLoop))
                     Next shtLoop
                     lblPosition.Text = ""
@@ -198,9 +199,9 @@ Partial Public Class frmRoster
                 End With
             ElseIf intPlayerSelect > 10000 And intPlayerSelect <= 11000 Then
                 With udtGoaler(intPlayerSelect - 10000)
-                    ' Goalies have 15 ratings of their own, and box 16 shows the overall.
-                    shtStatCount = 16
-                    For shtLoop = 1 To 15
+                    ' Goalies have ConIntGoalerStat ratings of their own, and the next box shows the overall.
+                    shtStatCount = ConIntGoalerStat + 1
+                    For shtLoop = 1 To ConIntGoalerStat
                         lblStat(shtLoop).Text = CStr(.intStats(shtLoop))
                     Next shtLoop
                     lblPosition.Text = strPosition(5)
@@ -219,9 +220,11 @@ Partial Public Class frmRoster
             End If
 
             lblStat(shtStatCount).Text = CStr(Overall(intPlayerSelect))
+            ' Row 0 of the labels names the full ratings, row 1 the reduced ones.
+            If udtLeague.booFullRating = False Then shtRow = 1
             For shtLoop = 1 To 18
-                If shtStatCount = 16 And shtLoop <= 16 Then lblStatLabel(shtLoop).Text = strGoalerStat(0, shtLoop) Else lblStatLabel(shtLoop).Text = strPlayerStat(0, shtLoop)
-                ' A goalie leaves boxes 17 and 18 hidden. The league options hide every rating, or
+                If intPlayerSelect > 10000 And shtLoop <= shtStatCount Then lblStatLabel(shtLoop).Text = strGoalerStat(shtRow, shtLoop) Else lblStatLabel(shtLoop).Text = strPlayerStat(shtRow, shtLoop)
+                ' The boxes after the overall stay hidden. The league options hide every rating, or
                 ' only the overall.
                 lblStat(shtLoop).Visible = shtLoop <= shtStatCount And udtLeague.booNoRating = False And (shtLoop < shtStatCount Or udtLeague.booShowOverall)
                 lblStatLabel(shtLoop).Visible = lblStat(shtLoop).Visible

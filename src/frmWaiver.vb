@@ -61,7 +61,8 @@ Public Class frmWaiver
                             Call GeneralError()
                             Continue For
                         End If
-                        udtTemp.strName = udtTemp.strName & " / " & Overall(.intPlayer) & " OV / From " & udtTeam(.intFromTeam).strName & " / Day " & .intDayPutOnWaiver
+                        If udtLeague.booShowOverall Then udtTemp.strName = udtTemp.strName & " / " & Overall(.intPlayer) & " OV"
+                        udtTemp.strName = udtTemp.strName & " / From " & udtTeam(.intFromTeam).strName & " / Day " & .intDayPutOnWaiver
                         If .intToTeam <> 0 Then udtTemp.strName = udtTemp.strName & " / Claimed by " & udtTeam(.intToTeam).strName
                         lstWaiver.Items.Add(udtTemp)
                         udtTemp = Nothing

@@ -225,4 +225,26 @@ Public Class GMFileTests
             IO.File.Delete(strNoEnd)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LoadFileBringsBackTheTeamsWaiverClaims()
+        Forms.frmMain.Show()
+        Application.DoEvents()
+        LoadSample()
+        intTeamSelect = 6
+        Dim strFile As String = GMFile(6)
+        Try
+            Assert.True(WaiverShowInterest(1, 6, False) And WaiverShowInterest(2, 6, False))
+            Run(Forms.frmTeam, "cmdSaveToFile_Click")
+            LoadSample()
+            Assert.True(OpenGMFile(strFile, 6, True, False))
+            Forms.frmMain.mnuWaiver.PerformClick()
+            Assert.Equal(2, Forms.frmWaiver.lstWaiver.Items.Cast(Of ListBoxClass).Count(Function(o) o.strName.EndsWith(" / Claimed by Silver Flats Drifters")))
+        Finally
+            Forms.frmWaiver.Close()
+            Forms.frmTeam.Close()
+            Forms.frmMain.Hide()
+            IO.File.Delete(strFile)
+        End Try
+    End Sub
 End Class

@@ -376,4 +376,25 @@ Public Class RosterTests
         ' The assists statistics are not the assistant slots.
         Assert.Equal({5S, 7S}, {udtTeam(1).udtFarm.intAssist(1), udtTeam(1).intAssist(2)})
     End Sub
+
+    <Fact>
+    Public Sub ALeagueWithoutFullRatingsShowsItsSevenRatingsOnly()
+        Dim f = OpenRoster()
+        Try
+            ' As OpenClientFile sets them for a league without full ratings.
+            udtLeague.booFullRating = False
+            ConIntPlayerStat = ConIntCoachStat
+            ConIntGoalerStat = ConIntCoachStat
+            Dim lblStat() As Label = CType(ControlArrayUtils.getControlArray(f, "lblStat", ""), Label())
+            Dim lblStatLabel() As Label = CType(ControlArrayUtils.getControlArray(f, "lblStatLabel", ""), Label())
+            Dim intGoalie As Integer = Numbers(f.lstPlayer3).First(Function(n) n > 10000)
+            Pick(f.lstPlayer3, intGoalie)
+            Assert.Equal({strGoalerStat(1, 7), CStr(udtGoaler(intGoalie - 10000).intStats(7)), "OV", CStr(Overall(intGoalie))}, {lblStatLabel(7).Text, lblStat(7).Text, lblStatLabel(8).Text, lblStat(8).Text})
+            Pick(f.lstPlayer3, Skaters(3)(0))
+            Assert.Equal(strPlayerStat(1, 1), lblStatLabel(1).Text)
+            Assert.Equal(8, lblStat.Count(Function(l) l IsNot Nothing AndAlso l.Visible))
+        Finally
+            CloseRoster(f)
+        End Try
+    End Sub
 End Class

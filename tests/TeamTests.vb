@@ -377,4 +377,24 @@ Public Class TeamTests
             booWarnMessage = False
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ANewsItemSavedRightAfterAnotherTakesItsOwnSlot()
+        OpenSample()
+        Dim frm = ShowTeam(3)
+        frm.cmdTeamNews.PerformClick()
+        Dim frmMessage = Forms.frmMessage
+        frmMessage.cmdNew.PerformClick()
+        frmMessage.txtTitle.Text = "Camp update"
+        frmMessage.txtMessage.Text = "Camp opens Monday."
+        frmMessage.cmdSave.PerformClick()
+        frmMessage.cmdNew.PerformClick()
+        frmMessage.cmdSave.PerformClick()
+        Assert.Equal(3S, CType(frmMessage.lstCurrentMessage.SelectedItem, ListBoxClass).intNumber)
+        frmMessage.txtTitle.Text = "Line change"
+        frmMessage.cmdSave.PerformClick()
+        Assert.Equal({"Camp update", "Camp opens Monday.", "Line change"}, {udtTeam(3).udtMessage(2).strTitle, udtTeam(3).udtMessage(2).strMessage, udtTeam(3).udtMessage(3).strTitle})
+        frmMessage.cmdExit.PerformClick()
+        frm.Close()
+    End Sub
 End Class

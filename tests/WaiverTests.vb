@@ -126,4 +126,16 @@ Public Class WaiverTests
         Assert.True(booDone)
         Assert.Equal(1S, udtLeague.udtWaiver(2).intToTeam)
     End Sub
+
+    <Fact>
+    Public Sub WaiverListHidesTheOverallWhenTheLeagueDoes()
+        ShowMainThenLoadSample()
+        udtLeague.booShowOverall = False
+        Dim frm As frmWaiver = OpenWaiver(1)
+        Try
+            Assert.Equal("Otto Brandvold(C)(LW) / From Brookhaven Otters / Day 1", CType(frm.lstWaiver.Items(0), ListBoxClass).strName)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
