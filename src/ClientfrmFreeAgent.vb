@@ -71,8 +71,8 @@ Partial Public Class ClientfrmFreeAgent
                 ' The result overwrites udtLeague.intMaxFreeAgentOffer, which UpdateOffer checks
                 ' when the form closes, so the in-season limit also decides whether closing is
                 ' allowed.
-                udtLeague.intMaxFreeAgentOffer = (udtLeague.intMaximumUnassignedPlayerInSeasonByTeam - udtTeam(intTeamSelect).intUnassignedPlayerSignInSeason) - -CountFreeAgentOffer(intTeamSelect)
-                lblMaxOffer.Text = "You can make " & udtLeague.intMaxFreeAgentOffer & " new offers to players you do not owned."
+                udtLeague.intMaxFreeAgentOffer = udtLeague.intMaximumUnassignedPlayerInSeasonByTeam - udtTeam(intTeamSelect).intUnassignedPlayerSignInSeason
+                lblMaxOffer.Text = "You can make " & udtLeague.intMaxFreeAgentOffer - CountFreeAgentOffer(intTeamSelect) & " new offers to players you do not owned."
             End If
 
             lblTeam.Text = "Free Agents Offer For : " & udtTeam(intTeamSelect).strName
