@@ -113,7 +113,7 @@ Imports System.IO
     Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
         Dim compareItem As TypeMessage
         compareItem = CType(obj, TypeMessage)
-        Return String.Compare(CStr(dbTime), CStr(compareItem.dbTime))
+        Return Date.Compare(dbTime, compareItem.dbTime)
     End Function
 
     'sorting static properties
@@ -1064,9 +1064,9 @@ Module VariableSharedMainUtility
     End Sub
 
     Public Sub OpenUtilityFile(ByVal strFile As String)
+        Dim strWork As String = ""
+        Dim FileOpenNew As FileStream = Nothing
         Try
-            Dim strWork As String
-            Dim FileOpenNew As FileStream
             Dim Data As String
 
             If File.Exists(strFile) = False Then
@@ -1084,6 +1084,7 @@ Module VariableSharedMainUtility
                     frmWait.Close()
                     MsgE("File Integrity is incorrect!", MessageBoxIcon.Exclamation)
                     FileOpenNew.Close()
+                    Call File.Delete(strWork)
                     Exit Sub
                 End If
                 udtCoachImport = CType(BinaryFormatter.Deserialize(FileOpenNew), TypeCoachImport())
@@ -1095,6 +1096,7 @@ Module VariableSharedMainUtility
                 If Data <> ConStrRatingFileVersionEnd Then
                     frmWait.Close()
                     MsgE("File Integrity is incorrect!", MessageBoxIcon.Exclamation)
+                    Call File.Delete(strWork)
                     Exit Sub
                 End If
                 Call File.Delete(strWork)
@@ -1103,6 +1105,8 @@ Module VariableSharedMainUtility
                 Msg("Error in opening " & strFile & ".", MessageBoxIcon.Hand)
             End If
         Catch ex As Exception
+            If FileOpenNew IsNot Nothing Then FileOpenNew.Close()
+            If strWork <> "" AndAlso File.Exists(strWork) Then File.Delete(strWork)
             frmWait.Close()
             CatchError(ex)
         End Try
