@@ -101,7 +101,7 @@ Partial Module MainFunction
                                     End If
                                 End If
                                 ' Suspension
-                                If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                     ' For a player who passed the injury test above, this
                                     ' subtraction uses the same amount as the addition. A
                                     ' suspended player therefore nets to zero when
@@ -135,7 +135,7 @@ Partial Module MainFunction
                                 End If
                             End If
                             ' Suspension
-                            If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                            If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                 If udtPlayer(intPlayer).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                     ' PayAsProAfterXGame = pay normal contract without deduction
                                     intPayroll -= udtPlayer(intPlayer).lngSalary(intSalaryYearCheck)
@@ -179,7 +179,7 @@ Partial Module MainFunction
                                     End If
                                 End If
                                 ' Suspension
-                                If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                     If udtGoaler(intPlayer).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                         ' PayAsProAfterXGame = pay normal contract without deduction
                                         intPayroll -= udtGoaler(intPlayer)(intSalaryYearCheck)
@@ -205,7 +205,7 @@ Partial Module MainFunction
                                 End If
                             End If
                             ' Suspension
-                            If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                            If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                 If udtGoaler(intPlayer).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                     ' PayAsProAfterXGame = pay normal contract without deduction
                                     intPayroll -= udtGoaler(intPlayer)(intSalaryYearCheck)
@@ -278,7 +278,7 @@ Partial Module MainFunction
                                     intPayroll += udtPlayer(intPlayer).lngSalary(intSalaryYearCheck)
                                 End If
                                 ' Suspension
-                                If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                     ' Cancels the amount added above for a suspended player when
                                     ' suspension payroll is on. It must stay after the addition
                                     ' because the total is unsigned.
@@ -291,7 +291,7 @@ Partial Module MainFunction
                                 intPayroll += udtPlayer(intPlayer).lngSalary(intSalaryYearCheck)
                             End If
                             ' Suspension
-                            If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                            If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                 intPayroll -= udtPlayer(intPlayer).lngSalary(intSalaryYearCheck)
                             End If
                         End If
@@ -312,7 +312,7 @@ Partial Module MainFunction
                                             intPayroll += udtPlayer(intPlayer).lngSalary(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100
                                         End If
                                         ' Suspension
-                                        If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                        If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                             intPayroll -= udtPlayer(intPlayer).lngSalary(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100
                                         End If
                                     Else
@@ -328,7 +328,7 @@ Partial Module MainFunction
                                             intPayroll += sngTemp
                                         End If
                                         ' Suspension
-                                        If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                        If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                             intPayroll -= sngTemp
                                         End If
                                     End If
@@ -342,7 +342,7 @@ Partial Module MainFunction
                                     intPayroll += udtPlayer(intPlayer).lngSalary(intSalaryYearCheck)
                                 End If
                                 ' Suspension
-                                If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                If (udtPlayer(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtPlayer(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                     intPayroll -= udtPlayer(intPlayer).lngSalary(intSalaryYearCheck)
                                 End If
                             End If
@@ -371,7 +371,7 @@ Partial Module MainFunction
                                     intPayroll += udtGoaler(intPlayer)(intSalaryYearCheck)
                                 End If
                                 ' Suspension
-                                If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                     intPayroll -= udtGoaler(intPlayer)(intSalaryYearCheck)
                                 End If
                             End If
@@ -381,7 +381,7 @@ Partial Module MainFunction
                                 intPayroll += udtGoaler(intPlayer)(intSalaryYearCheck)
                             End If
                             ' Suspension
-                            If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                            If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                 intPayroll -= udtGoaler(intPlayer)(intSalaryYearCheck)
                             End If
                         End If
@@ -399,7 +399,7 @@ Partial Module MainFunction
                                             intPayroll += udtGoaler(intPlayer)(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100
                                         End If
                                         ' Suspension
-                                        If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                        If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                             intPayroll -= udtGoaler(intPlayer)(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100
                                         End If
                                     Else
@@ -410,7 +410,7 @@ Partial Module MainFunction
                                             intPayroll += sngTemp
                                         End If
                                         ' Suspension
-                                        If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                        If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                             intPayroll -= sngTemp
                                         End If
                                     End If
@@ -421,7 +421,7 @@ Partial Module MainFunction
                                     intPayroll += udtGoaler(intPlayer)(intSalaryYearCheck)
                                 End If
                                 ' Suspension
-                                If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) Then
+                                If (udtGoaler(intPlayer).intSuspension > 0) And (udtLeague.booSuspensionPayroll = True) And (udtGoaler(intPlayer).sngCondition >= udtLeague.intInjuryPayroll) Then
                                     intPayroll -= udtGoaler(intPlayer)(intSalaryYearCheck)
                                 End If
                             End If
