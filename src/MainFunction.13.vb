@@ -265,12 +265,12 @@ Partial Module MainFunction
                             ' Average income per farm home game divides by farm intHomeGP(0), so
                             ' this check guards that division.
                             If Variable.udtTeam(intTeam).udtFarm.intHomeGP(0) > 0 Then
-                                If Variable.udtTeam(Variable.intTeamSelect).udtFarm.intScheduleHomeGameInAYear > 0 Then
+                                If Variable.udtTeam(intTeam).udtFarm.intScheduleHomeGameInAYear > 0 Then
                                     ' Projection: remaining home games times the average income
                                     ' per home game so far. For example, 41 scheduled home games
                                     ' with 20 played and 2,000,000 earned gives 21 × 100,000 =
                                     ' 2,100,000.
-                                    udtFinanceData.lngFarmEstimatedRevenue = CInt((Variable.udtTeam(Variable.intTeamSelect).udtFarm.intScheduleHomeGameInAYear - Variable.udtTeam(intTeam).udtFarm.intHomeGP(0)) * (Variable.udtTeam(intTeam).udtFarm.lngTotalIncome / Variable.udtTeam(intTeam).udtFarm.intHomeGP(0)))
+                                    udtFinanceData.lngFarmEstimatedRevenue = CInt((Variable.udtTeam(intTeam).udtFarm.intScheduleHomeGameInAYear - Variable.udtTeam(intTeam).udtFarm.intHomeGP(0)) * (Variable.udtTeam(intTeam).udtFarm.lngTotalIncome / Variable.udtTeam(intTeam).udtFarm.intHomeGP(0)))
                                 Else
                                     ' When no home-game count is set, half of the scheduled games
                                     ' are taken as home games.
@@ -282,8 +282,8 @@ Partial Module MainFunction
                         Else
                             udtFinanceData.lngFarmEstimatedRevenue = 0
                         End If
-                        If Variable.udtTeam(Variable.intTeamSelect).intScheduleHomeGameInAYear > 0 Then
-                            udtFinanceData.lngProEstimatedRevenue = CInt((Variable.udtTeam(Variable.intTeamSelect).intScheduleHomeGameInAYear - Variable.udtTeam(intTeam).intHomeGP(0)) * (Variable.udtTeam(intTeam).lngTotalIncome / Variable.udtTeam(intTeam).intHomeGP(0)))
+                        If Variable.udtTeam(intTeam).intScheduleHomeGameInAYear > 0 Then
+                            udtFinanceData.lngProEstimatedRevenue = CInt((Variable.udtTeam(intTeam).intScheduleHomeGameInAYear - Variable.udtTeam(intTeam).intHomeGP(0)) * (Variable.udtTeam(intTeam).lngTotalIncome / Variable.udtTeam(intTeam).intHomeGP(0)))
                         Else
                             ' Same fallback for the pro team. The outer intHomeGP(0) > 0 check
                             ' keeps this division by zero from happening.
