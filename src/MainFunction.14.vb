@@ -318,8 +318,9 @@ Partial Module MainFunction
                     ElseIf shtAge >= 35 Then
                         ' The share is (40 - age) / 5 of the group average: age 37 with an average
                         ' of 4 years gives 3 / 5 * 4 = 2.4, rounded to 2; age 39 with an average
-                        ' of 2 gives 0.4, rounded to 0 years.
+                        ' of 2 gives 0.4, which is raised to the 1 year minimum.
                         shtContractTemp = CShort((40 - shtAge) / 5 * shtContractTemp)
+                        If shtContractTemp < 1 Then shtContractTemp = 1
                     ElseIf shtAge <= 30 Then
                         shtContractTemp += 1
                     End If
@@ -426,6 +427,7 @@ Partial Module MainFunction
                         shtContractTemp = 1
                     ElseIf shtAge >= 35 Then
                         shtContractTemp = CShort((40 - shtAge) / 5 * shtContractTemp)
+                        If shtContractTemp < 1 Then shtContractTemp = 1
                     ElseIf shtAge <= 30 Then
                         shtContractTemp += 1
                     End If
@@ -548,6 +550,7 @@ Partial Module MainFunction
                         shtContractTemp = 1
                     ElseIf shtAge >= 35 Then
                         shtContractTemp = CShort((40 - shtAge) / 5 * shtContractTemp)
+                        If shtContractTemp < 1 Then shtContractTemp = 1
                     ElseIf shtAge <= 30 Then
                         shtContractTemp += 1
                     End If
@@ -599,6 +602,7 @@ Partial Module MainFunction
                         shtContractTemp = 1
                     ElseIf shtAge >= 35 Then
                         shtContractTemp = CShort((40 - shtAge) / 5 * shtContractTemp)
+                        If shtContractTemp < 1 Then shtContractTemp = 1
                     ElseIf shtAge <= 30 Then
                         shtContractTemp += 1
                     End If
