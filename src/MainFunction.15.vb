@@ -170,8 +170,9 @@ Partial Module MainFunction
             ' The wait window is closed on both success and failure. A failed download returns
             ' False without calling CatchError.
             Wait(100)
-            Dim myWebClient As New System.Net.WebClient
-            myWebClient.DownloadFile(strWebSiteFile, strLocalFile)
+            Using myWebClient As New System.Net.WebClient
+                myWebClient.DownloadFile(strWebSiteFile, strLocalFile)
+            End Using
             MsgI("File Download of " & strWebSiteFile & " was done successfully.", MessageBoxIcon.Information)
             WaitUnload()
             Return True
@@ -193,7 +194,7 @@ Partial Module MainFunction
 
     ''' <summary>
     ''' Records a team's claim on a waiver entry. It returns True only when the claim is recorded. A
-    ''' full roster blocks the claim only when the player count equals the maximum exactly.
+    ''' full roster blocks the claim when the player count is at or above the maximum.
     ''' </summary>
     Function WaiverShowInterest(ByVal intWaiverNumber As Short, ByVal intTeam As Short, ByVal BooVerbose As Boolean) As Boolean
         Try
@@ -204,7 +205,7 @@ Partial Module MainFunction
                 GeneralError() : Exit Function
             ElseIf udtTeam(intTeam).booUse = False Then
                 GeneralError() : Exit Function
-            ElseIf NumberOfPlayerinTeam(intTeam) = udtLeague.intMaximumPlayerPerTeam Then
+            ElseIf NumberOfPlayerinTeam(intTeam) >= udtLeague.intMaximumPlayerPerTeam Then
                 If BooVerbose = True Then MsgE("This can’t be done because " & udtTeam(intTeam).strName & " would be over the Maximum Players per Team option.", MessageBoxIcon.Warning)
                 Exit Function
             End If
