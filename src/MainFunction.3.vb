@@ -133,7 +133,7 @@ Partial Module MainFunction
 
                 End If
 
-                If udtLeague.booBlockPlayerFromPlayingLines12 Or udtLeague.booBlockPlayerFromPlayingLines123 Then
+                If udtLeague.booBlockPlayerFromPlayingLines123 And Not udtLeague.booBlockPlayerFromPlayingLines12 Then
 
                     If .intNormalTrio(1, 1) = .intNormalTrio(2, 1) Or .intNormalTrio(1, 1) = .intNormalTrio(2, 2) Or .intNormalTrio(1, 1) = .intNormalTrio(2, 3) _
                             Or .intNormalTrio(1, 1) = .intNormalDuo(2, 1) Or .intNormalTrio(1, 1) = .intNormalDuo(2, 2) Then
