@@ -339,7 +339,7 @@ Partial Module MainFunction
             position = InStr(4, asPath, "\")
             Do Until position = 0
                 If Directory.Exists(Left(asPath, position)) = False Then MkDir(Left(asPath, position))
-                position = InStr(position + 3, asPath, "\")
+                position = InStr(position + 1, asPath, "\")
             Loop
 
         Catch ex As Exception : CatchError(ex)
