@@ -48,7 +48,7 @@ Partial Module MainFunction
                                 ' When the league sets booSuspensionPayroll, a suspended player's
                                 ' salary is taken back out, so a healthy suspended player nets
                                 ' zero.
-                                If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                                If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                     lngPayroll -= udtPlayer(intIndexI).lngSalary(intSalaryYearCheck)
                                 End If
                             Else 'Si c'est un exclu
@@ -59,7 +59,7 @@ Partial Module MainFunction
                             ' counts.
                             If udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                 lngPayroll += udtPlayer(intIndexI).lngSalary(intSalaryYearCheck) : End If
-                            If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                            If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                 lngPayroll -= udtPlayer(intIndexI).lngSalary(intSalaryYearCheck)
                             End If
 
@@ -75,7 +75,7 @@ Partial Module MainFunction
                                 If udtLeague.boo1WayContractSalaryCapLeagueMinimumSalary = False Then
                                     If udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                         lngPayroll += udtPlayer(intIndexI).lngSalary(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100 : End If
-                                    If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                                    If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                         lngPayroll -= udtPlayer(intIndexI).lngSalary(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100
                                     End If
                                 Else 'Si c'est limiter à 2,5 ou zéro
@@ -86,7 +86,7 @@ Partial Module MainFunction
                                     If sngBuried < 0 Then sngBuried = 0
                                     If udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                         lngPayroll += sngBuried : End If
-                                    If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                                    If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                         lngPayroll -= sngBuried
                                     End If
                                 End If
@@ -97,7 +97,7 @@ Partial Module MainFunction
                             ' salary counts in full, with no percentage or buried reduction.
                             If udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                 lngPayroll += udtPlayer(intIndexI).lngSalary(intSalaryYearCheck) : End If
-                            If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                            If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                 lngPayroll -= udtPlayer(intIndexI).lngSalary(intSalaryYearCheck)
                             End If
                         End If
@@ -118,7 +118,7 @@ Partial Module MainFunction
                             If udtGoaler(intIndexI).booExcludeFromPayroll = False Then ' Si c'est pas un exclu
                                 If udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                     lngPayroll += udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) : End If
-                                If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                                If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                     lngPayroll -= udtGoaler(intIndexI).lngSalary(intSalaryYearCheck)
                                 End If
                             Else 'Si c'est un exclu
@@ -127,7 +127,7 @@ Partial Module MainFunction
 
                             If udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                 lngPayroll += udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) : End If
-                            If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                            If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                 lngPayroll -= udtGoaler(intIndexI).lngSalary(intSalaryYearCheck)
                             End If
 
@@ -140,7 +140,7 @@ Partial Module MainFunction
                                 If udtLeague.boo1WayContractSalaryCapLeagueMinimumSalary = False Then
                                     If udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                         lngPayroll += udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100 : End If
-                                    If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                                    If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                         lngPayroll -= udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) * udtLeague.int1WayContractSalaryCapPct / 100
                                     End If
                                 Else 'Si c'est limiter à 2,5 ou zéro
@@ -148,7 +148,7 @@ Partial Module MainFunction
                                     If sngBuried < 0 Then sngBuried = 0
                                     If udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                         lngPayroll += sngBuried : End If
-                                    If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                                    If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                         lngPayroll -= sngBuried
                                     End If
                                 End If
@@ -157,7 +157,7 @@ Partial Module MainFunction
                         Else
                             If udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                 lngPayroll += udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) : End If
-                            If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then 'Si il est suspendu
+                            If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then 'Si il est suspendu
                                 lngPayroll -= udtGoaler(intIndexI).lngSalary(intSalaryYearCheck)
                             End If
                         End If
@@ -247,7 +247,7 @@ Partial Module MainFunction
                                 End If
                                 ' The suspension removal repeats the branch choice made for the
                                 ' addition, so the same amount comes back out.
-                                If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then
+                                If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                     If udtPlayer(intIndexI).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                         lngPayroll -= udtPlayer(intIndexI).lngSalary(intSalaryYearCheck)
                                     Else
@@ -268,7 +268,7 @@ Partial Module MainFunction
                                     If udtPlayer(intIndexI).booProSalaryinFarm = False Then lngPayroll += CSng(udtPlayer(intIndexI).lngSalary(intSalaryYearCheck) * (udtLeague.intFarmSalaryPct / 100))
                                 End If
                             End If
-                            If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then
+                            If udtPlayer(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtPlayer(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                 If udtPlayer(intIndexI).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                     lngPayroll -= udtPlayer(intIndexI).lngSalary(intSalaryYearCheck)
                                 Else
@@ -297,7 +297,7 @@ Partial Module MainFunction
                                         If udtGoaler(intIndexI).booProSalaryinFarm = False Then lngPayroll += CSng(udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) * (udtLeague.intFarmSalaryPct / 100))
                                     End If
                                 End If
-                                If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then
+                                If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                     If udtGoaler(intIndexI).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                         lngPayroll -= udtGoaler(intIndexI).lngSalary(intSalaryYearCheck)
                                     Else
@@ -316,7 +316,7 @@ Partial Module MainFunction
                                     If udtGoaler(intIndexI).booProSalaryinFarm = False Then lngPayroll += CSng(udtGoaler(intIndexI).lngSalary(intSalaryYearCheck) * (udtLeague.intFarmSalaryPct / 100))
                                 End If
                             End If
-                            If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll Then
+                            If udtGoaler(intIndexI).intSuspension > 0 And udtLeague.booSuspensionPayroll And udtGoaler(intIndexI).sngCondition >= udtLeague.intInjuryPayroll Then
                                 If udtGoaler(intIndexI).intProGP(0) >= udtLeague.intFarmPlayerPayAsProAfterXGame And udtLeague.intFarmPlayerPayAsProAfterXGame <> 0 Then
                                     lngPayroll -= udtGoaler(intIndexI).lngSalary(intSalaryYearCheck)
                                 Else
@@ -444,11 +444,13 @@ Partial Module MainFunction
                 If udtLeague.booFarmScheduleDone = False Then Return 0
                 intIndexI = 1
                 Do
-                    If udtFarmSchedule(intIndexI).intHomeTeam = intTeam1 Then
-                        If udtFarmSchedule(intIndexI).intVisitorTeam = intTeam2 Then HowManyGameTeamVsTeam += 1
-                    End If
-                    If udtFarmSchedule(intIndexI).intVisitorTeam = intTeam1 Then
-                        If udtFarmSchedule(intIndexI).intHomeTeam = intTeam2 Then HowManyGameTeamVsTeam += 1
+                    If udtFarmSchedule(intIndexI).booUse = True Then
+                        If udtFarmSchedule(intIndexI).intHomeTeam = intTeam1 Then
+                            If udtFarmSchedule(intIndexI).intVisitorTeam = intTeam2 Then HowManyGameTeamVsTeam += 1
+                        End If
+                        If udtFarmSchedule(intIndexI).intVisitorTeam = intTeam1 Then
+                            If udtFarmSchedule(intIndexI).intHomeTeam = intTeam2 Then HowManyGameTeamVsTeam += 1
+                        End If
                     End If
                     intIndexI += 1
                 Loop Until intIndexI > 5000
