@@ -1275,7 +1275,7 @@
         End Get
         Set(value As Short)
             If value < 0 Then value = 0
-            If value > 100 Then value = 99
+            If value > 99 Then value = 99
             Jersey = value
         End Set
     End Property
