@@ -170,21 +170,27 @@ Public Class UtilityFrmMain
 
     Private Sub cmdSelectRefereeCSV_Click(sender As Object, e As EventArgs) Handles cmdSelectRefereeCSV.Click
 
-        OpenFileDialog.Title = "Open STHS CSV Referees2 File"
-        If OpenFileDialog.FileName <> "" Then
-            OpenFileDialog.InitialDirectory = ReverseTrim(OpenFileDialog.FileName, "\", False)
-        Else
-            OpenFileDialog.InitialDirectory = My.Application.Info.DirectoryPath
-        End If
-        OpenFileDialog.FileName = ""
-        OpenFileDialog.Filter = "CSV File (*.csv) |*.csv|All Files (*.*) | *.*"
-        OpenFileDialog.ShowDialog()
+        Try
 
-        If OpenFileDialog.FileName = "" Then Exit Sub
+            OpenFileDialog.Title = "Open STHS CSV Referees2 File"
+            If OpenFileDialog.FileName <> "" Then
+                OpenFileDialog.InitialDirectory = ReverseTrim(OpenFileDialog.FileName, "\", False)
+            Else
+                OpenFileDialog.InitialDirectory = My.Application.Info.DirectoryPath
+            End If
+            OpenFileDialog.FileName = ""
+            OpenFileDialog.Filter = "CSV File (*.csv) |*.csv|All Files (*.*) | *.*"
+            OpenFileDialog.ShowDialog()
 
-        AddRefereeToRating(OpenFileDialog.FileName, True)
-        booRefereesRatingDone = True
-        cmdEraseAllImport.Enabled = True
+            If OpenFileDialog.FileName = "" Then Exit Sub
+
+            AddRefereeToRating(OpenFileDialog.FileName, True)
+            booRefereesRatingDone = True
+            cmdEraseAllImport.Enabled = True
+
+        Catch ex As Exception
+            CatchError(ex)
+        End Try
 
     End Sub
 
