@@ -304,6 +304,7 @@ Module Variable
     End Sub
 
     Public Function OpenClientFile(ByVal strFile As String, Optional ByVal booVerbose As Boolean = True) As Boolean
+        Dim FlS As IO.FileStream = Nothing
         Try
             OpenClientFile = False
             Dim strTempFile As String
@@ -318,7 +319,7 @@ Module Variable
             Dim booReturn As Boolean
             booReturn = EncryptFile(strFile, strTempFile, strClientKeyPassword, strClientIVPassword, CryptoAction.ActionDecrypt, ZipAction.ActionUnzip, False)
             If booReturn Then
-                Dim FlS As New IO.FileStream(strTempFile, IO.FileMode.Open)
+                FlS = New IO.FileStream(strTempFile, IO.FileMode.Open)
                 Dim BnF As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
                 Dim strFileVersion As String
                 strFileVersion = BnF.Deserialize(FlS)
@@ -364,6 +365,7 @@ Module Variable
                     '***END OF FILE***
                     strFileVersion = BnF.Deserialize(FlS)
                     FlS.Close()
+                    IO.File.Delete(strTempFile)
                     If strFileVersion <> ConStrClientFileVersionEndV21 Then
                         WaitUnload()
                         MsgE("File Integrity is incorrect!", MessageBoxIcon.Warning)
@@ -382,6 +384,7 @@ Module Variable
                     '***END OF FILE***
                     strFileVersion = BnF.Deserialize(FlS)
                     FlS.Close()
+                    IO.File.Delete(strTempFile)
                     If strFileVersion <> ConStrClientFileVersionEndV20 Then
                         WaitUnload()
                         MsgE("File Integrity is incorrect!", MessageBoxIcon.Warning)
@@ -393,6 +396,7 @@ Module Variable
                     MsgE("File Integrity is incorrect!", MessageBoxIcon.Warning)
                     ResetArray()
                     FlS.Close()
+                    IO.File.Delete(strTempFile)
                     Exit Function
                 End If
 
@@ -501,6 +505,7 @@ Module Variable
             End If
         Catch ex As Exception
             WaitUnload()
+            If FlS IsNot Nothing Then FlS.Close()
             CatchError(ex)
             Return False
         End Try
@@ -508,10 +513,10 @@ Module Variable
 
     Public Sub ResetPlaceArray()
         Try
-            Array.Clear(intPlace, 0, 11000)
-            Array.Clear(sngPlace, 0, 11000)
-            Array.Clear(intPlaceNum, 0, 11000)
-            Array.Clear(strPlace, 0, 11000)
+            Array.Clear(intPlace, 0, intPlace.Length)
+            Array.Clear(sngPlace, 0, sngPlace.Length)
+            Array.Clear(intPlaceNum, 0, intPlaceNum.Length)
+            Array.Clear(strPlace, 0, strPlace.Length)
         Catch ex As Exception
             CatchError(ex)
         End Try
