@@ -125,7 +125,7 @@ Module VelleRio
             Dim cpt As Short
             Dim strTemp As String = ""
             For cpt = 1 To 53
-                strTemp = strTemp & Chr(CInt(Rnd() + 33))
+                strTemp = strTemp & Chr(CInt(Int(Rnd() * 94) + 33))
             Next
             RandomText = strTemp
         Catch ex As Exception
@@ -251,7 +251,7 @@ Module VelleRio
             File.Delete(strOutputFile)
             ZipFile = False
         Finally
-            If booDeleteInput = True Then
+            If booDeleteInput = True And ZipFile = True Then
                 File.Delete(strInputFile)
             End If
 
@@ -275,13 +275,13 @@ Module VelleRio
         Dim strTempFile As String = My.Computer.FileSystem.GetTempFileName
         EncryptFile = False
 
-        If File.Exists(strInputFile) = False Then Msg("Input File Does Not Exist") : Exit Function
+        If File.Exists(strInputFile) = False Then Msg("Input File Does Not Exist") : File.Delete(strTempFile) : Exit Function
 
         ' Zip / UnZip
         Dim strEncryptInputFile As String
         Dim strEncryptOutputFile As String
         If Zip = ZipAction.ActionZip Then
-            If ZipFile(strInputFile, strTempFile, ZipAction.ActionZip, booDeleteInput) = False Then Exit Function ' Temp file is Zip / Output File is Encrypted
+            If ZipFile(strInputFile, strTempFile, ZipAction.ActionZip, False) = False Then Exit Function ' Temp file is Zip / Output File is Encrypted
             strEncryptInputFile = strTempFile
             strEncryptOutputFile = strOutputFile
             If File.Exists(strEncryptInputFile) = False Then Msg("Input File Does Not Exist") : Exit Function
@@ -293,6 +293,7 @@ Module VelleRio
             strEncryptOutputFile = strOutputFile
         Else
             Msg("Zip Selection Error")
+            File.Delete(strTempFile)
             Exit Function
         End If
 
@@ -375,9 +376,10 @@ Module VelleRio
             If Not foutOutput Is Nothing Then
                 foutOutput.Close()
             End If
-            If booDeleteInput = True Then
+            If booDeleteInput = True And EncryptFile = True Then
                 File.Delete(strInputFile)
             End If
+            File.Delete(strTempFile)
         End Try
     End Function
 
@@ -445,7 +447,13 @@ Module VelleRio
             Dim decompressedBuffer As Byte() = New Byte(originalLength - 1) {}
 
             ' Read from Compress
-            SourceStream.Read(decompressedBuffer, 0, originalLength)
+            Dim intTotalRead As Integer = 0
+            Dim intRead As Integer
+            Do While intTotalRead < originalLength
+                intRead = SourceStream.Read(decompressedBuffer, intTotalRead, originalLength - intTotalRead)
+                If intRead = 0 Then Exit Do
+                intTotalRead += intRead
+            Loop
 
             ' Close and Dispose
             SourceStream.Dispose()
@@ -909,23 +917,25 @@ Module VelleRio
                 MyWebRequest.Headers.Add("Hash", strHash)
             End If
 
-            Dim MyWebResponse As HttpWebResponse = CType(MyWebRequest.GetResponse(), HttpWebResponse)
-            Dim MyStream As Stream = MyWebResponse.GetResponseStream()
-            Dim MyOutputStream As System.IO.FileStream = New System.IO.FileStream(strLocalFile, System.IO.FileMode.Create)
+            Using MyWebResponse As HttpWebResponse = CType(MyWebRequest.GetResponse(), HttpWebResponse)
+                Dim MyStream As Stream = MyWebResponse.GetResponseStream()
+                Using MyOutputStream As System.IO.FileStream = New System.IO.FileStream(strLocalFile, System.IO.FileMode.Create)
 
-            Dim data() As Byte = New Byte(2048) {}
-            Dim bytesRead As Integer = 0
+                    Dim data() As Byte = New Byte(2048) {}
+                    Dim bytesRead As Integer = 0
 
-            Do
-                bytesRead = MyStream.Read(data, 0, data.Length)
-                MyOutputStream.Write(data, 0, bytesRead)
-            Loop While Not bytesRead = 0
+                    Do
+                        bytesRead = MyStream.Read(data, 0, data.Length)
+                        MyOutputStream.Write(data, 0, bytesRead)
+                    Loop While Not bytesRead = 0
 
-            MyStream.Close()
-            MyOutputStream.Flush()
-            MyOutputStream.Close()
-            MyStream.Close()
-            MyWebResponse.Close()
+                    MyStream.Close()
+                    MyOutputStream.Flush()
+                    MyOutputStream.Close()
+                    MyStream.Close()
+                    MyWebResponse.Close()
+                End Using
+            End Using
             Return True
         Catch ex As Exception
             CatchError(ex)
@@ -963,6 +973,9 @@ Module VelleRio
             Dim readStream As Stream = MyFtpDirectoryListingResponse.GetResponseStream()
             Dim reader As New StreamReader(readStream)
             Dim files As String = reader.ReadToEnd()
+            reader.Close()
+            readStream.Close()
+            MyFtpDirectoryListingResponse.Close()
             files = files.Replace(vbCrLf, vbCr).TrimEnd(ControlChars.Cr)
             Dim fileslist As New List(Of String)
             fileslist.AddRange(files.Split(ChrW(Keys.Return)))
@@ -1015,6 +1028,7 @@ Module VelleRio
             MyFtpStream.Close()
             MyOutputStream.Flush()
             MyOutputStream.Close()
+            MyFtpDownloadResponse.Close()
 
             If booDeleteOriginal Then
                 Dim MyFtpDelete As FtpWebRequest = CType(WebRequest.Create(strSitePathFile), FtpWebRequest)
@@ -1031,6 +1045,7 @@ Module VelleRio
                 End If
                 MyFtpDelete.Method = "DELE"
                 Dim MyFtpDeleteResponse As FtpWebResponse = CType(MyFtpDelete.GetResponse(), FtpWebResponse)
+                MyFtpDeleteResponse.Close()
             End If
             If booVerbose Then
                 MsgI(strLocalFile & " succesfully downloaded.")
