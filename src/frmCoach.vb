@@ -779,7 +779,7 @@ Partial Public Class frmCoach
                                 & " fired " _
                                 & udtCoach(intCoachSelect).strName & ".", _
                           TransactionType.Team)
-                    Call GMTeamTransaction(intTeamSelect, udtTeam(udtCoach(intCoachSelect).intTeam).udtFarm.strName _
+                    Call GMTeamTransaction(udtCoach(intCoachSelect).intTeam, udtTeam(udtCoach(intCoachSelect).intTeam).udtFarm.strName _
                                 & " fired " _
                                 & udtCoach(intCoachSelect).strName & ".")
                 End If
