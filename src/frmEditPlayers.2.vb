@@ -285,6 +285,9 @@ NextGoaler:
 				txtContract.Enabled = True
 				txtSuspension.Enabled = True
 				txtURLLink.Enabled = True
+				txtNHLID.Enabled = True
+				txtDraftYear.Enabled = True
+				txtDraftOverallPick.Enabled = True
 
 				Dim booEdit As Boolean
 				booEdit = False
