@@ -37,6 +37,10 @@ Partial Public Class frmEditPlayers
     End Sub
 
     Private Sub cmdCalculateCap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalculateCap.Click
+        If intPlayerSelect <= 0 Or intPlayerSelect > 11000 Then
+            GeneralError()
+            Exit Sub
+        End If
         ' The salary is recalculated first, so the box below shows the new salary at index 0.
         CalculatePlayerAverageSalary(intPlayerSelect)
 
