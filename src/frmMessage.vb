@@ -118,6 +118,8 @@ Public Class frmMessage
 			NewItem = lstCurrentMessage.SelectedItem
 			intMessageSelect = NewItem.intNumber
 			NewItem = Nothing
+			booNew = False
+			cmdNew.Enabled = True
 			If intFormOpening = 0 Then
 				txtTitle.Text = udtLeague.udtMessage(intMessageSelect).strTitle
 				txtMessage.Text = udtLeague.udtMessage(intMessageSelect).strMessage
