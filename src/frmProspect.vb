@@ -250,6 +250,8 @@ Partial Public Class frmProspect
 
                     lstProspect.Items.Add((clsList))
 
+                    cmdSearch.Enabled = True
+
                     ' The list is sorted, so the new row need not be last; FindString returns the
                     ' first row whose text starts with the name, ignoring case.
                     intProspect = lstProspect.FindString(clsList.strName)
@@ -681,7 +683,9 @@ Partial Public Class frmProspect
                     ' typed.
                     clsList.strName = Trim(txtName.Text)
 
-                    lstProspect.DisplayMember = clsList.strName
+                    lstProspect.Items.RemoveAt(lstProspect.SelectedIndex)
+                    lstProspect.Items.Add(clsList)
+                    lstProspect.SelectedItem = clsList
 
                     clsList = Nothing
 
