@@ -33,8 +33,6 @@ Partial Public Class frmRoster
             Left = (SystemInformation.PrimaryMonitorSize.Width - Width) / 2
             Top = (SystemInformation.PrimaryMonitorSize.Height - Height) / 2
 
-            Text = strFormTitle & " - " & udtTeam(intTeamSelect).strName & " - Roster"
-
             ' Teams are numbered 1 to 100. Any other index shows the general error and closes the
             ' form before the roster is built.
             If intTeamSelect < 1 Or intTeamSelect > 100 Then
@@ -42,6 +40,8 @@ Partial Public Class frmRoster
                 Close()
                 Return
             End If
+
+            Text = strFormTitle & " - " & udtTeam(intTeamSelect).strName & " - Roster"
 
             lblTeamName.Text = "Roster for " & udtTeam(intTeamSelect).strName
 
