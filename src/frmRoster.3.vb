@@ -200,6 +200,7 @@ Partial Public Class frmRoster
                     End If
                 Else
                     MsgE("Maximum Number of Protected Players Reached!", MessageBoxIcon.Exclamation)
+                    chkProtected.CheckState = CheckState.Unchecked
                 End If
             Else
                 ' Unchecking lowers the count but never below 0.
