@@ -268,6 +268,8 @@ Partial Public Class frmTeam
                 Exit Sub
             End If
 
+            If udtTeam(intTeamSelect).strGM = txtGm.Text Then Exit Sub
+
             If udtTeam(intTeamSelect).strWebPassword <> "" And 1 = 0 Then
                 intMsgBox = MsgQ("If you change the General Manager name, this is remove the password on the STHS Web Client for this team. You’ll have to create another one. Are you sure you want to continue?", MessageBoxIcon.Information)
                 If intMsgBox <> vbYes Then
@@ -296,6 +298,8 @@ Partial Public Class frmTeam
     Private Sub txtMessenger_Leave(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles txtMessenger.Leave
 
         Try
+
+            If udtTeam(intTeamSelect).strMessenger = txtMessenger.Text Then Exit Sub
 
             udtTeam(intTeamSelect).strMessenger = txtMessenger.Text
 
@@ -370,6 +374,7 @@ Partial Public Class frmTeam
     Private Sub txtEmail_Leave(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles txtEmail.Leave
 
         Try
+            If udtTeam(intTeamSelect).strEmail = txtEmail.Text Then Exit Sub
             udtTeam(intTeamSelect).strEmail = txtEmail.Text
             Transaction(udtTeam(intTeamSelect).strName & " Email Address was changed to " & udtTeam(intTeamSelect).strEmail & ".", TransactionType.Team)
         Catch ex As Exception
@@ -451,6 +456,8 @@ Partial Public Class frmTeam
                 Exit Sub
 
             End If
+
+            If udtTeam(intTeamSelect).udtFarm.strName = txtFarmTeamName.Text Then Exit Sub
 
             GMTeamTransaction(intTeamSelect, "Team Name Change : " & udtTeam(intTeamSelect).udtFarm.strName & " changed name to " & txtFarmTeamName.Text)
 
