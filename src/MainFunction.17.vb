@@ -46,6 +46,7 @@ Partial Module MainFunction
 
     Public Function OpenGMFile(strFile As String, intTeam As Short, booVerbose As Boolean, booOption As Boolean) As Boolean
         OpenGMFile = False
+        Dim FlS As IO.FileStream = Nothing
         Try
             If IO.File.Exists(strFile) = False Then
                 If booVerbose Then Msg(strFile & " does not exist", MessageBoxIcon.Error)
@@ -58,7 +59,7 @@ Partial Module MainFunction
                 Exit Function
             End If
 
-            Dim FlS As New IO.FileStream(strTempFile, IO.FileMode.Open)
+            FlS = New IO.FileStream(strTempFile, IO.FileMode.Open)
             Dim BnF As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
             Dim strFileVersion As String
             Dim strLeagueName As String = ""
@@ -113,6 +114,7 @@ Partial Module MainFunction
 
             OpenGMFile = True
         Catch ex As Exception
+            If FlS IsNot Nothing Then FlS.Close()
             CatchError(ex)
         End Try
     End Function
