@@ -287,6 +287,20 @@ Public Class FreeAgentDraftTests
             Assert.Empty(Answering(Sub() frm.Close()))
             Assert.True(frm.IsDisposed)
             Assert.Equal(2, Offers().Count)
+
+            ' In season, the offers the league holds for the team count against what it may still sign.
+            udtLeague.BooOffSeason = False
+            udtLeague.intMaximumUnassignedPlayerInSeasonByTeam = 2
+            udtLeague.udtFreeAgents(1).booUse = True : udtLeague.udtFreeAgents(1).intTeam = 1
+            udtLeague.udtFreeAgents(2).booUse = True : udtLeague.udtFreeAgents(2).intTeam = 1
+            frm = OpenFreeAgents()
+            Assert.Equal("You can make 0 new offers to players you do not owned.", frm.lblMaxOffer.Text)
+            Pick(frm.lstPlayers, Number("Per Ahlgren"))
+            Type(frm, frm.txtOffer, "1000000")
+            Type(frm, frm.txtDuration, "1")
+            Assert.Equal({"There is more that 2 offers!"}, Answering(Sub() frm.Close()))
+            Type(frm, frm.txtDuration, "0")
+            Assert.Empty(Answering(Sub() frm.Close()))
         Finally
             booWarnMessage = False
             CloseForm(frm)
@@ -337,6 +351,12 @@ Public Class FreeAgentDraftTests
             booWarnMessage = True
             Dim messages = Answering(Sub() frm.cmdPlayerSalaryRequest.PerformClick())
             Assert.Matches("^Radek Soucek value is : .+ for \d+ year\(s\)\.$", Assert.Single(messages))
+
+            ' A player of 39 whose peers sign for a year is still asked to sign for one.
+            udtLeague.booUseDateAgeCalculation = False
+            udtPlayer(Number("Radek Soucek")).intAgeDate = Date.Now.AddYears(-39).AddDays(-30)
+            For Each p In udtPlayer.Where(Function(x) x IsNot Nothing AndAlso x.intContract > 0) : p.intContract = 1 : Next
+            Assert.EndsWith(" for 1 year(s).", Assert.Single(Answering(Sub() frm.cmdPlayerSalaryRequest.PerformClick())))
         Finally
             booWarnMessage = False
             CloseForm(frm)

@@ -258,6 +258,13 @@ Public Class RosterTests
             Raise(f.chkAutoRosterCanPlayFarm, "Click")
             Assert.True(f.chkAutoRosterCanPlayFarm.Checked)
             Assert.True(udtPlayer(intPlayer).booAutoRosterCanPlayFarm)
+
+            ' At the league's limit the box is cleared again for the player left unprotected.
+            Pick(f.lstPlayer3, Skaters(3)(1))
+            udtLeague.intMaxProtectPlayerPerTeamForExpansion = udtTeam(1).intExpansionNumberProtect
+            Raise(f.chkProtected, "Click")
+            Assert.False(f.chkProtected.Checked)
+            Assert.False(udtPlayer(Skaters(3)(1)).booProtected)
         Finally
             CloseRoster(f)
         End Try

@@ -188,6 +188,20 @@ Public Class TeamTests
         udtLeague.booGMCanChangeTicketPrice = False
         frm.cmdFinance.PerformClick()
         Assert.False(Forms.frmTeamFinance.txtTicket1.Enabled)
+        Forms.frmTeamFinance.cmdExit.PerformClick()
+
+        ' A player under the league's injury line is paid nothing, suspended or not.
+        udtLeague.intInjuryPayroll = 80
+        udtLeague.booSuspensionPayroll = True
+        Dim udtHurt = {udtPlayer.First(Function(p) p IsNot Nothing AndAlso p.booUse AndAlso p.intTeam = 3 AndAlso p.intContract > 0 AndAlso p.intStatus(1) >= 2),
+                       udtPlayer.First(Function(p) p IsNot Nothing AndAlso p.booUse AndAlso p.intTeam = 3 AndAlso p.intContract > 0 AndAlso p.intStatus(1) <= 1)}
+        For Each p In udtHurt : p.sngCondition = 50 : Next
+        frm.cmdFinance.PerformClick()
+        Dim strHurt = {Forms.frmTeamFinance.lblProPlayerSalaries.Text, Forms.frmTeamFinance.lblFarmPlayerSalaries.Text}
+        Forms.frmTeamFinance.cmdExit.PerformClick()
+        For Each p In udtHurt : p.intSuspension = 3 : Next
+        Assert.Empty(Answering(Sub() frm.cmdFinance.PerformClick()))
+        Assert.Equal(strHurt, {Forms.frmTeamFinance.lblProPlayerSalaries.Text, Forms.frmTeamFinance.lblFarmPlayerSalaries.Text})
         Forms.frmTeamFinance.Close()
         frm.Close()
     End Sub
@@ -340,6 +354,8 @@ Public Class TeamTests
         Assert.Equal(2, frmMessage.lstCurrentMessage.Items.Count)
         Assert.EndsWith(" - Trade talk", frmMessage.lstCurrentMessage.SelectedItem.ToString())
 
+        ' New, then picking an existing item, edits that item rather than adding another.
+        frmMessage.cmdNew.PerformClick()
         frmMessage.lstCurrentMessage.SelectedIndex = Array.FindIndex(Items(frmMessage.lstCurrentMessage), Function(s) s.EndsWith(" - New captain"))
         Assert.Equal("New captain", frmMessage.txtTitle.Text)
         frmMessage.txtTitle.Text = "Captain named"

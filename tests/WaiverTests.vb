@@ -74,6 +74,10 @@ Public Class WaiverTests
             Assert.Equal(0S, udtLeague.udtWaiver(2).intToTeam)
             Assert.Equal(0S, udtTeam(4).intWaiverPick(1))
             Assert.DoesNotContain("Claimed", CType(frm.lstWaiver.Items(1), ListBoxClass).strName)
+
+            udtLeague.intMaximumPlayerPerTeam = NumberOfPlayerinTeam(4) - 1S
+            Assert.Equal({"This can’t be done because Red Mesa Scorpions would be over the Maximum Players per Team option."}, Claim(frm, 1))
+            Assert.Equal(0S, udtLeague.udtWaiver(2).intToTeam)
         Finally
             frm.Close()
         End Try
