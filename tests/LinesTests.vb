@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' frmLines as frmTeam's Lines and Farm Lines buttons open it for team 1 of the sample league, and
-''' the line routines it calls (MainFunction.16.vb).
+''' the line routines it calls (MainFunction.WipeCopyAndAutoLines.vb).
 ''' </summary>
 Public Class LinesTests
     Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
