@@ -234,11 +234,11 @@ Partial Module MainFunction
     ''' <summary>
     ''' Prices a player from the contracts of other players rated within 2 overall points, then
     ''' adjusts for age, potential and free-agent age. With booInfoOnly the figures are only shown,
-    ''' as a message box or, with ByValbooPrintInfoOnly, as a transaction line; otherwise the
+    ''' as a message box or, with booPrintInfoOnly, as a transaction line; otherwise the
     ''' contract is written. IDs 1 to 10000 are skaters and 10001 to 11000 goalies.
     ''' </summary>
     Public Sub ResignPlayerAutomatic(intPlayer As Short, SngPotentialCut As Single, booInfoOnly As Boolean, Optional booVerbose As Boolean = False,
-                                     Optional ByValbooPrintInfoOnly As Boolean = False)
+                                     Optional booPrintInfoOnly As Boolean = False)
 
         ' ===================================================
         ' DESCRIPTION:
@@ -249,7 +249,7 @@ Partial Module MainFunction
         '   SngPotentialCut   The potential above or below which the salary is increasing or decreasing
         '   booInfoOnly   Instead of resigning, provide information about what the salary and contract would be
         '   booVerbose  Actions are displayed on screen
-        '   ByValbooPrintInfoOnly Instead of resigning, provide info in transaction feed about what the salary and contract would be
+        '   booPrintInfoOnly Instead of resigning, provide info in transaction feed about what the salary and contract would be
         ' ===================================================
 
         Dim sht As Short
@@ -350,7 +350,7 @@ Partial Module MainFunction
                     ' The figure shown or stored is the salary rounded to the nearest thousand
                     ' just above, with halves going to the even thousand.
                     If booInfoOnly Then
-                        If Not ByValbooPrintInfoOnly Then
+                        If Not booPrintInfoOnly Then
                             MsgI(udtPlayer(intPlayer).strName & " value is : " & lngSalaryTemp.ToString("C", Variable.LocalFormat) & " for " _
                                 & shtContractTemp & " year(s).", MessageBoxIcon.Information)
                         Else
@@ -377,7 +377,7 @@ Partial Module MainFunction
                     ' With no comparable players and booInfoOnly False, nothing is written and no
                     ' message is shown.
                     If booInfoOnly Then
-                        If Not ByValbooPrintInfoOnly Then
+                        If Not booPrintInfoOnly Then
                             MsgI(udtPlayer(intPlayer).strName & " offers can’t be analysed. Not enough players to compare with.", MessageBoxIcon.Information)
                         Else
                             Transaction(udtPlayer(intPlayer).strName & " offers can’t be analysed. Not enough players to compare with.", TransactionType.Players)
@@ -451,7 +451,7 @@ Partial Module MainFunction
                     'round value
                     lngSalaryTemp = CInt(lngSalaryTemp / 1000) * 1000
                     If booInfoOnly Then
-                        If Not ByValbooPrintInfoOnly Then
+                        If Not booPrintInfoOnly Then
                             MsgI(udtGoaler(intPlayer).strName & " value is : " & lngSalaryTemp.ToString("C", Variable.LocalFormat) & " for " _
                                  & shtContractTemp & " year(s).", MessageBoxIcon.Information)
                         Else
@@ -472,7 +472,7 @@ Partial Module MainFunction
                     End If
                 Else
                     If booInfoOnly Then
-                        If Not ByValbooPrintInfoOnly Then
+                        If Not booPrintInfoOnly Then
                             MsgI(udtGoaler(intPlayer).strName & " offers can’t be analysed. Not enough players to compare with.", MessageBoxIcon.Information)
                         Else
                             Transaction(udtGoaler(intPlayer).strName & " offers can’t be analysed. Not enough players to compare with.", TransactionType.Players)
