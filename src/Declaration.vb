@@ -1093,20 +1093,19 @@ Module VariableSharedMainUtility
                 udtRatingCreator = CType(BinaryFormatter.Deserialize(FileOpenNew), TypeRatingCreator)
                 Data = CType(BinaryFormatter.Deserialize(FileOpenNew), String)
                 FileOpenNew.Close()
+                Call File.Delete(strWork)
                 If Data <> ConStrRatingFileVersionEnd Then
                     frmWait.Close()
                     MsgE("File Integrity is incorrect!", MessageBoxIcon.Exclamation)
-                    Call File.Delete(strWork)
                     Exit Sub
                 End If
-                Call File.Delete(strWork)
             Else
                 frmWait.Close()
                 Msg("Error in opening " & strFile & ".", MessageBoxIcon.Hand)
             End If
         Catch ex As Exception
             If FileOpenNew IsNot Nothing Then FileOpenNew.Close()
-            If strWork <> "" AndAlso File.Exists(strWork) Then File.Delete(strWork)
+            If strWork <> "" Then File.Delete(strWork)
             frmWait.Close()
             CatchError(ex)
         End Try

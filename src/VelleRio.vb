@@ -351,9 +351,7 @@ Module VelleRio
             finInput.Close()
             foutOutput.Close()
 
-            If Zip = ZipAction.ActionZip Then
-                File.Delete(strEncryptInputFile)
-            ElseIf Zip = ZipAction.ActionUnzip Then
+            If Zip = ZipAction.ActionUnzip Then
                 If File.Exists(strEncryptOutputFile) = False Then Msg("Input File Does Not Exist") : Exit Function
                 If ZipFile(strEncryptOutputFile, strOutputFile, ZipAction.ActionUnzip, True) = False Then Exit Function
             End If
