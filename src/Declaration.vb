@@ -198,6 +198,25 @@ End Class
 End Class
 #End Region
 
+''' <summary>
+''' Lets the binary formatter make only this program's own types and the ArrayList that holds
+''' them, so a league, lines or rating file from elsewhere cannot have it make any other class.
+''' </summary>
+Public Class FileTypeBinder
+    Inherits System.Runtime.Serialization.SerializationBinder
+
+    Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+        Dim typFile As Type = Nothing
+        If New System.Reflection.AssemblyName(assemblyName).Name = GetType(FileTypeBinder).Assembly.GetName.Name Then
+            typFile = GetType(FileTypeBinder).Assembly.GetType(typeName)
+        ElseIf typeName = GetType(ArrayList).FullName Then
+            typFile = GetType(ArrayList)
+        End If
+        If typFile Is Nothing Then Throw New System.Runtime.Serialization.SerializationException(typeName & " is not a type of this program's files.")
+        Return typFile
+    End Function
+End Class
+
 Module VariableSharedMainUtility
 
 #Region "Constant"
@@ -1079,6 +1098,7 @@ Module VariableSharedMainUtility
             If EncryptFile(strFile, strWork, strUtilityKeyPassword, strUtilityIVPassword, CryptoAction.ActionDecrypt, ZipAction.ActionUnzip, False) Then
                 FileOpenNew = New FileStream(strWork, FileMode.Open)
                 Dim BinaryFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                BinaryFormatter.Binder = New FileTypeBinder
                 Data = CType(BinaryFormatter.Deserialize(FileOpenNew), String)
                 If Data <> ConStrRatingFileVersionStart Then
                     frmWait.Close()

@@ -61,6 +61,7 @@ Partial Module MainFunction
 
             FlS = New IO.FileStream(strTempFile, IO.FileMode.Open)
             Dim BnF As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+            BnF.Binder = New FileTypeBinder
             Dim strFileVersion As String
             Dim strLeagueName As String = ""
             Dim udtFileTeam As TypeTeam = Nothing

@@ -321,6 +321,7 @@ Module Variable
             If booReturn Then
                 FlS = New IO.FileStream(strTempFile, IO.FileMode.Open)
                 Dim BnF As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                BnF.Binder = New FileTypeBinder
                 Dim strFileVersion As String
                 strFileVersion = BnF.Deserialize(FlS)
                 If strFileVersion = ConStrClientFileVersionStartV21 Then
