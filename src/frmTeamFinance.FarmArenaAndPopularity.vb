@@ -59,9 +59,9 @@ Partial Public Class frmTeamFinance
     Private Sub txtFarmTicket1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFarmTicket1.Leave
         Dim i As Short = UpdateFarmTicket(1, txtFarmTicket1.Text)
 
-        ' A zero return keeps focus in the box so the entry can be corrected. Any other value is
+        ' A return of -1 keeps focus in the box so the entry can be corrected. Any other value is
         ' written back, showing the clamped price.
-        If i = 0 Then
+        If i = -1 Then
             txtFarmTicket1.Focus()
         Else
             txtFarmTicket1.Text = i
@@ -71,7 +71,7 @@ Partial Public Class frmTeamFinance
     Private Sub txtFarmTicket2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFarmTicket2.Leave
         Dim i As Short = UpdateFarmTicket(2, txtFarmTicket2.Text)
 
-        If i = 0 Then
+        If i = -1 Then
             txtFarmTicket2.Focus()
         Else
             txtFarmTicket2.Text = i
@@ -83,12 +83,12 @@ Partial Public Class frmTeamFinance
         Try
 
             If Len(strValue) = 0 Then
-                UpdateFarmTicket = 0
+                UpdateFarmTicket = -1
                 Exit Function
             End If
 
             If CheckInput(strValue, InputType.NumberOnly) = False Then
-                UpdateFarmTicket = 0
+                UpdateFarmTicket = -1
                 Exit Function
             End If
 
@@ -143,7 +143,7 @@ Partial Public Class frmTeamFinance
 
         Catch ex As Exception
             CatchError(ex)
-            UpdateFarmTicket = 0
+            UpdateFarmTicket = -1
         End Try
 
     End Function

@@ -247,7 +247,7 @@ Partial Public Class frmTeamFinance
     End Function
 
     ''' <summary>
-    ''' A price of 0 is returned the same way as a failure, so the box keeps focus in that case.
+    ''' A failure returns -1, so the box keeps focus in that case.
     ''' </summary>
     Private Sub txtTicket1_Leave(sender As Object, e As EventArgs) Handles txtTicket1.Leave
 
@@ -255,7 +255,7 @@ Partial Public Class frmTeamFinance
 
         shtTempValue = UpdateTicket(1, txtTicket1.Text)
 
-        If shtTempValue = 0 Then
+        If shtTempValue = -1 Then
             txtTicket1.Focus()
         Else
             txtTicket1.Text = CStr(shtTempValue)
@@ -269,7 +269,7 @@ Partial Public Class frmTeamFinance
 
         shtTempValue = UpdateTicket(2, txtTicket2.Text)
 
-        If shtTempValue = 0 Then
+        If shtTempValue = -1 Then
             txtTicket2.Focus()
         Else
             txtTicket2.Text = CStr(shtTempValue)
@@ -283,7 +283,7 @@ Partial Public Class frmTeamFinance
 
         shtTempValue = UpdateTicket(3, txtTicket3.Text)
 
-        If shtTempValue = 0 Then
+        If shtTempValue = -1 Then
             txtTicket3.Focus()
         Else
             txtTicket3.Text = CStr(shtTempValue)
@@ -297,7 +297,7 @@ Partial Public Class frmTeamFinance
 
         shtTempValue = UpdateTicket(4, txtTicket4.Text)
 
-        If shtTempValue = 0 Then
+        If shtTempValue = -1 Then
             txtTicket4.Focus()
         Else
             txtTicket4.Text = CStr(shtTempValue)
@@ -311,7 +311,7 @@ Partial Public Class frmTeamFinance
 
         shtTempValue = UpdateTicket(5, txtTicket5.Text)
 
-        If shtTempValue = 0 Then
+        If shtTempValue = -1 Then
             txtTicket5.Focus()
         Else
             txtTicket5.Text = CStr(shtTempValue)
@@ -320,7 +320,7 @@ Partial Public Class frmTeamFinance
     End Sub
 
     ''' <summary>
-    ''' Saves a ticket price for one level and returns it, or returns 0 when the text is empty,
+    ''' Saves a ticket price for one level and returns it, or returns -1 when the text is empty,
     ''' rejected or throws. Levels 1 to 4 must stay strictly descending, and level 5 (luxury box) is
     ''' checked only against its own league maximum.
     ''' </summary>
@@ -328,8 +328,8 @@ Partial Public Class frmTeamFinance
 
         Try
 
-            If Len(strValue) = 0 Then Return 0
-            If CheckInput(strValue, InputType.NumberOnly) = False Then Return 0
+            If Len(strValue) = 0 Then Return -1
+            If CheckInput(strValue, InputType.NumberOnly) = False Then Return -1
 
             If CShort(Val(strValue)) < 0 Then strValue = CStr(0)
             If CShort(Val(strValue)) > 32000 Then strValue = CStr(32000) 'Max value for a short
@@ -397,7 +397,7 @@ Partial Public Class frmTeamFinance
 
             CatchError(ex)
 
-            Return 0
+            Return -1
 
         End Try
 

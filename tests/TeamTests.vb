@@ -227,6 +227,14 @@ Public Class TeamTests
         Assert.Equal(32000, udtTeam(2).intTicketPrice(1))
         Assert.Equal({"No Valid Input!"}, Enter(frmFinance.txtTicket4, "cheap"))
         Assert.Equal(25, udtTeam(2).intTicketPrice(4))
+        ' A price of 0 is kept like any other, also where the level above is 1.
+        Enter(frmFinance.txtTicket4, "0")
+        Enter(frmFinance.txtTicket3, "1")
+        Enter(frmFinance.txtTicket4, "20")
+        Enter(frmFinance.txtFarmTicket2, "0")
+        Enter(frmFinance.txtFarmTicket1, "1")
+        Enter(frmFinance.txtFarmTicket2, "5")
+        Assert.Equal({"1", "0", "1", "0"}, {frmFinance.txtTicket3.Text, frmFinance.txtTicket4.Text, frmFinance.txtFarmTicket1.Text, frmFinance.txtFarmTicket2.Text})
         frmFinance.Close()
         frm.Close()
     End Sub
